@@ -1,0 +1,249 @@
+Imports System.Data.Entity
+
+Partial Public Class UCReceiptOperation
+    Inherits System.Windows.Forms.UserControl
+#Region "Buttons Actions"
+
+    Private Sub BTXFastReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        CreatePelak()
+        Dim FastReceipt As Tbl_FastReceipt
+        Dim Ware As Tbl_Ware
+        Dim TruckType As Tbl_TruckType
+        Dim FWareID As Long
+        Dim FTruckTypeID As Long
+        Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
+        If PrjVariant.UniqeCodeSign Then
+            ' FirstOrDefault gives Nothing when no record has this code, and the lines below
+            ' expect a match.
+            FastReceipt = (From x In db.Tbl_FastReceipt Where x.UniqueCode.Trim = TXBUniqeCode.Text.Trim).FirstOrDefault
+            PrjVariant.Pelak = FastReceipt.LPNumber
+            ' LPNumber must be at least 13 characters, since the four parts are read at offsets 0,
+            ' 3, 7 and 11; Substring throws on a shorter value.
+            TXBLpnumber2Right.Text = PrjVariant.Pelak.Substring(0, 2)
+            TXBLpNumber3.Text = PrjVariant.Pelak.Substring(3, 3)
+            CBXLpLetter.Text = PrjVariant.Pelak.Substring(7, 3).Trim
+            TXBLpNumber2left.Text = PrjVariant.Pelak.Substring(11, 2)
+        Else
+            FastReceipt = (From x In db.Tbl_FastReceipt Where x.LPNumber = PrjVariant.Pelak).FirstOrDefault
+        End If
+
+
+        ' The lists are loaded before any SelectedValue is set, so each ID can be matched against
+        ' a filled list.
+        LoadComboBox()
+
+        TXBIDWare.Text = FastReceipt.IDWare
+        ' Val returns a Double, and CInt turns it into an Integer before it is matched against the
+        ' list's values.
+        CBXWare.SelectedValue = CInt(Val(TXBIDWare.Text))
+
+        TXBIDSeller.Text = FastReceipt.IDSeller
+        CBXSeller.SelectedValue = CInt(Val(TXBIDSeller.Text))
+
+        TXBIDBuyer.Text = FastReceipt.IDBuyer
+        CBXBuyer.SelectedValue = CInt(Val(TXBIDBuyer.Text))
+
+        TXBIDDriver.Text = FastReceipt.IDDriver
+        CBXDriver.SelectedValue = CInt(Val(TXBIDDriver.Text))
+
+        TXBIDTruckType.Text = FastReceipt.IDTruckType
+        CBXTruckType.SelectedValue = CInt(Val(TXBIDTruckType.Text))
+
+        TXBIDOrigin.Text = FastReceipt.IDOrigin
+        CBXOrigin.SelectedValue = CInt(Val(TXBIDOrigin.Text))
+
+        TXBIDDestination.Text = FastReceipt.IDDestination
+        CBXDestination.SelectedValue = CInt(Val(TXBIDDestination.Text))
+
+        TXBFirstWeight.Text = FastReceipt.FirstWeight
+        TXBFirstDate.Text = FastReceipt.FirstDate
+        TXBFirstTime.Text = FastReceipt.FirstTime
+
+
+        ' Price and tariff are looked up from the value each list actually took, not straight from
+        ' the stored record.
+        FWareID = Val(CBXWare.SelectedValue)
+        FTruckTypeID = Val(CBXTruckType.SelectedValue)
+
+        Ware = (From x In db.Tbl_Ware Where x.ID = FWareID).FirstOrDefault
+        TruckType = (From x In db.Tbl_TruckType Where x.ID = FTruckTypeID).FirstOrDefault
+
+        TXBWarePrice.Text = Ware.WarePrice
+        TXBFirstTariff.Text = TruckType.TruckTariff
+        CurID = 0
+    End Sub
+
+
+#End Region
+#Region "TextBoxes Actions"
+    ''' <summary>
+    ''' Both weight boxes count as manually entered whenever they lose focus, even if their text
+    ''' never changed.
+    ''' </summary>
+    Private Sub TXBLpNumber2left_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXBLpnumber2Right.LostFocus, TXBLpNumber3.LostFocus, CBXLpLetter.LostFocus, TXBLpNumber2left.LostFocus, TXBUniqeCode.LostFocus, MTXBDate.LostFocus, TXBReceiptNumber.LostFocus, TXBWarePrice.LostFocus, TXBWeightDrop.LostFocus, TXBRemark.LostFocus, TXBOriginNumber.LostFocus, TXBOriginWeight.LostFocus, TXBDiscount.LostFocus, TXBTax.LostFocus, TXBFirstWeight.LostFocus, TXBSecondWeight.LostFocus, TXBFirstDate.LostFocus, TXBSecondDate.LostFocus, TXBFirstTime.LostFocus, TXBSecondTime.LostFocus
+        sender.BackColor = Color.White
+        ' Dispatch is by control name, so renaming one of these controls silently drops its case.
+        Select Case sender.Name
+            Case "TXBFirstWeight"
+                FirstWeightManualEnter = True
+            Case "TXBSecondWeight"
+                SecondWeightManualEnter = True
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' The yellow focus highlight is cleared to white by the matching LostFocus handlers, including
+    ''' the one for the ID boxes.
+    ''' </summary>
+    Private Sub TXBLpNumber2left_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXBLpnumber2Right.GotFocus, TXBLpNumber3.GotFocus, CBXLpLetter.GotFocus, TXBLpNumber2left.GotFocus, TXBUniqeCode.GotFocus, TXBIDWare.GotFocus, TXBIDSeller.GotFocus, TXBIDBuyer.GotFocus, TXBIDDriver.GotFocus, TXBIDTruckType.GotFocus, TXBIDOrigin.GotFocus, TXBIDDestination.GotFocus, MTXBDate.GotFocus, TXBReceiptNumber.GotFocus, TXBWarePrice.GotFocus, TXBWeightDrop.GotFocus, TXBRemark.GotFocus, TXBOriginNumber.GotFocus, TXBOriginWeight.GotFocus, TXBDiscount.GotFocus, TXBTax.GotFocus, TXBFirstWeight.GotFocus, TXBSecondWeight.GotFocus, TXBFirstDate.GotFocus, TXBSecondDate.GotFocus, TXBFirstTime.GotFocus, TXBSecondTime.GotFocus
+        sender.BackColor = Color.Yellow
+    End Sub
+
+#End Region
+#Region "ComboBoxes Actions"
+
+    ''' <summary>
+    ''' The lists are reloaded on every click so entries added since the last load appear, and then
+    ''' the dropdown is opened.
+    ''' </summary>
+    Private Sub CBXWare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBXWare.Click, CBXSeller.Click, CBXBuyer.Click, CBXDriver.Click, CBXTruckType.Click, CBXOrigin.Click, CBXDestination.Click
+        LoadComboBox()
+        sender.DroppedDown = True
+    End Sub
+
+    Private Sub CBXWare_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CBXWare.GotFocus, CBXSeller.GotFocus, CBXBuyer.GotFocus, CBXDriver.GotFocus, CBXTruckType.GotFocus, CBXOrigin.GotFocus, CBXDestination.GotFocus
+        sender.BackColor = Color.Yellow
+        sender.DroppedDown = True
+    End Sub
+
+    Private Sub CBXWare_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CBXWare.LostFocus, CBXSeller.LostFocus, CBXBuyer.LostFocus, CBXDriver.LostFocus, CBXTruckType.LostFocus, CBXOrigin.LostFocus, CBXDestination.LostFocus
+        Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
+        Dim Ware As Tbl_Ware
+        sender.BackColor = Color.White
+        sender.DroppedDown = False
+        ' With no selection or empty text, the first item is chosen, so each list must hold at
+        ' least one item.
+        If sender.SelectedIndex = -1 Or sender.text = "" Then
+            sender.SelectedIndex = 0
+        End If
+        Select Case sender.Name
+            Case Is = "CBXWare"
+                ' The code box always mirrors the list's selected value after the list loses
+                ' focus.
+                TXBIDWare.Text = sender.Selectedvalue
+                Ware = (From x In db.Tbl_Ware Where x.ID = Val(TXBIDWare.Text)).FirstOrDefault
+                TXBWarePrice.Text = Ware.WarePrice
+            Case Is = "CBXSeller"
+                TXBIDSeller.Text = sender.Selectedvalue
+            Case Is = "CBXBuyer"
+                TXBIDBuyer.Text = sender.Selectedvalue
+            Case Is = "CBXDriver"
+                TXBIDDriver.Text = sender.Selectedvalue
+            Case Is = "CBXTruckType"
+                TXBIDTruckType.Text = sender.Selectedvalue
+            Case Is = "CBXOrigin"
+                TXBIDOrigin.Text = sender.Selectedvalue
+            Case Is = "CBXDestination"
+                TXBIDDestination.Text = sender.Selectedvalue
+        End Select
+    End Sub
+
+#End Region
+#Region "ID TextBoxes Actions"
+    Private Sub TXBIDWare_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXBIDWare.LostFocus, TXBIDSeller.LostFocus, TXBIDBuyer.LostFocus, TXBIDDriver.LostFocus, TXBIDTruckType.LostFocus, TXBIDOrigin.LostFocus, TXBIDDestination.LostFocus
+        Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
+        Dim Ware As Tbl_Ware
+        sender.BackColor = Color.White
+        Select Case sender.Name
+            Case Is = "TXBIDWare"
+                Dim XWareID As Integer
+                XWareID = Val(TXBIDWare.Text)
+                CBXWare.SelectedValue = XWareID
+                ' Empty text means no list item has the typed ID. The first item is then selected,
+                ' but the price is set to 0 rather than to that item's price.
+                If CBXWare.Text = "" Then
+                    CBXWare.SelectedIndex = 0
+                    TXBWarePrice.Text = "0"
+                Else
+                    Ware = (From x In db.Tbl_Ware Where x.ID = XWareID).FirstOrDefault
+                    TXBWarePrice.Text = Ware.WarePrice
+                End If
+
+            Case Is = "TXBIDSeller"
+                ' Unmatched IDs fall back to the first item, the same rule the list boxes follow
+                ' on losing focus.
+                CBXSeller.SelectedValue = CInt(Val(TXBIDSeller.Text))
+                If CBXSeller.Text = "" Then
+                    CBXSeller.SelectedIndex = 0
+                End If
+            Case Is = "TXBIDBuyer"
+                CBXBuyer.SelectedValue = CInt(Val(TXBIDBuyer.Text))
+                If CBXBuyer.Text = "" Then
+                    CBXBuyer.SelectedIndex = 0
+                End If
+            Case Is = "TXBIDDriver"
+                CBXDriver.SelectedValue = CInt(Val(TXBIDDriver.Text))
+                If CBXDriver.Text = "" Then
+                    CBXDriver.SelectedIndex = 0
+                End If
+            Case Is = "TXBIDTruckType"
+                CBXTruckType.SelectedValue = CInt(Val(TXBIDTruckType.Text))
+                If CBXTruckType.Text = "" Then
+                    CBXTruckType.SelectedIndex = 0
+                End If
+            Case Is = "TXBIDOrigin"
+                CBXOrigin.SelectedValue = CInt(Val(TXBIDOrigin.Text))
+                If CBXOrigin.Text = "" Then
+                    CBXOrigin.SelectedIndex = 0
+                End If
+            Case Is = "TXBIDDestination"
+                CBXDestination.SelectedValue = CInt(Val(TXBIDDestination.Text))
+                If CBXDestination.Text = "" Then
+                    CBXDestination.SelectedIndex = 0
+                End If
+                ' After the last code box, focus moves on to the origin number field.
+                TXBOriginNumber.Focus()
+        End Select
+    End Sub
+
+#End Region
+#Region "Enable And Disable Textboxes Action"
+
+    ''' <summary>
+    ''' Locks the fields and buttons that the restricted licence plan may not use. Nothing in this
+    ''' method enables them again.
+    ''' </summary>
+    Private Sub ExecuteSoftplanAccess()
+        TXBUniqeCode.Enabled = False
+        CBXDriver.Enabled = False
+        CBXTruckType.Enabled = False
+        CBXOrigin.Enabled = False
+        CBXDestination.Enabled = False
+        TXBIDDriver.Enabled = False
+        TXBIDTruckType.Enabled = False
+        TXBIDOrigin.Enabled = False
+        TXBIDDestination.Enabled = False
+        TXBOriginNumber.Enabled = False
+        TXBOriginDate.Enabled = False
+        TXBOriginWeight.Enabled = False
+        TXBWarePrice.Enabled = False
+        TXBDiscount.Enabled = False
+        TXBWeightDrop.Enabled = False
+        TXBTax.Enabled = False
+        RBTImport.Enabled = False
+        RBTExport.Enabled = False
+        TXBFirstTariff.Enabled = False
+        TXBSecondTariff.Enabled = False
+        TXBFTotalTariff.Enabled = False
+        BTXFastReceipt.Enabled = False
+        BTXNewReceipt.Enabled = False
+        BTXAddDriver.Enabled = False
+        BTXAddTruckType.Enabled = False
+        BTXAddOrigin.Enabled = False
+        BTXAddDestination.Enabled = False
+        BTXFirstPic.Enabled = False
+        BTXSecondPic.Enabled = False
+    End Sub
+
+#End Region
+End Class
