@@ -28,20 +28,20 @@ Public Class DataBaseForm
     End Sub
 
     Private Sub BTXTestConn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXTestConn.Click
-        ' Integrated Security gets "True" or "False" from the check box; when True, SqlClient
-        ' ignores User ID and Password.
-        Conn = "Data Source=" & TXBServerName.Text.Trim & ";Initial Catalog=" & TXBDatabaseName.Text.Trim & ";Integrated Security=" & CBXWindows.Checked.ToString & ";Persist Security Info=True ;User ID=" & TBXUserName.Text.Trim & ";Password=" & TXBPassWord.Text.Trim
+        ' The MariaDB connector checks User ID and Password; Check Parameters=false keeps stored
+        ' procedure calls from reading the server's system tables.
+        Conn = "Data Source=" & TXBServerName.Text.Trim & ";Initial Catalog=" & TXBDatabaseName.Text.Trim & ";Persist Security Info=True ;User ID=" & TBXUserName.Text.Trim & ";Password=" & TXBPassWord.Text.Trim & ";Check Parameters=false"
         ' Save stays disabled until a connection opens successfully.
         BTXSave.Enabled = False
-        Dim stb As New Data.EntityClient.EntityConnectionStringBuilder
+        Dim stb As New Data.Entity.Core.EntityClient.EntityConnectionStringBuilder
         With stb
-            .Provider = "System.data.SqlClient"
+            .Provider = "MySql.Data.MySqlClient"
             .ProviderConnectionString = Conn.Trim
-            .Metadata = "res://*"
+            .Metadata = "res://*/BasculeModel.csdl|res://*/BasculeModel.ssdl|res://*/BasculeModel.msl"
         End With
         Entityconn = stb.ToString.Trim
         Try
-            Dim sconn As System.Data.SqlClient.SqlConnection = New System.Data.SqlClient.SqlConnection(Conn.Trim)
+            Dim sconn As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection(Conn.Trim)
             sconn.Open()
             sconn.Close()
             BTXSave.Enabled = True
@@ -53,7 +53,7 @@ Public Class DataBaseForm
     End Sub
 
     Private Sub BTXDefaultConn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXDefaultConn.Click
-        TXBServerName.Text = ".\BASSQLEXPRESS"
+        TXBServerName.Text = "localhost"
         TXBDatabaseName.Text = "Basculedb"
         TBXUserName.Text = ""
         TXBPassWord.Text = ""
@@ -68,7 +68,7 @@ Public Class DataBaseForm
 
     Private Sub CBXServer_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBXServer.CheckedChanged
         If CBXServer.Checked Then
-            TXBServerName.Text = ".\BASSQLEXPRESS"
+            TXBServerName.Text = "localhost"
             TXBServerName.ReadOnly = True
         Else
             TXBServerName.ReadOnly = False

@@ -118,7 +118,7 @@ Public Class LoadingForm
     Private Sub InitialRegisteryConf()
         ' "Null" is only a default marker, so only missing keys are seeded, and values already
         ' stored, even empty ones, are kept.
-        If GetSetting("OWN", "BelneNix", "ServerName", "Null") = "Null" Then SaveSetting("OWN", "BelneNix", "ServerName", ".\BASSQLEXPRESS")
+        If GetSetting("OWN", "BelneNix", "ServerName", "Null") = "Null" Then SaveSetting("OWN", "BelneNix", "ServerName", "localhost")
         If GetSetting("OWN", "BelneNix", "DatabaseName", "Null") = "Null" Then SaveSetting("OWN", "BelneNix", "DatabaseName", "Basculedb")
         If GetSetting("OWN", "BelneNix", "UserName", "Null") = "Null" Then SaveSetting("OWN", "BelneNix", "UserName", CryptionAlgorithm.EncryptTextUsingUTF8(""))
         If GetSetting("OWN", "BelneNix", "PassWord", "Null") = "Null" Then SaveSetting("OWN", "BelneNix", "PassWord", CryptionAlgorithm.EncryptTextUsingUTF8(""))
@@ -143,20 +143,20 @@ Public Class LoadingForm
         PrjVariant.IsServer = CBool(GetSetting("OWN", "BelneNix", "IsServer", ""))
         If Not PrjVariant.IsServer Then
             If PrjVariant.SoftPlan = "Adplan" Or PrjVariant.SoftPlan = "Geplan" Then
-                PrjVariant.ConnectionString = "Data Source=" & PrjVariant.ServerName.Trim() & ";Initial Catalog=" & PrjVariant.DataBaseName.Trim() & ";Integrated Security=" & Str(PrjVariant.WindowsIntegratedSecurity) & ";Persist Security Info=True ;User ID=" & PrjVariant.DataBaseNameUserName.Trim() & ";Password=" & PrjVariant.DataBaseNameUserPass.Trim()
+                PrjVariant.ConnectionString = "Data Source=" & PrjVariant.ServerName.Trim() & ";Initial Catalog=" & PrjVariant.DataBaseName.Trim() & ";Persist Security Info=True ;User ID=" & PrjVariant.DataBaseNameUserName.Trim() & ";Password=" & PrjVariant.DataBaseNameUserPass.Trim() & ";Check Parameters=false"
             Else
                 PrjVariant.LockResultTxt = "خطای قفل سخت افزاری و یا خطای ارتباط با سرور(کد خطا:" & Str(AxTiny1.TinyErrCode) & ")"
                 Me.Hide()
                 My.Forms.LoginForm.ShowDialog()
             End If
         Else
-            PrjVariant.ConnectionString = "Data Source=.\BASSQLEXPRESS;Initial Catalog=" & PrjVariant.DataBaseName.Trim() & ";Integrated Security=" & Str(PrjVariant.WindowsIntegratedSecurity) & ";Persist Security Info=True ;User ID=" & PrjVariant.DataBaseNameUserName.Trim() & ";Password=" & PrjVariant.DataBaseNameUserPass.Trim()
+            PrjVariant.ConnectionString = "Data Source=localhost;Initial Catalog=" & PrjVariant.DataBaseName.Trim() & ";Persist Security Info=True ;User ID=" & PrjVariant.DataBaseNameUserName.Trim() & ";Password=" & PrjVariant.DataBaseNameUserPass.Trim() & ";Check Parameters=false"
         End If
         Builder = New EntityConnectionStringBuilder()
         With Builder
-            .Provider = "System.data.SqlClient"
+            .Provider = "MySql.Data.MySqlClient"
             .ProviderConnectionString = PrjVariant.ConnectionString
-            .Metadata = "res://*"
+            .Metadata = "res://*/BasculeModel.csdl|res://*/BasculeModel.ssdl|res://*/BasculeModel.msl"
         End With
         PrjVariant.EntityConnectionString = Builder.ToString()
     End Sub
@@ -164,7 +164,7 @@ Public Class LoadingForm
     Private Function CheckConnectionString() As Boolean
         Dim Result As Boolean = False
         Try
-            Dim Conn As New SqlConnection(PrjVariant.ConnectionString)
+            Dim Conn As New MySql.Data.MySqlClient.MySqlConnection(PrjVariant.ConnectionString)
             ' The connection is opened and closed only to test it; any exception marks SQL as
             ' unavailable and replaces the lock message.
             Conn.Open()

@@ -7,9 +7,9 @@ Imports System.Drawing.Drawing2D
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Dim tarikh As TarikhShamsi
-    Dim Output As System.Data.Objects.ObjectParameter
-    Dim SMS_Service As BelneNix.com.payam_resan.www.SmsV2
+    Dim tarikh As New TarikhShamsi
+    Dim Output As New System.Data.Entity.Core.Objects.ObjectParameter("RetID", 0)
+    Dim SMS_Service As New BelneNix.com.payam_resan.www.SmsV2
 
     Private Sub BI_GateControl_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BI_GateControl.Click, ButtonItem30.Click
         ' The plan decides whether the section opens at all. The user right then decides between
@@ -116,7 +116,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub BI_Exit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BI_Exit.Click, ButtonItem13.Click
-        Dim cnn As New SqlConnection(PrjVariant.ConnectionString)
+        Dim cnn As New MySql.Data.MySqlClient.MySqlConnection(PrjVariant.ConnectionString)
         Dim dbName As String = PrjVariant.DataBaseName
         If PrjVariant.BackupAuto = True Then
             If MessageBox.Show("?آیا مایل به تهیه پشتیبان از بانک اطلاعات قبل از خروج از نرم افزار هستید", "توجه", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
@@ -131,7 +131,7 @@ Partial Public Class MainForm
                         ' DATABASE accepts variables for both, so neither is joined into the SQL
                         ' text.
                         Dim queryStringBackup As String = "BACKUP DATABASE @DbName TO DISK=@BackupFile"
-                        Using cmd As New SqlCommand(queryStringBackup, cnn)
+                        Using cmd As New MySql.Data.MySqlClient.MySqlCommand(queryStringBackup, cnn)
                             cmd.Parameters.AddWithValue("@DbName", dbName)
                             ' The file name is built as path\dbName-yyyy-MM-dd--HH-mm-ss.bak. It
                             ' has one-second resolution, so two backups in the same second name
@@ -164,11 +164,11 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Handles the report buttons and opens UCReport, despite its name.
+    ''' Handles the report buttons and opens the receipt list (UCReceipList), despite its name.
     ''' </summary>
     Private Sub BI_Camera_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles BI_Report.Click, ButtonItem41.Click
         PanelMain.Controls.Clear()
-        Dim UserControl As New UCReport
+        Dim UserControl As New UCReceipList
         UserControl.Dock = DockStyle.Fill
         PanelMain.Controls.Add(UserControl)
     End Sub

@@ -73,7 +73,7 @@ Partial Public Class MainForm
         PrjVariant.BackupAuto = swareseting.AutoBackup
     End Sub
 
-    Private Sub MainForm_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub MainForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' During a user switch LoadingForm is left open. Otherwise closing this form also closes
         ' LoadingForm.
         If SwitchUser = True Then
@@ -82,7 +82,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub Main_Load(sender As Object, e As EventArgs)
+    Private Sub Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Settings load before the gauge panel is built, so the ribbon sections and backup values
         ' are set before the gauge control is added.

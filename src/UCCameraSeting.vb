@@ -1,7 +1,7 @@
 Imports DevComponents.DotNetBar
 Public Class UCCameraSeting
     Private CurID As Long = 0
-    Dim Output As New Data.Objects.ObjectParameter("RetID", 0)
+    Dim Output As New Data.Entity.Core.Objects.ObjectParameter("RetID", 0)
     Private Sub TXBPictureLenght_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TXBPictureWidth.GotFocus, TXBPictureSize.GotFocus, TXBPictureLenght.GotFocus
         sender.BackColor = Color.Yellow
     End Sub

@@ -2,7 +2,7 @@ Public Class UCCompanyData
     Dim CurID As Long = 0
     Dim CurIDPerson As Long = 0
    
-    Dim Output As New Data.Objects.ObjectParameter("RetID", 0)
+    Dim Output As New Data.Entity.Core.Objects.ObjectParameter("RetID", 0)
     Dim arrayAksShakhs As Byte()
 
     Private Sub loadCurrentCompanyData()

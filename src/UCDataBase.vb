@@ -9,7 +9,7 @@ Public Class UCDataBase
     Private Sub BTXSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXSave.Click
         ' Conn is Nothing until ButtonX2 builds it; Open then throws and the failure message
         ' shows.
-        Dim real = New SqlConnection(Conn)
+        Dim real = New MySql.Data.MySqlClient.MySqlConnection(Conn)
         Try
             real.Open()
             real.Close()
@@ -22,9 +22,8 @@ Public Class UCDataBase
     End Sub
 
     Private Sub ButtonX2_Click(sender As Object, e As EventArgs) Handles ButtonX2.Click
-        ' Boolean.ToString gives True or False, which SqlClient accepts; when True, the User ID
-        ' and Password added below are ignored.
-        Conn = "Data Source=" & TXBServerName.Text & ";Initial Catalog=" & TXBDatabaseName.Text & ";Integrated Security=" & CHBWindows.Checked.ToString & ";Persist Security Info=True "
+        ' User ID and Password are added below only when they are entered.
+        Conn = "Data Source=" & TXBServerName.Text & ";Initial Catalog=" & TXBDatabaseName.Text & ";Persist Security Info=True ;Check Parameters=false"
         If TextBox2.Text <> "" Then
             Conn = Conn & ";User ID=" & TextBox2.Text
         End If

@@ -2,7 +2,7 @@ Public Class UCDriver
 
     Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
     Dim CurID As Long = 0
-    Dim Output As New Data.Objects.ObjectParameter("RetID", 0)
+    Dim Output As New Data.Entity.Core.Objects.ObjectParameter("RetID", 0)
     ''' <summary>
     ''' The list, the duplicate check and saved records are all keyed by this person type.
     ''' </summary>

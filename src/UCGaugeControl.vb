@@ -10,7 +10,7 @@ Public Class UCGaugeControl
     Dim WeightingCounterSet As Long
     Dim CurID As Long
 
-    Dim Output As New System.Data.Objects.ObjectParameter("RetID", 0)
+    Dim Output As New System.Data.Entity.Core.Objects.ObjectParameter("RetID", 0)
     Dim WeightCounterSign As Boolean
 
     Dim IndicatorName, IndicatorID As String

@@ -11,7 +11,7 @@ Public Class UCOriginDestination
     ''' The same output parameter receives the new or updated ID from the save procedure and the
     ''' result code from the delete procedure.
     ''' </summary>
-    Private Output As New System.Data.Objects.ObjectParameter("RetID", 0)
+    Private Output As New System.Data.Entity.Core.Objects.ObjectParameter("RetID", 0)
     Private Sub LoadDatagrid()
         ' A new context is used for each load so the list is read from the database, not from
         ' entities already tracked by db.

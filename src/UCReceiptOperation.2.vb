@@ -4,7 +4,7 @@ Imports System.Data.Entity
 Partial Public Class UCReceiptOperation
     Inherits System.Windows.Forms.UserControl
 
-    Dim tarikh As TarikhShamsi
+    Dim tarikh As New TarikhShamsi
     ''' <summary>
     ''' Zero while the receipt on screen is new and not yet stored.
     ''' </summary>

@@ -10,7 +10,7 @@ Imports System.IO
 Partial Public Class UCReceiptOperation
     Inherits System.Windows.Forms.UserControl
 
-    Dim Output As ObjectParameter
+    Dim Output As New ObjectParameter("RetID", 0)
 
     Dim ReceiptStatusName As String
     Dim FirstWeightEnterTypeName, SecondWeightEnterTypeName As String

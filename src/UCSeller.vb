@@ -15,7 +15,7 @@ Public Class UCSeller
     ''' This one parameter is shared by save and delete. After a save it holds the record ID passed
     ''' to the caller; after a delete it holds a status code.
     ''' </summary>
-    Dim Output As New System.Data.Objects.ObjectParameter("RetID", 0)
+    Dim Output As New System.Data.Entity.Core.Objects.ObjectParameter("RetID", 0)
     ''' <summary>
     ''' Sellers share Tbl_Person with other person types, so every query and save filters on or
     ''' writes this code.

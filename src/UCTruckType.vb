@@ -2,7 +2,7 @@ Public Class UCTruckType
 
     Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
     Dim CurID As Long = 0
-    Dim Output As New Data.Objects.ObjectParameter("RetID", 0)
+    Dim Output As New Data.Entity.Core.Objects.ObjectParameter("RetID", 0)
     Private Sub LoadDatagrid()
         ' A new context has no tracked entities, so the list is read fresh rather than from the
         ' long-lived db context.

@@ -3,7 +3,7 @@ Public Class UCUser
     ''' Shared output parameter for the stored procedures. Save reads it as the new or updated user
     ''' id, and Delete reads it as a status code (0 deleted, 1 referenced by receipts).
     ''' </summary>
-    Dim Output As New Data.Objects.ObjectParameter("RetID", 0)
+    Dim Output As New Data.Entity.Core.Objects.ObjectParameter("RetID", 0)
     Dim CurID As Long = 0
     Dim CurIDUserAccess As Long = 0
     Dim EncryptedPassword As String

@@ -1,0 +1,3 @@
+Public Class UCBackup
+    Inherits System.Windows.Forms.UserControl
+End Class

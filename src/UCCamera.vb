@@ -1,0 +1,3 @@
+Public Class UCCamera
+    Inherits System.Windows.Forms.UserControl
+End Class

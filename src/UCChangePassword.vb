@@ -1,0 +1,3 @@
+Public Class UCChangePassword
+    Inherits System.Windows.Forms.UserControl
+End Class

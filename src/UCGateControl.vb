@@ -1,0 +1,3 @@
+Public Class UCGateControl
+    Inherits System.Windows.Forms.UserControl
+End Class

@@ -1,0 +1,3 @@
+Public Class UCIndicator
+    Inherits System.Windows.Forms.UserControl
+End Class

@@ -1,0 +1,3 @@
+Public Class UCSearch
+    Inherits System.Windows.Forms.UserControl
+End Class

@@ -1,0 +1,3 @@
+Public Class UCSms
+    Inherits System.Windows.Forms.UserControl
+End Class

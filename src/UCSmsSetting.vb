@@ -1,0 +1,3 @@
+Public Class UCSmsSetting
+    Inherits System.Windows.Forms.UserControl
+End Class

@@ -1,0 +1,3 @@
+Public Class UCWareEvaluationGroup
+    Inherits System.Windows.Forms.UserControl
+End Class
