@@ -66,6 +66,10 @@ Public Class LoginForm
 
     Private Sub BTXExit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BTXExit.Click
         Me.Close()
-        LoadingForm.Close()
+    End Sub
+
+    Private Sub LoginForm_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        ' The splash form is closed once this dialog has ended, which ends the program.
+        LoadingForm.BeginInvoke(New MethodInvoker(AddressOf LoadingForm.Close))
     End Sub
 End Class

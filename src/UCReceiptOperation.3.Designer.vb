@@ -43,4 +43,14 @@ Partial Class UCReceiptOperation
     Friend WithEvents Label25 As System.Windows.Forms.Label
     Friend WithEvents BSWare As System.Windows.Forms.BindingSource
     Friend WithEvents BSSeller As System.Windows.Forms.BindingSource
+    Friend WithEvents BSBuyer As System.Windows.Forms.BindingSource
+    Friend WithEvents BSDriver As System.Windows.Forms.BindingSource
+    Friend WithEvents BSTruckType As System.Windows.Forms.BindingSource
+    Friend WithEvents BSOrigin As System.Windows.Forms.BindingSource
+    Friend WithEvents BSDestination As System.Windows.Forms.BindingSource
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
 End Class

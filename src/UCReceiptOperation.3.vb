@@ -14,6 +14,7 @@ Partial Public Class UCReceiptOperation
 
     Dim ReceiptStatusName As String
     Dim FirstWeightEnterTypeName, SecondWeightEnterTypeName As String
+    Dim FirstWeightManualEnter, SecondWeightManualEnter As Boolean
     Dim Tax, Discount, FinalWeight, NetPrice, FinalPrice, WeightDrop As Long
 
     Private Sub BTXSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXSave.Click

@@ -246,4 +246,21 @@ Partial Public Class UCReceiptOperation
     End Sub
 
 #End Region
+
+    ''' <summary>
+    ''' Fills the lists from the basic data; the designer sets each list's display and value members.
+    ''' </summary>
+    Private Sub LoadComboBox()
+        Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
+        BSWare.DataSource = db.Tbl_Ware.OrderBy(Function(y) y.WareName).ToList
+        BSSeller.DataSource = db.Tbl_Person.Where(Function(x) x.PersonTypeCode = 1).OrderBy(Function(y) y.PersonName).ToList
+        BSBuyer.DataSource = db.Tbl_Person.Where(Function(x) x.PersonTypeCode = 2).OrderBy(Function(y) y.PersonName).ToList
+        BSDriver.DataSource = db.Tbl_Person.Where(Function(x) x.PersonTypeCode = 3).OrderBy(Function(y) y.PersonName).ToList
+        BSTruckType.DataSource = db.Tbl_TruckType.OrderBy(Function(y) y.TruckName).ToList
+        BSOrigin.DataSource = db.Tbl_OriginDestination.OrderBy(Function(y) y.OriginDestinationName).ToList
+        BSDestination.DataSource = db.Tbl_OriginDestination.OrderBy(Function(y) y.OriginDestinationName).ToList
+    End Sub
+
+    Private Sub loadCurrentSoftwareseting()
+    End Sub
 End Class
