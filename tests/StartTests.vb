@@ -1,24 +1,47 @@
+Imports System.Data.Entity.Core.Objects
+
 Public Class StartTests
+    ''' <summary>
+    ''' Logs the administrator in and runs atMain in the open main window; True when the login came back
+    ''' after the main window closed.
+    ''' </summary>
+    Private Shared Function LogInAsAdministrator(atMain As Action(Of MainForm)) As Boolean
+        Dim seen = False, loginAgain = False
+        Ui.When(Function() Ui.OpenForm(Of MainForm)() IsNot Nothing,
+                Sub()
+                    seen = True
+                    Ui.Pump(300)
+                    Dim main = Ui.OpenForm(Of MainForm)()
+                    Try
+                        atMain(main)
+                    Finally
+                        If main.Visible Then main.Close()
+                    End Try
+                End Sub)
+        Program.Start(Sub(login)
+                          login.TXBPassword.Text = "1"
+                          login.BTXLogin.PerformClick()
+                          loginAgain = login.Visible
+                          If loginAgain Then login.BTXExit.PerformClick()
+                      End Sub)
+        Assert.True(seen, "the main window did not open")
+        Return loginAgain
+    End Function
+
     <Fact>
-    Public Sub AdministratorLogsInAndReachesTheMainWindow()
+    Public Sub AdministratorReachesTheMainWindowSwitchesThemeAndUser()
         Ui.Run(Sub()
-                   Dim seen As MainForm = Nothing
-                   Ui.When(Function() Ui.OpenForm(Of MainForm)() IsNot Nothing,
-                           Sub()
-                               seen = Ui.OpenForm(Of MainForm)()
-                               Ui.Pump(300)
-                               Assert.Equal("مدیر سیستم", seen.TSLBLUser.Text)
-                               Assert.IsType(Of UCGaugeControl)(seen.PanelGaugeControl.Controls(0))
-                               Assert.True(PrjVariant.UserEditSeting)
-                               seen.Close()
-                           End Sub)
-                   Program.Start(Sub(login)
-                                     Assert.StartsWith("قفل معتبر شناسایی نشد", login.LBLLockResult.Text)
-                                     Assert.Equal("مدیر سیستم", login.CBXUserName.Text)
-                                     login.TXBPassword.Text = "1"
-                                     login.BTXLogin.PerformClick()
-                                 End Sub)
-                   Assert.NotNull(seen)
+                   Assert.True(LogInAsAdministrator(Sub(main)
+                             Assert.Equal("مدیر سیستم", main.TSLBLUser.Text)
+                             Assert.Equal("باسکول", main.ButtonItemMain.Text)
+                             Assert.IsType(Of UCGaugeControl)(main.PanelGaugeControl.Controls(0))
+                             Assert.True(Ui.WaitFor(Function() TypeOf main.PanelMain.Controls.Cast(Of Control).FirstOrDefault Is UCPictureBoxMain, 5))
+                             Assert.True(PrjVariant.UserEditSeting)
+                             main.ToolStripMenuItem12.PerformClick()
+                             Assert.Equal(DevComponents.DotNetBar.eStyle.VisualStudio2012Dark, BelneNix.My.MyProject.Forms.LoginForm.StyleManager1.ManagerStyle)
+                             main.BI_SwitchUser.RaiseClick()
+                         End Sub))
+                   Assert.Contains("?آیا مطمئن به خروج از کاربری خود هستید", Ui.Messages)
                    Assert.False(PrjVariant.Owzan)
                End Sub)
     End Sub
@@ -33,6 +56,45 @@ Public Class StartTests
                                      Assert.Null(Ui.OpenForm(Of MainForm)())
                                      login.BTXExit.PerformClick()
                                  End Sub)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FirstStartStoresTheDefaultsEncryptedAndShowsDemoMode()
+        Ui.Run(Sub()
+                   Try
+                       DeleteSetting("OWN", "BelneNix")
+                   Catch ex As ArgumentException
+                   End Try
+                   Program.Start(Sub(login)
+                                     Assert.StartsWith("قفل معتبر شناسایی نشد", login.LBLLockResult.Text)
+                                     Assert.Equal("مدیر سیستم", login.CBXUserName.Text)
+                                     login.BTXExit.PerformClick()
+                                 End Sub)
+                   Assert.NotEqual("1", GetSetting("OWN", "BelneNix", "SysAdminPassword"))
+                   Assert.Equal("1", PrjVariant.SysAdminPass)
+                   Assert.Equal("", PrjVariant.DataBaseNameUserName)
+                   Assert.True(PrjVariant.SqlConnOK)
+                   Assert.Null(PrjVariant.SoftPlan)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExitOffersTheBackupAndClosesTheProgram()
+        Ui.Run(Sub()
+                   Program.Connect()
+                   Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
+                   db.Update_Backup_Tbl_SoftwareSeting(1, "/tmp", 0, True, New ObjectParameter("RetID", 0))
+                   Try
+                       Assert.False(LogInAsAdministrator(Sub(main)
+                                              Assert.True(PrjVariant.BackupAuto)
+                                              main.BI_Exit.RaiseClick()
+                                          End Sub))
+                   Finally
+                       db.Update_Backup_Tbl_SoftwareSeting(1, "", 0, False, New ObjectParameter("RetID", 0))
+                   End Try
+                   Assert.Equal({"?آیا مایل به تهیه پشتیبان از بانک اطلاعات قبل از خروج از نرم افزار هستید", "خطایی در حین پشتیبان گیری رخ داده است . لطفا تنظیمات بخش عملیات پشتیبان را کنترل نمایید "}, Ui.Messages)
+                   Assert.True(Ui.WaitFor(Function() Application.OpenForms.OfType(Of LoadingForm).Count = 0, 5))
                End Sub)
     End Sub
 End Class

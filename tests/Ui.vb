@@ -27,7 +27,7 @@ Public Module Ui
                                                    body()
                                                    If StepFailure IsNot Nothing Then StepFailure.Throw()
                                                Catch ex As Exception
-                                                   failure = ExceptionDispatchInfo.Capture(ex)
+                                                   failure = If(StepFailure, ExceptionDispatchInfo.Capture(ex))
                                                Finally
                                                    done.Set()
                                                End Try
