@@ -189,7 +189,7 @@ Partial Class UCIndicator
         Me.Label4.Name = "Label4"
         Me.Label4.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.Label4.Size = New System.Drawing.Size(188, 40)
-        Me.Label4.Text = "سرعت (Baud Rate) :"
+        Me.Label4.Text = "سرعت پورت :"
         Me.Label4.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         'CBXBaudRate
@@ -323,7 +323,7 @@ Partial Class UCIndicator
         Me.Label9.Name = "Label9"
         Me.Label9.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.Label9.Size = New System.Drawing.Size(188, 40)
-        Me.Label9.Text = "تعداد بایت هر فریم :"
+        Me.Label9.Text = "بایت هر فریم :"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         'TXBNumberOfByte

@@ -164,32 +164,36 @@ Public Class DevicesTests
         Ui.Run(Sub()
                    Program.Connect()
                    Dim before = Db.Tbl_PortSeting.AsNoTracking.First
-                   WithPage(New UCIndicator,
-                            Sub(page)
-                                Dim cases As New List(Of Tuple(Of Control, String)) From {
-                                    Tuple.Create(Of Control, String)(page.TXBIndicatorName, " "),
-                                    Tuple.Create(Of Control, String)(page.TXBComport, ""),
-                                    Tuple.Create(Of Control, String)(page.TXBIndicatorID, "256"),
-                                    Tuple.Create(Of Control, String)(page.TXBStartCode, ""),
-                                    Tuple.Create(Of Control, String)(page.TXBNumberOfByte, "0"),
-                                    Tuple.Create(Of Control, String)(page.TXBStartWeight, "300"),
-                                    Tuple.Create(Of Control, String)(page.TXBNumberOfWeight, "0"),
-                                    Tuple.Create(Of Control, String)(page.CBXParity, Nothing)}
-                                For Each c In cases
-                                    Dim good = c.Item1.Text
-                                    If TypeOf c.Item1 Is ComboBox Then DirectCast(c.Item1, ComboBox).SelectedIndex = -1 Else c.Item1.Text = c.Item2
-                                    ' A good value elsewhere is kept: the name is changed too, and must not reach the table.
-                                    If c.Item1 IsNot page.TXBIndicatorName Then page.TXBIndicatorName.Text = "Refused"
-                                    page.BTXSave.PerformClick()
-                                    Assert.NotEqual("", page.ErrorMessage.GetError(c.Item1))
-                                    Assert.Empty(Ui.Messages)
-                                    Dim row = Db.Tbl_PortSeting.First
-                                    Assert.Equal(before.IndicatorName, row.IndicatorName)
-                                    Assert.Equal(before.StartCode, row.StartCode)
-                                    If TypeOf c.Item1 Is ComboBox Then DirectCast(c.Item1, ComboBox).SelectedItem = good Else c.Item1.Text = good
-                                    page.TXBIndicatorName.Text = before.IndicatorName
-                                Next
-                            End Sub)
+                   Try
+                       WithPage(New UCIndicator,
+                                Sub(page)
+                                    Dim cases As New List(Of Tuple(Of Control, String)) From {
+                                        Tuple.Create(Of Control, String)(page.TXBIndicatorName, " "),
+                                        Tuple.Create(Of Control, String)(page.TXBComport, ""),
+                                        Tuple.Create(Of Control, String)(page.TXBIndicatorID, "256"),
+                                        Tuple.Create(Of Control, String)(page.TXBStartCode, ""),
+                                        Tuple.Create(Of Control, String)(page.TXBNumberOfByte, "0"),
+                                        Tuple.Create(Of Control, String)(page.TXBStartWeight, "300"),
+                                        Tuple.Create(Of Control, String)(page.TXBNumberOfWeight, "0"),
+                                        Tuple.Create(Of Control, String)(page.CBXParity, Nothing)}
+                                    For Each c In cases
+                                        Dim good = c.Item1.Text
+                                        If TypeOf c.Item1 Is ComboBox Then DirectCast(c.Item1, ComboBox).SelectedIndex = -1 Else c.Item1.Text = c.Item2
+                                        ' A good value elsewhere is kept: the name is changed too, and must not reach the table.
+                                        If c.Item1 IsNot page.TXBIndicatorName Then page.TXBIndicatorName.Text = "Refused"
+                                        page.BTXSave.PerformClick()
+                                        Assert.NotEqual("", page.ErrorMessage.GetError(c.Item1))
+                                        Assert.Empty(Ui.Messages)
+                                        Dim row = Db.Tbl_PortSeting.First
+                                        Assert.Equal(before.IndicatorName, row.IndicatorName)
+                                        Assert.Equal(before.StartCode, row.StartCode)
+                                        If TypeOf c.Item1 Is ComboBox Then DirectCast(c.Item1, ComboBox).SelectedItem = good Else c.Item1.Text = good
+                                        page.TXBIndicatorName.Text = before.IndicatorName
+                                    Next
+                                End Sub)
+                   Finally
+                       RestorePorts(before)
+                   End Try
                End Sub)
     End Sub
 
