@@ -2,8 +2,91 @@
 ''' Layout, grid columns and buttons are all built in InitializeComponent.
 ''' </summary>
 Public Class UCReceipList
+    Dim tarikh As New TarikhShamsi
+    Dim Output As New Data.Entity.Core.Objects.ObjectParameter("RetID", 0)
+
+    Private Sub LoadDatagrid()
+        Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
+        RadGridView2.DataSource = (From x In db.Vw_ReceiptData
+                                   Order By x.ID Descending).ToList
+    End Sub
+
+    Private Sub UCReceipList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        LoadDatagrid()
+    End Sub
 
     Private Sub Panel2_Paint(sender As Object, e As PaintEventArgs)
 
+    End Sub
+
+    Private Sub ButtonX3_Click(sender As Object, e As EventArgs) Handles ButtonX3.Click
+        Me.Parent.Controls.Clear()
+        PrjVariant.BackGroundTimerEnable = True
+    End Sub
+
+    ''' <summary>New and edit both open the receipt page in this page's place.</summary>
+    Private Sub ButtonX5_Click(sender As Object, e As EventArgs) Handles ButtonX5.Click, ButtonX4.Click
+        Dim PanelMain = Me.Parent
+        PanelMain.Controls.Clear()
+        Dim UserControl As New UCReceiptOperation
+        UserControl.Dock = DockStyle.Fill
+        PanelMain.Controls.Add(UserControl)
+    End Sub
+
+    Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click
+        If PrjVariant.UserDeletRecord = False Then
+            MessageBox.Show("شما دسترسی لازم جهت حذف را ندارید . لطفا با مدیر سیستم تماس بگیرید")
+            Exit Sub
+        End If
+        If RadGridView2.SelectedRows.Count = 0 Then Exit Sub
+        If MessageBox.Show("آیا مطمئن به حذف این گزینه از لیست هستید", "توجه", MessageBoxButtons.YesNo) = DialogResult.Yes Then
+            Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
+            Try
+                db.Delete_Tbl_ReceiptData(CInt(Val(RadGridView2.SelectedRows(0).Cells("ID").Value.ToString)), Output)
+                db.SaveChanges()
+                If Output.Value = 0 Then
+                    LoadDatagrid()
+                    MessageBox.Show("گزینه مورد نظر حذف گردید")
+                End If
+            Catch ex As Exception
+                MessageBox.Show("خطا در حذف رکورد انتخاب شده" & ex.ToString)
+            End Try
+        End If
+    End Sub
+
+    Private Sub ButtonX7_Click(sender As Object, e As EventArgs) Handles ButtonX7.Click
+        RadGridView2.FilterDescriptors.Clear()
+    End Sub
+
+    ''' <summary>Prints the chosen receipt the way the receipt page does after a save.</summary>
+    Private Sub ButtonX6_Click(sender As Object, e As EventArgs) Handles ButtonX6.Click
+        If RadGridView2.SelectedRows.Count = 0 Then Exit Sub
+        Dim rpt As New CrystalDecisions.CrystalReports.Engine.ReportDocument
+        Dim ReportPath As String = Application.StartupPath.Trim & "\reports\" & PrjVariant.CurReceiptFormat & ".rpt"
+        If IO.File.Exists(ReportPath) Then
+            Try
+                rpt.Load(ReportPath)
+            Catch ex As Exception
+                MsgBox("برنامه اشکالی دارددر بارگزاری گزارش - لطفا با برنامه نویس تماس بگیرید" & ex.ToString)
+            End Try
+        End If
+        rpt.DataDefinition.FormulaFields("PrintDate").Text = "'" & tarikh.TarikhRuz & "'"
+        If PrjVariant.WindowsIntegratedSecurity = True Then
+            rpt.DataSourceConnections(0).SetConnection(PrjVariant.ServerName, PrjVariant.DataBaseName, True)
+        Else
+            rpt.DataSourceConnections(0).SetConnection(PrjVariant.ServerName, PrjVariant.DataBaseName, PrjVariant.DataBaseNameUserName, PrjVariant.DataBaseNameUserPass)
+        End If
+        rpt.SetDatabaseLogon(PrjVariant.DataBaseNameUserName, PrjVariant.DataBaseNameUserPass, PrjVariant.ServerName, PrjVariant.DataBaseName, False)
+        rpt.DataSourceConnections(0).IntegratedSecurity = PrjVariant.WindowsIntegratedSecurity
+        rpt.RecordSelectionFormula = "{Vw_ReceiptData.ID}=" & RadGridView2.SelectedRows(0).Cells("ID").Value.ToString
+        Dim rptfrm As New ReportForm
+        rptfrm.CrystalReportViewer1.ReportSource = rpt
+        If PrjVariant.ReceiptDirectPrint = True Then
+            rptfrm.CrystalReportViewer1.PrintReport()
+        Else
+            rptfrm.ShowDialog()
+        End If
+        rptfrm.Dispose()
+        rpt.Dispose()
     End Sub
 End Class
