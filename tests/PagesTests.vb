@@ -1,0 +1,219 @@
+Imports System.Data.Entity.Core.Objects
+
+''' <summary>
+''' The fast-receipt, first-weighing list, report, financial and ware-evaluation-group pages, behind
+''' the licence (Owzan and the Geplan plan set here, as only tests may).
+''' </summary>
+Public Class PagesTests
+    Implements IDisposable
+
+    Private Shared ReadOnly Rnd As New Random()
+
+    Public Sub New()
+        Ui.Run(Sub() Program.Connect())
+        PrjVariant.Owzan = True
+        PrjVariant.SoftPlan = "Geplan"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        PrjVariant.Owzan = False
+        PrjVariant.SoftPlan = Nothing
+        PrjVariant.UserEditBasicData = False
+        PrjVariant.UserDeleteBasicData = False
+        PrjVariant.UserDeletRecord = False
+        PrjVariant.UserEditFinancial = False
+    End Sub
+
+    Private Shared Function Db() As BasculedbEntities
+        Return New BasculedbEntities(PrjVariant.EntityConnectionString)
+    End Function
+
+    ''' <summary>Two random digits, for plates and codes no other test uses.</summary>
+    Private Shared Function Digits(n As Integer) As String
+        Return Rnd.Next(CInt(10 ^ (n - 1)), CInt(10 ^ n)).ToString()
+    End Function
+
+    ''' <summary>Adds a receipt through the context's stored procedure; returns its ID.</summary>
+    Private Shared Function AddReceipt(receiptDate As String, plate As String, import As Boolean, finalWeight As Long,
+                                       finalPrice As Long, tariff As Long, Optional status As Integer = 1) As Long
+        Dim c = Db()
+        Dim ware = c.Tbl_Ware.Min(Function(x) x.ID)
+        Dim person = c.Tbl_Person.Min(Function(x) x.ID)
+        Dim truck = c.Tbl_TruckType.Min(Function(x) x.ID)
+        Dim place = c.Tbl_OriginDestination.Min(Function(x) x.ID)
+        Dim user = c.Tbl_User.Min(Function(x) x.ID)
+        Dim ret As New ObjectParameter("RetID", 0)
+        c.Insert_Update_Tbl_ReceiptData(0, "R" & Digits(6), receiptDate, plate, "", ware, person, person, person, truck, place, place,
+                                        "", "", 0, 0, 0, 0, 0, 0, 0, 0, finalWeight, receiptDate, "10:00:00", tariff, "",
+                                        0, "", "", 0, "", tariff, finalWeight, finalWeight, finalPrice, finalPrice,
+                                        import, "", "", status, "", CInt(user), "", False, ret)
+        Return CLng(ret.Value)
+    End Function
+
+    Private Shared Function Plate() As String
+        Return Digits(2) & "-" & Digits(3) & "- ب -" & Digits(2)
+    End Function
+
+    <Fact>
+    Public Sub FastReceiptIsSavedWithTheIndicatorWeightAndADuplicatePlateIsRefused()
+        Ui.Run(Sub()
+                   Dim page = Ui.Show(New UCFastReceipt)
+                   Dim right = Digits(2), three = Digits(3), left = Digits(2)
+                   Dim typePlate = Sub()
+                                       page.BTXNew.PerformClick()
+                                       page.TXBLpNumber2left.Text = left
+                                       page.CBXLpLetter.Text = "ب"
+                                       page.TXBLpNumber3.Text = three
+                                       page.TXBLpnumber2Right.Text = right
+                                       PrjVariant.Weight = 23450
+                                       page.BTXReadWeight.PerformClick()
+                                       page.BTXSave.PerformClick()
+                                   End Sub
+                   typePlate()
+                   Dim lp = right & "-" & three & "- ب -" & left
+                   Assert.Equal({"اطلاعات بدرستی ثبت شد"}, Ui.Messages)
+                   Dim saved = Db().Tbl_FastReceipt.Single(Function(x) x.LPNumber = lp)
+                   Assert.Equal(23450L, saved.FirstWeight)
+                   Assert.Equal(10, saved.FirstDate.Length)
+                   Assert.Equal(lp, page.RGVWare.SelectedRows(0).Cells("LPNumber").Value.ToString)
+
+                   typePlate()
+                   Assert.Equal("پلاک وارد شده تکراری است", page.ErrorMessage.GetError(page.TXBLpnumber2Right))
+                   Assert.Equal(1, Db().Tbl_FastReceipt.Count(Function(x) x.LPNumber = lp))
+                   page.FindForm().Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FinancialTotalsAddUpImportsAndExportsInTheDateRange()
+        Ui.Run(Sub()
+                   ' A year of its own, so no other test's receipts fall in the range.
+                   Dim year = "13" & Digits(2) & "/02/"
+                   AddReceipt(year & "10", Plate(), True, 1000, 5000, 100)
+                   AddReceipt(year & "11", Plate(), True, 2000, 7000, 200)
+                   AddReceipt(year & "12", Plate(), False, 500, 1500, 50)
+                   AddReceipt(year & "13", Plate(), True, 9999, 9999, 999)
+                   PrjVariant.UserEditFinancial = True
+                   Dim page = Ui.Show(New UCFinancial)
+                   page.MTBStart.Text = year & "10"
+                   page.MTBEnd.Text = year & "12"
+                   Ui.Pump()
+                   Assert.Equal(3, page.RGVWare.ChildRows.Count)
+                   Assert.Equal("3,000", page.LBLImpFinalWeight.Text)
+                   Assert.Equal("500", page.LBLExpFinalWeight.Text)
+                   Assert.Equal("2,500", page.LBLFinalWeightBalance.Text)
+                   Assert.Equal("12,000", page.LBLImpFinalPrice.Text)
+                   Assert.Equal("1,500", page.LBLExpFinalPrice.Text)
+                   Assert.Equal("10,500", page.LBLFinalPriceBalance.Text)
+                   Assert.Equal("350", page.LBLTotalTariff.Text)
+
+                   ' The totals follow the grid's filter; a half-typed date keeps the last list.
+                   page.RGVWare.FilterDescriptors.Add(New Telerik.WinControls.UI.FilterDescriptor("ReceiptDate", Telerik.WinControls.UI.FilterOperator.Contains, year & "12"))
+                   Assert.Equal("0", page.LBLImpFinalWeight.Text)
+                   Assert.Equal("-500", page.LBLFinalWeightBalance.Text)
+                   page.RGVWare.FilterDescriptors.Clear()
+                   page.MTBEnd.Text = year.Substring(0, 5)
+                   Assert.Equal(3, page.RGVWare.ChildRows.Count)
+
+                   Dim host = page.Parent
+                   page.BTXExit.PerformClick()
+                   Assert.Empty(host.Controls)
+                   host.FindForm().Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReportPageListsFiltersAndDeletesReceiptsOnlyWithTheRight()
+        Ui.Run(Sub()
+                   Dim lp = Plate()
+                   Dim id = AddReceipt("1399/01/01", lp, True, 100, 100, 10)
+                   Dim page = Ui.Show(New UCReceipList)
+                   Dim grid = page.RadGridView2
+                   Dim all = grid.ChildRows.Count
+                   Assert.Equal(Db().Vw_ReceiptData.Count(), all)
+                   Assert.Contains(grid.ChildRows, Function(r) r.Cells("ID").Value.ToString = id.ToString)
+
+                   grid.FilterDescriptors.Add(New Telerik.WinControls.UI.FilterDescriptor("LPNumber", Telerik.WinControls.UI.FilterOperator.Contains, lp))
+                   Assert.Equal(1, grid.ChildRows.Count)
+                   Assert.Equal("-", grid.SelectedRows(0).Cells("column1").Value.ToString)
+
+                   PrjVariant.UserDeletRecord = False
+                   page.ButtonX1.PerformClick()
+                   Assert.Equal({"شما دسترسی لازم جهت حذف را ندارید . لطفا با مدیر سیستم تماس بگیرید"}, Ui.Messages)
+                   Assert.Equal(1, Db().Tbl_ReceiptData.Count(Function(x) x.ID = id))
+
+                   PrjVariant.UserDeletRecord = True
+                   page.ButtonX1.PerformClick()
+                   Assert.Equal(0, Db().Tbl_ReceiptData.Count(Function(x) x.ID = id))
+                   Assert.Equal(0, grid.ChildRows.Count)
+
+                   page.ButtonX7.PerformClick()
+                   Assert.Empty(grid.FilterDescriptors)
+                   Assert.Equal(all - 1, grid.ChildRows.Count)
+                   page.FindForm().Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WareEvaluationGroupIsSavedListedAndNotRepeated()
+        Ui.Run(Sub()
+                   Dim name = "گروه " & Digits(6)
+                   Dim page = Ui.Show(New UCWareEvaluationGroup)
+                   page.BTXNew.PerformClick()
+                   page.TXBGroup.Text = name
+                   page.TXBPrice.Text = "4500"
+                   page.BTXSave.PerformClick()
+                   Assert.Equal({"اطلاعات بدرستی ثبت شد"}, Ui.Messages)
+                   Assert.Equal(4500L, Db().Tbl_WareEvaluationGroups.Single(Function(x) x.WareEvaluationGroup = name).WareEvaluationPrice)
+                   Assert.Equal(name, page.RGVWare.SelectedRows(0).Cells("WareEvaluationGroup").Value.ToString)
+
+                   ' Edit needs the right and keeps the row; the same name again is refused.
+                   PrjVariant.UserEditBasicData = True
+                   page.BTXEdit.PerformClick()
+                   page.TXBPrice.Text = "5000"
+                   page.BTXSave.PerformClick()
+                   Assert.Equal(5000L, Db().Tbl_WareEvaluationGroups.Single(Function(x) x.WareEvaluationGroup = name).WareEvaluationPrice)
+                   Ui.Messages.Clear()
+                   page.BTXNew.PerformClick()
+                   page.TXBGroup.Text = name
+                   page.BTXSave.PerformClick()
+                   Assert.Equal({"گروه ارزیابی وارد شده تکراری است"}, Ui.Messages)
+                   Assert.Equal(1, Db().Tbl_WareEvaluationGroups.Count(Function(x) x.WareEvaluationGroup = name))
+                   page.FindForm().Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FirstWeightingListHandsTheChosenReceiptBack()
+        Ui.Run(Sub()
+                   Dim lp = Plate()
+                   Dim older = AddReceipt("1399/01/01", lp, True, 0, 0, 0, 0)
+                   Dim newer = AddReceipt("1399/01/01", lp, True, 0, 0, 0, 0)
+                   AddReceipt("1399/01/01", lp, True, 0, 0, 0, 1)
+                   PrjVariant.UniqeCodeSign = False
+                   PrjVariant.Pelak = lp
+                   PrjVariant.USerControlName = "UCFirstWeightingList"
+                   Dim shown As Integer = 0
+                   Dim pick = Sub(choose As Action(Of UCFirstWeightingList))
+                                  Ui.When(Function() Ui.OpenForm(Of auxiliaryForm)() IsNot Nothing,
+                                          Sub()
+                                              Dim list = CType(Ui.OpenForm(Of auxiliaryForm)().PanelMain.Controls(0), UCFirstWeightingList)
+                                              shown = list.RGVReceipt.ChildRows.Count
+                                              choose(list)
+                                          End Sub)
+                                  PrjVariant.UCCancel = False
+                                  BelneNix.My.MyProject.Forms.auxiliaryForm.ShowDialog()
+                              End Sub
+                   pick(Sub(list)
+                            list.BSReceipt.Position = 1
+                            list.BTXSave.PerformClick()
+                        End Sub)
+                   Assert.Equal(2, shown)
+                   Assert.Equal(older, PrjVariant.SearchedID)
+                   Assert.False(PrjVariant.UCCancel)
+
+                   pick(Sub(list) list.BTXExit.PerformClick())
+                   Assert.True(PrjVariant.UCCancel)
+               End Sub)
+    End Sub
+End Class
