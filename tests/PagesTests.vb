@@ -184,6 +184,37 @@ Public Class PagesTests
     End Sub
 
     <Fact>
+    Public Sub PagesOpenFromTheRibbonAndTheReportPageOpensTheReceiptPage()
+        Ui.Run(Sub()
+                   Dim opened As New List(Of Type)
+                   Ui.When(Function() Ui.OpenForm(Of MainForm)() IsNot Nothing,
+                           Sub()
+                               Dim main = Ui.OpenForm(Of MainForm)()
+                               ' The background picture comes first, once.
+                               Assert.True(Ui.WaitFor(Function() main.PanelMain.Controls.OfType(Of UCPictureBoxMain).Any()))
+                               Ui.Pump(600)
+                               PrjVariant.Owzan = True
+                               PrjVariant.SoftPlan = "Geplan"
+                               For Each item In {main.BI_Report, main.ButtonItem10, main.BI_Financial, main.ButtonItem9}
+                                   item.RaiseClick()
+                                   Ui.Pump(50)
+                                   opened.Add(main.PanelMain.Controls(0).GetType)
+                               Next
+                               main.BI_Report.RaiseClick()
+                               CType(main.PanelMain.Controls(0), UCReceipList).ButtonX5.PerformClick()
+                               Ui.Pump(50)
+                               opened.Add(main.PanelMain.Controls(0).GetType)
+                               main.Close()
+                           End Sub)
+                   Program.Start(Sub(login)
+                                     login.TXBPassword.Text = "1"
+                                     login.BTXLogin.PerformClick()
+                                 End Sub)
+                   Assert.Equal({GetType(UCReceipList), GetType(UCFastReceipt), GetType(UCFinancial), GetType(UCWareEvaluationGroup), GetType(UCReceiptOperation)}, opened)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FirstWeightingListHandsTheChosenReceiptBack()
         Ui.Run(Sub()
                    Dim lp = Plate()
