@@ -91,14 +91,14 @@ Partial Class UCBackup
         'CBXAutoBackup
         '
         Me.CBXAutoBackup.AutoSize = True
-        Me.TableLayoutPanel1.SetColumnSpan(Me.CBXAutoBackup, 8)
+        Me.TableLayoutPanel1.SetColumnSpan(Me.CBXAutoBackup, 14)
         Me.CBXAutoBackup.Dock = System.Windows.Forms.DockStyle.Fill
         Me.CBXAutoBackup.Font = New System.Drawing.Font("B Mitra", 13.8!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
-        Me.CBXAutoBackup.Location = New System.Drawing.Point(538, 90)
+        Me.CBXAutoBackup.Location = New System.Drawing.Point(246, 90)
         Me.CBXAutoBackup.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.CBXAutoBackup.Name = "CBXAutoBackup"
         Me.CBXAutoBackup.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.CBXAutoBackup.Size = New System.Drawing.Size(383, 40)
+        Me.CBXAutoBackup.Size = New System.Drawing.Size(675, 40)
         Me.CBXAutoBackup.TabIndex = 3
         Me.CBXAutoBackup.Text = "پشتیبان گیری از بانک اطلاعات هنگام خروج از نرم افزار"
         Me.CBXAutoBackup.UseVisualStyleBackColor = True
