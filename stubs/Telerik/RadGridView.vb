@@ -41,7 +41,7 @@ Namespace Telerik.WinControls.UI
             AddHandler Grid.DoubleClick, Sub(s, e) OnDoubleClick(e)
             AddHandler Grid.DataBindingComplete, AddressOf Bound
             AddHandler Grid.DataError, Sub(s, e) e.ThrowException = False
-            AddHandler Grid.CellFormatting, Sub(s, e) RaiseEvent CellFormatting(Me, New CellFormattingEventArgs())
+            AddHandler Grid.CellFormatting, AddressOf FormatCell
             AddHandler Grid.RowPrePaint, AddressOf RowPrePaint
             AddHandler Grid.ColumnAdded, Sub(s, e) AddFilterBox(e.Column)
             AddHandler Grid.ColumnRemoved, Sub(s, e) FilterBar.Controls.Remove(FilterBar.Controls.Cast(Of Control)().First(Function(b) b.Tag Is e.Column))
@@ -151,6 +151,27 @@ Namespace Telerik.WinControls.UI
             Grid.Invalidate()
             If filterChanged Then RaiseEvent FilterChanged(Me, New GridViewCollectionChangedEventArgs())
             RaiseEvent RowsChanged(Me, New GridViewCollectionChangedEventArgs())
+        End Sub
+
+        ''' <summary>
+        ''' A bound cell shows its own column's property: Mono's grid reads bound cells by a property index
+        ''' that is off for Entity Framework's proxy items (their navigation properties come first).
+        ''' </summary>
+        Private Sub FormatCell(sender As Object, e As DataGridViewCellFormattingEventArgs)
+            If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso Grid.Rows(e.RowIndex).DataBoundItem IsNot Nothing Then
+                Dim v = GridViewCellInfo.ValueOf(Grid.Rows(e.RowIndex), Grid.Columns(e.ColumnIndex).Name)
+                If e.DesiredType Is GetType(String) Then
+                    Dim f = TryCast(v, IFormattable)
+                    e.Value = If(v Is Nothing, "", If(f IsNot Nothing AndAlso e.CellStyle.Format <> "", f.ToString(e.CellStyle.Format, e.CellStyle.FormatProvider), v.ToString()))
+                    e.FormattingApplied = True
+                ElseIf e.DesiredType Is GetType(Boolean) Then
+                    e.Value = TypeOf v Is Boolean AndAlso CBool(v)
+                    e.FormattingApplied = True
+                Else
+                    e.Value = v
+                End If
+            End If
+            RaiseEvent CellFormatting(Me, New CellFormattingEventArgs())
         End Sub
 
         Private Sub RowPrePaint(sender As Object, e As DataGridViewRowPrePaintEventArgs)
