@@ -1,4 +1,5 @@
+''' <summary>
+''' Shows a receipt report (set by the receipt page as CrystalReportViewer1's ReportSource).
+''' </summary>
 Public Class ReportForm
-    Inherits System.Windows.Forms.Form
-    Friend WithEvents CrystalReportViewer1 As CrystalDecisions.Windows.Forms.CrystalReportViewer
 End Class

@@ -62,6 +62,7 @@ Partial Public Class UCReceiptOperation
                 WaitingForm.Show()
                 ' Output is filled by the stored procedure call and read only after SaveChanges.
                 ReportListGHabzeSandogh(Convert.ToInt64(Output.Value), PrjVariant.CurReceiptFormat, PrjVariant.ReceiptDirectPrint)
+                WaitingForm.Close()
 
             End If
             ' Reached only when the save and any printing raised no error.

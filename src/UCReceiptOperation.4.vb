@@ -126,7 +126,7 @@ Partial Public Class UCReceiptOperation
 
 #End Region
 
-    Private Sub ButtonX1_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles BTXUniqeSearch.Click
         ' A blank code is ignored, so no lookup runs with an empty key.
         If TXBUniqeCode.Text.Trim.Length = 0 Then Exit Sub
         BTXUniqeSearch.Enabled = False
@@ -145,7 +145,7 @@ Partial Public Class UCReceiptOperation
         CBXWare.Focus()
     End Sub
 
-    Private Sub TimerCheckPelak_Tick(sender As Object, e As EventArgs)
+    Private Sub TimerCheckPelak_Tick(sender As Object, e As EventArgs) Handles TimerCheckPelak.Tick
         CreatePelak()
         ' Only a fully filled plate reaches 13 characters. Until then the plate is rebuilt on
         ' every tick.

@@ -4,7 +4,7 @@ Partial Public Class UCReceiptOperation
     Inherits System.Windows.Forms.UserControl
 #Region "Buttons Actions"
 
-    Private Sub BTXFastReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BTXFastReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXFastReceipt.Click
         CreatePelak()
         Dim FastReceipt As Tbl_FastReceipt
         Dim Ware As Tbl_Ware
@@ -73,6 +73,140 @@ Partial Public Class UCReceiptOperation
         CurID = 0
     End Sub
 
+    Private Sub BTXExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXExit.Click
+        Me.Parent.Controls.Clear()
+        PrjVariant.BackGroundTimerEnable = True
+    End Sub
+
+    Private Sub BTXCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXCancel.Click
+        ActionObject("Cancel")
+    End Sub
+
+    Private Sub BTXNewReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXNewReceipt.Click
+        ActionObject("New")
+    End Sub
+
+    Private Sub BTXNewReceiptNumber_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXNewReceiptNumber.Click
+        TXBReceiptNumber.Text = CreateReceiptNumber()
+    End Sub
+
+    Private Sub BTXDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXDelete.Click
+        If PrjVariant.UserDeletRecord = False Then
+            MessageBox.Show("شما دسترسی لازم جهت حذف را ندارید . لطفا با مدیر سیستم تماس بگیرید")
+        ElseIf MessageBox.Show("آیا مطمئن به حذف این قبض هستید", "توجه", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
+            Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
+            Try
+                db.Delete_Tbl_ReceiptData(CInt(CurID), Output)
+                db.SaveChanges()
+                MessageBox.Show("قبض مورد نظر حذف گردید")
+                ActionObject("Cancel")
+            Catch ex As Exception
+                MessageBox.Show("خطا در حذف رکورد انتخاب شده" & ex.ToString())
+            End Try
+        End If
+    End Sub
+
+    Private Sub BTXReadFirstWeight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXReadFirstWeight.Click
+        TXBFirstWeight.Text = PrjVariant.Weight
+        TXBFirstDate.Text = tarikh.TarikhRuz
+        TXBFirstTime.Text = TimeString
+    End Sub
+
+    Private Sub BTXReadSecondWeight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXReadSecondWeight.Click
+        TXBSecondWeight.Text = PrjVariant.Weight
+        TXBSecondDate.Text = tarikh.TarikhRuz
+        TXBSecondTime.Text = TimeString
+    End Sub
+
+    ''' <summary>
+    ''' Opens the basic-data screen in auxiliaryForm; the item saved or picked there is selected here.
+    ''' </summary>
+    Private Sub BTXAddWare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXAddWare.Click, BTXAddSeller.Click, BTXAddBuyer.Click, BTXAddDriver.Click, BTXAddTruckType.Click, BTXAddOrigin.Click, BTXAddDestination.Click
+        Select Case sender.Name
+            Case "BTXAddWare" : PrjVariant.USerControlName = "UCWare"
+            Case "BTXAddSeller" : PrjVariant.USerControlName = "UCSeller"
+            Case "BTXAddBuyer" : PrjVariant.USerControlName = "UCBuyer"
+            Case "BTXAddDriver" : PrjVariant.USerControlName = "UCDriver"
+            Case "BTXAddTruckType" : PrjVariant.USerControlName = "UCTruckType"
+            Case Else : PrjVariant.USerControlName = "UCOriginDestination"
+        End Select
+        PrjVariant.EnterBasicDataFromReceiptFormSign = True
+        PrjVariant.UCCancel = False
+        auxiliaryForm.ShowDialog()
+        If PrjVariant.UCCancel Then Exit Sub
+        LoadComboBox()
+        Dim ID As Integer = PrjVariant.BasicDataSelectedValue
+        Select Case sender.Name
+            Case "BTXAddWare" : CBXWare.SelectedValue = ID : TXBIDWare.Text = ID
+            Case "BTXAddSeller" : CBXSeller.SelectedValue = ID : TXBIDSeller.Text = ID
+            Case "BTXAddBuyer" : CBXBuyer.SelectedValue = ID : TXBIDBuyer.Text = ID
+            Case "BTXAddDriver" : CBXDriver.SelectedValue = ID : TXBIDDriver.Text = ID
+            Case "BTXAddTruckType" : CBXTruckType.SelectedValue = ID : TXBIDTruckType.Text = ID
+            Case "BTXAddOrigin" : CBXOrigin.SelectedValue = ID : TXBIDOrigin.Text = ID
+            Case "BTXAddDestination" : CBXDestination.SelectedValue = ID : TXBIDDestination.Text = ID
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Lets the user pick any receipt in UCSearch (auxiliaryForm) and loads it for editing.
+    ''' </summary>
+    Private Sub BTXSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXSearch.Click
+        PrjVariant.USerControlName = "UCSearch"
+        PrjVariant.UCCancel = False
+        auxiliaryForm.ShowDialog()
+        If PrjVariant.UCCancel Then Exit Sub
+        Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
+        Dim x = (From byp In db.Tbl_ReceiptData Where byp.ID = PrjVariant.SearchedID Select byp).FirstOrDefault
+        If x Is Nothing Then Exit Sub
+        TimerCheckPelak.Enabled = False
+        LoadComboBox()
+        CurID = x.ID
+        PrjVariant.Pelak = x.LPNumber
+        TXBLpnumber2Right.Text = PrjVariant.Pelak.Substring(0, 2)
+        TXBLpNumber3.Text = PrjVariant.Pelak.Substring(3, 3)
+        CBXLpLetter.Text = PrjVariant.Pelak.Substring(7, 3).Trim
+        TXBLpNumber2left.Text = PrjVariant.Pelak.Substring(11, 2)
+        TXBUniqeCode.Text = x.UniqeCode
+        TXBIDWare.Text = x.IDWare
+        CBXWare.SelectedValue = x.IDWare
+        TXBIDSeller.Text = x.IDPersonSeller
+        CBXSeller.SelectedValue = x.IDPersonSeller
+        TXBIDBuyer.Text = x.IDPersonBuyer
+        CBXBuyer.SelectedValue = x.IDPersonBuyer
+        TXBIDDriver.Text = x.IDPersonDriver
+        CBXDriver.SelectedValue = x.IDPersonDriver
+        TXBIDTruckType.Text = x.IDTruckType
+        CBXTruckType.SelectedValue = x.IDTruckType
+        TXBIDOrigin.Text = x.IDOrigin
+        CBXOrigin.SelectedValue = x.IDOrigin
+        TXBIDDestination.Text = x.IDDestination
+        CBXDestination.SelectedValue = x.IDDestination
+        MTXBDate.Text = x.ReceiptDate
+        TXBReceiptNumber.Text = x.ReceiptNumber
+        TXBOriginNumber.Text = x.OriginReceiptNumber
+        TXBOriginDate.Text = x.OriginReceiptDate
+        TXBOriginWeight.Text = x.OriginReceiptWeight
+        TXBWarePrice.Text = x.WarePrice
+        TXBDiscount.Text = x.DiscountPercent
+        TXBWeightDrop.Text = x.WeightDropPercent
+        TXBTax.Text = x.TaxPercent
+        RBTImport.Checked = x.OperateTypeCode
+        RBTExport.Checked = Not x.OperateTypeCode
+        TXBRemark.Text = x.ReceiptRemark
+        TXBFirstWeight.Text = x.FirstWeight
+        TXBFirstDate.Text = x.FirstWeightDate
+        TXBFirstTime.Text = x.FirstWeightTime
+        TXBFirstTariff.Text = x.FirstWeightTariff
+        TXBSecondWeight.Text = x.SecondWeight
+        TXBSecondDate.Text = x.SecondWeightDate
+        TXBSecondTime.Text = x.SecondWeightTime
+        TXBSecondTariff.Text = x.SecondWeightTariff
+        TXBNetWeight.Text = x.NetWeight
+        PrjVariant.WareEvaluated = x.WareEvaluated
+        ReceiptStatusCode = x.ReceiptStatusCode
+        ActionObject("Edit")
+    End Sub
+
 
 #End Region
 #Region "TextBoxes Actions"
@@ -131,7 +265,8 @@ Partial Public Class UCReceiptOperation
                 ' The code box always mirrors the list's selected value after the list loses
                 ' focus.
                 TXBIDWare.Text = sender.Selectedvalue
-                Ware = (From x In db.Tbl_Ware Where x.ID = Val(TXBIDWare.Text)).FirstOrDefault
+                Dim XWareID As Integer = Val(TXBIDWare.Text)
+                Ware = (From x In db.Tbl_Ware Where x.ID = XWareID).FirstOrDefault
                 TXBWarePrice.Text = Ware.WarePrice
             Case Is = "CBXSeller"
                 TXBIDSeller.Text = sender.Selectedvalue
@@ -261,6 +396,42 @@ Partial Public Class UCReceiptOperation
         BSDestination.DataSource = db.Tbl_OriginDestination.OrderBy(Function(y) y.OriginDestinationName).ToList
     End Sub
 
+    ''' <summary>
+    ''' The receipt print settings from the first settings row, so a change there applies to the next print.
+    ''' </summary>
     Private Sub loadCurrentSoftwareseting()
+        Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
+        Dim swareseting As Tbl_SoftwareSeting = db.Tbl_SoftwareSeting.FirstOrDefault
+        PrjVariant.CurReceiptFormat = swareseting.ReceiptTypeCode.ToString
+        PrjVariant.ReceiptDirectPrint = swareseting.ReceiptDirectPrint
+    End Sub
+
+    Private Sub UCReceiptOperation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LoadComboBox()
+    End Sub
+
+    Private Sub CBXWare_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CBXWare.SelectedIndexChanged
+        If CBXWare.SelectedIndex = -1 Then Exit Sub
+        Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
+        Dim XWareID As Integer = CBXWare.SelectedValue
+        TXBIDWare.Text = XWareID
+        TXBWarePrice.Text = (From x In db.Tbl_Ware Where x.ID = XWareID Select x.WarePrice).FirstOrDefault
+    End Sub
+
+    Private Sub RBTImport_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBTImport.CheckedChanged, RBTExport.CheckedChanged
+        ImpStatus = RBTImport.Checked
+        ImpExpStatusName = If(RBTImport.Checked, "وارده", "صادره")
+    End Sub
+
+    ''' <summary>
+    ''' Net weight is the difference of the two weights once both are taken; the total tariff is the sum of both tariffs.
+    ''' </summary>
+    Private Sub TXBFirstWeight_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXBFirstWeight.TextChanged, TXBSecondWeight.TextChanged, TXBFirstTariff.TextChanged, TXBSecondTariff.TextChanged
+        If Val(TXBFirstWeight.Text) > 0 And Val(TXBSecondWeight.Text) > 0 Then
+            TXBNetWeight.Text = Math.Abs(Val(TXBSecondWeight.Text) - Val(TXBFirstWeight.Text))
+        Else
+            TXBNetWeight.Text = "0"
+        End If
+        TXBFTotalTariff.Text = Val(TXBFirstTariff.Text) + Val(TXBSecondTariff.Text)
     End Sub
 End Class

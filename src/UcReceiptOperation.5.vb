@@ -166,7 +166,7 @@ Partial Public Class UCReceiptOperation
                 TXBSecondTariff.Text = myQuery.SecondWeightTariff
                 TXBNetWeight.Text = myQuery.NetWeight
                 PrjVariant.WareEvaluated = myQuery.WareEvaluated
-                ReceiptStatusCode = x.ReceiptStatusCode
+                ReceiptStatusCode = myQuery.ReceiptStatusCode
                 ActionObject("Edit")
             Else
                 ' A cancelled pick resets the plate boxes only when UniqeCodeSign is set, and it

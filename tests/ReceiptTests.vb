@@ -1,0 +1,264 @@
+Imports System.Data.Entity.Core.Objects
+Imports Telerik.WinControls.UI
+
+''' <summary>
+''' The receipt page (UCReceiptOperation) behind the licence: weighing in and out with the indicator's
+''' weight, its refusals, delete, fast receipts, the receipt search and the add-basic-data buttons.
+''' </summary>
+Public Class ReceiptTests
+    Private Shared ReadOnly Rnd As New Random()
+
+    ''' <summary>Parts of a plate no receipt or fast receipt uses: right pair, three digits, letter, left pair, LPNumber.</summary>
+    Private Shared Function NewPlate() As String()
+        Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
+        Do
+            Dim p = {Rnd.Next(10, 100).ToString, Rnd.Next(100, 1000).ToString, "ب", Rnd.Next(10, 100).ToString}
+            Dim lp = p(0) & "-" & p(1) & "- " & p(2) & " -" & p(3)
+            If Not db.Tbl_ReceiptData.Any(Function(x) x.LPNumber = lp) AndAlso Not db.Tbl_FastReceipt.Any(Function(x) x.LPNumber = lp) Then
+                Return {p(0), p(1), p(2), p(3), lp}
+            End If
+        Loop
+    End Function
+
+    ''' <summary>Runs a test on the page, shown as MainForm shows it, behind the licence; puts the licence back after.</summary>
+    Private Shared Sub OnPage(body As Action(Of UCReceiptOperation))
+        Ui.Run(Sub()
+                   Program.Connect()
+                   PrjVariant.Owzan = True
+                   PrjVariant.SoftPlan = "Geplan"
+                   PrjVariant.CurUserID = 1
+                   PrjVariant.CurUserName = "مدیر سیستم"
+                   PrjVariant.UserEnterManualWeight = False
+                   PrjVariant.UserEditLPNumber = True
+                   PrjVariant.UserEditRecordGeneralData = True
+                   PrjVariant.UserDeletRecord = False
+                   PrjVariant.SmsendEn = False
+                   Dim page = Ui.Show(New UCReceiptOperation)
+                   Try
+                       body(page)
+                   Finally
+                       page.FindForm.Close()
+                       PrjVariant.Owzan = False
+                       PrjVariant.SoftPlan = Nothing
+                   End Try
+               End Sub)
+    End Sub
+
+    ''' <summary>Types a plate into the four boxes and waits for the page to find or start its receipt.</summary>
+    Private Shared Sub EnterPlate(page As UCReceiptOperation, plate As String())
+        page.TXBLpNumber2left.Text = plate(3)
+        page.CBXLpLetter.Text = plate(2)
+        page.TXBLpNumber3.Text = plate(1)
+        page.TXBLpnumber2Right.Text = plate(0)
+        Assert.True(Ui.WaitFor(Function() page.BTXSave.Enabled, 10), "the plate was not looked up")
+    End Sub
+
+    ''' <summary>A first weighing of a new plate, saved without printing.</summary>
+    Private Shared Sub FirstWeighing(page As UCReceiptOperation, plate As String(), weight As Single)
+        EnterPlate(page, plate)
+        PrjVariant.Weight = weight
+        page.BTXReadFirstWeight.PerformClick()
+        Ui.Answer = DialogResult.No
+        page.BTXSave.PerformClick()
+        Ui.Answer = DialogResult.Yes
+    End Sub
+
+    Private Shared Function Receipts(lp As String) As List(Of Tbl_ReceiptData)
+        Return New BasculedbEntities(PrjVariant.EntityConnectionString).Tbl_ReceiptData.Where(Function(x) x.LPNumber = lp).ToList
+    End Function
+
+    <Fact>
+    Public Sub FirstWeighingOfANewPlateSavesAnOpenReceiptWithTheIndicatorsWeight()
+        OnPage(Sub(page)
+                   Dim plate = NewPlate()
+                   EnterPlate(page, plate)
+                   Assert.False(page.BTXDelete.Enabled)
+                   Assert.Equal(New TarikhShamsi().TarikhRuz, page.MTXBDate.Text)
+                   Assert.NotEqual("", page.TXBReceiptNumber.Text)
+                   PrjVariant.Weight = 12340
+                   page.BTXReadFirstWeight.PerformClick()
+                   Assert.Equal("12340", page.TXBFirstWeight.Text)
+                   Assert.Equal(New TarikhShamsi().TarikhRuz, page.TXBFirstDate.Text)
+                   Assert.Equal("0", page.TXBNetWeight.Text)
+                   Ui.Answer = DialogResult.No
+                   page.BTXSave.PerformClick()
+                   Assert.Equal({"اطلاعات بدرستی ثبت شد آیا مایل به چاپ قبض هستید"}, Ui.Messages)
+                   Dim saved = Receipts(plate(4)).Single
+                   Assert.Equal(12340L, saved.FirstWeight)
+                   Assert.Equal(0L, saved.SecondWeight)
+                   Assert.Equal(0, saved.ReceiptStatusCode)
+                   Assert.Equal("ناقص", saved.ReceiptStatusName)
+                   Assert.Equal(page.TXBReceiptNumber.Text, saved.ReceiptNumber)
+                   Assert.False(saved.OperateTypeCode)
+                   Assert.Equal("صادره", saved.OperateTypeName)
+                   Assert.False(page.BTXSave.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SecondWeighingFindsTheOpenReceiptComputesTheNetWeightClosesAndPrintsIt()
+        OnPage(Sub(page)
+                   Dim plate = NewPlate()
+                   FirstWeighing(page, plate, 12340)
+                   Dim id = Receipts(plate(4)).Single.ID
+                   EnterPlate(page, plate)
+                   Assert.True(page.BTXDelete.Enabled)
+                   Assert.Equal("12340", page.TXBFirstWeight.Text)
+                   PrjVariant.Weight = 4560
+                   page.BTXReadSecondWeight.PerformClick()
+                   Assert.Equal("7780", page.TXBNetWeight.Text)
+                   page.TXBSecondTariff.Text = "250"
+                   Assert.Equal("250", page.TXBFTotalTariff.Text)
+                   page.RBTImport.Checked = True
+                   Dim report As String = Nothing
+                   Dim waiting As Boolean
+                   Ui.When(Function() Ui.OpenForm(Of ReportForm)() IsNot Nothing,
+                           Sub()
+                               waiting = Ui.OpenForm(Of WaitingForm)() IsNot Nothing
+                               report = Ui.OpenForm(Of ReportForm)().CrystalReportViewer1.ReportSource.ToString
+                               Ui.OpenForm(Of ReportForm)().Close()
+                           End Sub)
+                   page.BTXSave.PerformClick()
+                   Assert.Contains("{Vw_ReceiptData.ID}=" & id, report)
+                   Assert.True(waiting, "WaitingForm was not shown while printing")
+                   Assert.Null(Ui.OpenForm(Of WaitingForm)())
+                   Dim saved = Receipts(plate(4)).Single
+                   Assert.Equal(4560L, saved.SecondWeight)
+                   Assert.Equal(7780L, saved.NetWeight)
+                   Assert.Equal(7780L, saved.FinalWeight)
+                   Assert.Equal(250L, saved.TotalTariff)
+                   Assert.Equal(1, saved.ReceiptStatusCode)
+                   Assert.Equal("کامل شده", saved.ReceiptStatusName)
+                   Assert.True(saved.OperateTypeCode)
+                   Assert.Equal("وارده", saved.OperateTypeName)
+                   ' The closed receipt is not found again: the plate starts a new one.
+                   EnterPlate(page, plate)
+                   Assert.False(page.BTXDelete.Enabled)
+                   Assert.Equal("0", page.TXBFirstWeight.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WrongEntriesAndNoLicenceAreRefusedWithTheirMessages()
+        OnPage(Sub(page)
+                   Dim plate = NewPlate()
+                   EnterPlate(page, plate)
+                   ' No first weight read.
+                   page.BTXSave.PerformClick()
+                   Assert.Equal("وزن توزین اول باید بزرگتر از صفر باشد", page.ErrorMessage.GetError(page.TXBFirstWeight))
+                   Assert.Empty(Ui.Messages)
+                   Assert.Empty(Receipts(plate(4)))
+                   ' No licence.
+                   PrjVariant.Weight = 9000
+                   page.BTXReadFirstWeight.PerformClick()
+                   PrjVariant.Owzan = False
+                   page.BTXSave.PerformClick()
+                   Assert.Equal({"تایید اعتبار قفل سخت افزاری انجام نشده است"}, Ui.Messages)
+                   Assert.Empty(Receipts(plate(4)))
+                   PrjVariant.Owzan = True
+                   Ui.Messages.Clear()
+                   Ui.Answer = DialogResult.No
+                   page.BTXSave.PerformClick()
+                   ' The open receipt loaded again, with its plate emptied.
+                   EnterPlate(page, plate)
+                   page.TXBLpNumber3.Text = ""
+                   Ui.Messages.Clear()
+                   page.BTXSave.PerformClick()
+                   Assert.Equal("ورود پلاک خودرو به صورت کامل اجباری است", page.ErrorMessage.GetError(page.TXBLpnumber2Right))
+                   Assert.Empty(Ui.Messages)
+                   Assert.Equal(plate(4), Receipts(plate(4)).Single.LPNumber)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteNeedsUserDeletRecord()
+        OnPage(Sub(page)
+                   Dim plate = NewPlate()
+                   FirstWeighing(page, plate, 8000)
+                   EnterPlate(page, plate)
+                   Ui.Messages.Clear()
+                   page.BTXDelete.PerformClick()
+                   Assert.Equal({"شما دسترسی لازم جهت حذف را ندارید . لطفا با مدیر سیستم تماس بگیرید"}, Ui.Messages)
+                   Assert.Single(Receipts(plate(4)))
+                   PrjVariant.UserDeletRecord = True
+                   Ui.Messages.Clear()
+                   page.BTXDelete.PerformClick()
+                   Assert.Equal({"آیا مطمئن به حذف این قبض هستید", "قبض مورد نظر حذف گردید"}, Ui.Messages)
+                   Assert.Empty(Receipts(plate(4)))
+                   Assert.False(page.BTXSave.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FastReceiptFillsTheNewReceipt()
+        OnPage(Sub(page)
+                   Dim plate = NewPlate()
+                   Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
+                   Dim ret As New ObjectParameter("RetID", 0)
+                   db.Insert_Update_Tbl_Ware(0, "کالا " & plate(4), 700, "", "", ret)
+                   Dim ware = CInt(ret.Value)
+                   db.Insert_Update_Tbl_TruckType(0, "خودرو " & plate(4), 150, ret)
+                   Dim truck = CInt(ret.Value)
+                   Dim person = Function(t As Integer) db.Tbl_Person.First(Function(x) x.PersonTypeCode = t).ID
+                   Dim place = db.Tbl_OriginDestination.First.ID
+                   db.Insert_Update_Tbl_FastReceipt(0, plate(4), "", ware, person(1), person(2), person(3), truck, place, place, 15500, "1403/01/02", "10:11:12", ret)
+                   EnterPlate(page, plate)
+                   Assert.True(page.BTXFastReceipt.Enabled)
+                   page.BTXFastReceipt.PerformClick()
+                   Assert.Equal(ware, page.CBXWare.SelectedValue)
+                   Assert.Equal(truck, page.CBXTruckType.SelectedValue)
+                   Assert.Equal("700", page.TXBWarePrice.Text)
+                   Assert.Equal("15500", page.TXBFirstWeight.Text)
+                   Assert.Equal("150", page.TXBFTotalTariff.Text)
+                   Ui.Answer = DialogResult.No
+                   page.BTXSave.PerformClick()
+                   Dim saved = Receipts(plate(4)).Single
+                   Assert.Equal(15500L, saved.FirstWeight)
+                   Assert.Equal(ware, saved.IDWare)
+                   Assert.Equal(150L, saved.FirstWeightTariff)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddWareHandsTheSavedWareBackToTheList()
+        OnPage(Sub(page)
+                   Dim plate = NewPlate()
+                   EnterPlate(page, plate)
+                   Dim name = "کالای تازه " & plate(4)
+                   Ui.When(Function() Ui.OpenForm(Of auxiliaryForm)() IsNot Nothing,
+                           Sub()
+                               Dim ware = Ui.OpenForm(Of auxiliaryForm)().PanelMain.Controls.OfType(Of UCWare).Single
+                               ware.BTXNew.PerformClick()
+                               ware.TXBName.Text = name
+                               ware.TXBPrice.Text = "900"
+                               ware.BTXSave.PerformClick()
+                           End Sub)
+                   page.BTXAddWare.PerformClick()
+                   Assert.True(PrjVariant.EnterBasicDataFromReceiptFormSign)
+                   Dim id = New BasculedbEntities(PrjVariant.EntityConnectionString).Tbl_Ware.Single(Function(x) x.WareName = name).ID
+                   Assert.Equal(id, page.CBXWare.SelectedValue)
+                   Assert.Equal(name, page.CBXWare.Text)
+                   Assert.Equal(id.ToString, page.TXBIDWare.Text)
+                   Assert.Equal("900", page.TXBWarePrice.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SearchLoadsTheChosenReceipt()
+        OnPage(Sub(page)
+                   Dim plate = NewPlate()
+                   FirstWeighing(page, plate, 6400)
+                   Ui.When(Function() Ui.OpenForm(Of auxiliaryForm)() IsNot Nothing,
+                           Sub()
+                               Dim search = Ui.OpenForm(Of auxiliaryForm)().PanelMain.Controls.OfType(Of UCSearch).Single
+                               search.RGVReceipt.FilterDescriptors.Add(New FilterDescriptor("LPNumber", FilterOperator.Contains, plate(4)))
+                               search.BTXSave.PerformClick()
+                           End Sub)
+                   page.BTXSearch.PerformClick()
+                   Assert.True(page.BTXDelete.Enabled)
+                   Assert.Equal("6400", page.TXBFirstWeight.Text)
+                   Assert.Equal(plate(1), page.TXBLpNumber3.Text)
+                   Assert.Equal(Receipts(plate(4)).Single.ReceiptNumber, page.TXBReceiptNumber.Text)
+               End Sub)
+    End Sub
+End Class
