@@ -125,6 +125,7 @@ Partial Class UCSearch
         Me.TableLayoutPanel1.SetColumnSpan(Me.RGVReceipt, 10)
         Me.RGVReceipt.Dock = System.Windows.Forms.DockStyle.Fill
         Me.RGVReceipt.Font = New System.Drawing.Font("B Mitra", 13.8!, System.Drawing.FontStyle.Bold)
+        Me.RGVReceipt.ForeColor = System.Drawing.SystemColors.ControlText
         Me.RGVReceipt.Location = New System.Drawing.Point(3, 72)
         Me.RGVReceipt.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.RGVReceipt.MasterTemplate.AllowAddNewRow = False
