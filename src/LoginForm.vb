@@ -52,6 +52,8 @@ Public Class LoginForm
         PrjVariant.SwitchUser = False
         Me.Hide()
         MainForm.ShowDialog()
+        ' A closed dialog is only hidden: disposing it stops its timers, and the next login loads a new one.
+        MainForm.Dispose()
         ' Switch user brings the login back; exit ends it.
         If PrjVariant.SwitchUser Then
             Me.Show()

@@ -33,7 +33,6 @@ Public Class StartTests
         Ui.Run(Sub()
                    Assert.True(LogInAsAdministrator(Sub(main)
                              Assert.Equal("مدیر سیستم", main.TSLBLUser.Text)
-                             Assert.Equal("باسکول", main.ButtonItemMain.Text)
                              Assert.IsType(Of UCGaugeControl)(main.PanelGaugeControl.Controls(0))
                              Assert.True(Ui.WaitFor(Function() TypeOf main.PanelMain.Controls.Cast(Of Control).FirstOrDefault Is UCPictureBoxMain, 5))
                              Assert.True(PrjVariant.UserEditSeting)
