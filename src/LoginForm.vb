@@ -27,7 +27,6 @@ Public Class LoginForm
             Exit Sub
         End If
         Dim Access As Tbl_UserAccess = (From x In db.Tbl_UserAccess Where x.IDUser = User.ID).FirstOrDefault
-        If Access Is Nothing Then Access = New Tbl_UserAccess
         Dim SoftSeting As Tbl_SoftwareSeting = db.Tbl_SoftwareSeting.FirstOrDefault
         PrjVariant.CurUserID = User.ID
         PrjVariant.CurUserName = User.UserName

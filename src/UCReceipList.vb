@@ -2,7 +2,6 @@
 ''' Layout, grid columns and buttons are all built in InitializeComponent.
 ''' </summary>
 Public Class UCReceipList
-    Dim tarikh As New TarikhShamsi
     Dim Output As New Data.Entity.Core.Objects.ObjectParameter("RetID", 0)
 
     Private Sub LoadDatagrid()
@@ -58,35 +57,11 @@ Public Class UCReceipList
         RadGridView2.FilterDescriptors.Clear()
     End Sub
 
-    ''' <summary>Prints the chosen receipt the way the receipt page does after a save.</summary>
+    ''' <summary>Prints the chosen receipt through the receipt page's own printing.</summary>
     Private Sub ButtonX6_Click(sender As Object, e As EventArgs) Handles ButtonX6.Click
         If RadGridView2.SelectedRows.Count = 0 Then Exit Sub
-        Dim rpt As New CrystalDecisions.CrystalReports.Engine.ReportDocument
-        Dim ReportPath As String = Application.StartupPath.Trim & "\reports\" & PrjVariant.CurReceiptFormat & ".rpt"
-        If IO.File.Exists(ReportPath) Then
-            Try
-                rpt.Load(ReportPath)
-            Catch ex As Exception
-                MsgBox("برنامه اشکالی دارددر بارگزاری گزارش - لطفا با برنامه نویس تماس بگیرید" & ex.ToString)
-            End Try
-        End If
-        rpt.DataDefinition.FormulaFields("PrintDate").Text = "'" & tarikh.TarikhRuz & "'"
-        If PrjVariant.WindowsIntegratedSecurity = True Then
-            rpt.DataSourceConnections(0).SetConnection(PrjVariant.ServerName, PrjVariant.DataBaseName, True)
-        Else
-            rpt.DataSourceConnections(0).SetConnection(PrjVariant.ServerName, PrjVariant.DataBaseName, PrjVariant.DataBaseNameUserName, PrjVariant.DataBaseNameUserPass)
-        End If
-        rpt.SetDatabaseLogon(PrjVariant.DataBaseNameUserName, PrjVariant.DataBaseNameUserPass, PrjVariant.ServerName, PrjVariant.DataBaseName, False)
-        rpt.DataSourceConnections(0).IntegratedSecurity = PrjVariant.WindowsIntegratedSecurity
-        rpt.RecordSelectionFormula = "{Vw_ReceiptData.ID}=" & RadGridView2.SelectedRows(0).Cells("ID").Value.ToString
-        Dim rptfrm As New ReportForm
-        rptfrm.CrystalReportViewer1.ReportSource = rpt
-        If PrjVariant.ReceiptDirectPrint = True Then
-            rptfrm.CrystalReportViewer1.PrintReport()
-        Else
-            rptfrm.ShowDialog()
-        End If
-        rptfrm.Dispose()
-        rpt.Dispose()
+        Using ReceiptPage As New UCReceiptOperation
+            ReceiptPage.ReportListGHabzeSandogh(CLng(RadGridView2.SelectedRows(0).Cells("ID").Value), PrjVariant.CurReceiptFormat, PrjVariant.ReceiptDirectPrint)
+        End Using
     End Sub
 End Class

@@ -75,7 +75,7 @@ Partial Public Class UCReceiptOperation
 
     End Sub
 
-    Private Sub ReportListGHabzeSandogh(ByVal id As Long, ByVal ReportName As String, ByVal directprint As Boolean)
+    Friend Sub ReportListGHabzeSandogh(ByVal id As Long, ByVal ReportName As String, ByVal directprint As Boolean)
         Dim ds As New DataSet
         Dim rpt As New ReportDocument
         Dim rptfrm As ReportForm

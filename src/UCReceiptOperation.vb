@@ -155,58 +155,10 @@ Partial Public Class UCReceiptOperation
         PrjVariant.UCCancel = False
         auxiliaryForm.ShowDialog()
         If PrjVariant.UCCancel Then Exit Sub
-        Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
-        Dim x = (From byp In db.Tbl_ReceiptData Where byp.ID = PrjVariant.SearchedID Select byp).FirstOrDefault
-        If x Is Nothing Then Exit Sub
         TimerCheckPelak.Enabled = False
         LoadComboBox()
-        CurID = x.ID
-        PrjVariant.Pelak = x.LPNumber
-        TXBLpnumber2Right.Text = PrjVariant.Pelak.Substring(0, 2)
-        TXBLpNumber3.Text = PrjVariant.Pelak.Substring(3, 3)
-        CBXLpLetter.Text = PrjVariant.Pelak.Substring(7, 3).Trim
-        TXBLpNumber2left.Text = PrjVariant.Pelak.Substring(11, 2)
-        TXBUniqeCode.Text = x.UniqeCode
-        TXBIDWare.Text = x.IDWare
-        CBXWare.SelectedValue = x.IDWare
-        TXBIDSeller.Text = x.IDPersonSeller
-        CBXSeller.SelectedValue = x.IDPersonSeller
-        TXBIDBuyer.Text = x.IDPersonBuyer
-        CBXBuyer.SelectedValue = x.IDPersonBuyer
-        TXBIDDriver.Text = x.IDPersonDriver
-        CBXDriver.SelectedValue = x.IDPersonDriver
-        TXBIDTruckType.Text = x.IDTruckType
-        CBXTruckType.SelectedValue = x.IDTruckType
-        TXBIDOrigin.Text = x.IDOrigin
-        CBXOrigin.SelectedValue = x.IDOrigin
-        TXBIDDestination.Text = x.IDDestination
-        CBXDestination.SelectedValue = x.IDDestination
-        MTXBDate.Text = x.ReceiptDate
-        TXBReceiptNumber.Text = x.ReceiptNumber
-        TXBOriginNumber.Text = x.OriginReceiptNumber
-        TXBOriginDate.Text = x.OriginReceiptDate
-        TXBOriginWeight.Text = x.OriginReceiptWeight
-        TXBWarePrice.Text = x.WarePrice
-        TXBDiscount.Text = x.DiscountPercent
-        TXBWeightDrop.Text = x.WeightDropPercent
-        TXBTax.Text = x.TaxPercent
-        RBTImport.Checked = x.OperateTypeCode
-        RBTExport.Checked = Not x.OperateTypeCode
-        TXBRemark.Text = x.ReceiptRemark
-        TXBFirstWeight.Text = x.FirstWeight
-        TXBFirstDate.Text = x.FirstWeightDate
-        TXBFirstTime.Text = x.FirstWeightTime
-        TXBFirstTariff.Text = x.FirstWeightTariff
-        TXBSecondWeight.Text = x.SecondWeight
-        TXBSecondDate.Text = x.SecondWeightDate
-        TXBSecondTime.Text = x.SecondWeightTime
-        TXBSecondTariff.Text = x.SecondWeightTariff
-        TXBNetWeight.Text = x.NetWeight
-        PrjVariant.WareEvaluated = x.WareEvaluated
-        ReceiptStatusCode = x.ReceiptStatusCode
-        ActionObject("Edit")
+        LoadSearchedReceipt()
     End Sub
-
 
 #End Region
 #Region "TextBoxes Actions"

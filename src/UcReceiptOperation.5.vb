@@ -115,59 +115,7 @@ Partial Public Class UCReceiptOperation
             PrjVariant.UCCancel = False
             auxiliaryForm.ShowDialog()
             If PrjVariant.UCCancel = False Then
-                Dim myQuery = (From byp In db.Tbl_ReceiptData
-                  Where byp.ID = PrjVariant.SearchedID
-                    Select byp).FirstOrDefault
-                PrjVariant.Pelak = myQuery.LPNumber
-                TXBLpnumber2Right.Text = PrjVariant.Pelak.Substring(0, 2)
-                TXBLpNumber3.Text = PrjVariant.Pelak.Substring(3, 3)
-                CBXLpLetter.Text = PrjVariant.Pelak.Substring(7, 3).Trim
-                TXBLpNumber2left.Text = PrjVariant.Pelak.Substring(11, 2)
-                CurID = myQuery.ID
-                TXBUniqeCode.Text = myQuery.UniqeCode
-                TXBIDWare.Text = myQuery.IDWare
-                CBXWare.SelectedValue = myQuery.IDWare
-                TXBIDSeller.Text = myQuery.IDPersonSeller
-                CBXSeller.SelectedValue = myQuery.IDPersonSeller
-                TXBIDBuyer.Text = myQuery.IDPersonBuyer
-                CBXBuyer.SelectedValue = myQuery.IDPersonBuyer
-                TXBIDDriver.Text = myQuery.IDPersonDriver
-                CBXDriver.SelectedValue = myQuery.IDPersonDriver
-                TXBIDTruckType.Text = myQuery.IDTruckType
-                CBXTruckType.SelectedValue = myQuery.IDTruckType
-                TXBIDOrigin.Text = myQuery.IDOrigin
-                CBXOrigin.SelectedValue = myQuery.IDOrigin
-                TXBIDDestination.Text = myQuery.IDDestination
-                CBXDestination.SelectedValue = myQuery.IDDestination
-                MTXBDate.Text = myQuery.ReceiptDate
-                TXBReceiptNumber.Text = myQuery.ReceiptNumber
-                TXBOriginNumber.Text = myQuery.OriginReceiptNumber
-                TXBOriginDate.Text = myQuery.OriginReceiptDate
-                TXBOriginWeight.Text = myQuery.OriginReceiptWeight
-                TXBWarePrice.Text = myQuery.WarePrice
-                TXBDiscount.Text = myQuery.DiscountPercent
-                TXBWeightDrop.Text = myQuery.WeightDropPercent
-                TXBTax.Text = myQuery.TaxPercent
-                If myQuery.OperateTypeCode = True Then
-                    RBTImport.Checked = True
-                    RBTExport.Checked = False
-                Else
-                    RBTImport.Checked = False
-                    RBTExport.Checked = True
-                End If
-                TXBRemark.Text = myQuery.ReceiptRemark
-                TXBFirstWeight.Text = myQuery.FirstWeight
-                TXBFirstDate.Text = myQuery.FirstWeightDate
-                TXBFirstTime.Text = myQuery.FirstWeightTime
-                TXBFirstTariff.Text = myQuery.FirstWeightTariff
-                TXBSecondWeight.Text = myQuery.SecondWeight
-                TXBSecondDate.Text = myQuery.SecondWeightDate
-                TXBSecondTime.Text = myQuery.SecondWeightTime
-                TXBSecondTariff.Text = myQuery.SecondWeightTariff
-                TXBNetWeight.Text = myQuery.NetWeight
-                PrjVariant.WareEvaluated = myQuery.WareEvaluated
-                ReceiptStatusCode = myQuery.ReceiptStatusCode
-                ActionObject("Edit")
+                LoadSearchedReceipt()
             Else
                 ' A cancelled pick resets the plate boxes only when UniqeCodeSign is set, and it
                 ' does not disable them.
@@ -181,5 +129,65 @@ Partial Public Class UCReceiptOperation
             End If
         End If
     End Function
+
+    ''' <summary>
+    ''' Loads the receipt picked in a list (PrjVariant.SearchedID) for editing.
+    ''' </summary>
+    Private Sub LoadSearchedReceipt()
+        Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
+        Dim myQuery = (From byp In db.Tbl_ReceiptData
+          Where byp.ID = PrjVariant.SearchedID
+            Select byp).FirstOrDefault
+        PrjVariant.Pelak = myQuery.LPNumber
+        TXBLpnumber2Right.Text = PrjVariant.Pelak.Substring(0, 2)
+        TXBLpNumber3.Text = PrjVariant.Pelak.Substring(3, 3)
+        CBXLpLetter.Text = PrjVariant.Pelak.Substring(7, 3).Trim
+        TXBLpNumber2left.Text = PrjVariant.Pelak.Substring(11, 2)
+        CurID = myQuery.ID
+        TXBUniqeCode.Text = myQuery.UniqeCode
+        TXBIDWare.Text = myQuery.IDWare
+        CBXWare.SelectedValue = myQuery.IDWare
+        TXBIDSeller.Text = myQuery.IDPersonSeller
+        CBXSeller.SelectedValue = myQuery.IDPersonSeller
+        TXBIDBuyer.Text = myQuery.IDPersonBuyer
+        CBXBuyer.SelectedValue = myQuery.IDPersonBuyer
+        TXBIDDriver.Text = myQuery.IDPersonDriver
+        CBXDriver.SelectedValue = myQuery.IDPersonDriver
+        TXBIDTruckType.Text = myQuery.IDTruckType
+        CBXTruckType.SelectedValue = myQuery.IDTruckType
+        TXBIDOrigin.Text = myQuery.IDOrigin
+        CBXOrigin.SelectedValue = myQuery.IDOrigin
+        TXBIDDestination.Text = myQuery.IDDestination
+        CBXDestination.SelectedValue = myQuery.IDDestination
+        MTXBDate.Text = myQuery.ReceiptDate
+        TXBReceiptNumber.Text = myQuery.ReceiptNumber
+        TXBOriginNumber.Text = myQuery.OriginReceiptNumber
+        TXBOriginDate.Text = myQuery.OriginReceiptDate
+        TXBOriginWeight.Text = myQuery.OriginReceiptWeight
+        TXBWarePrice.Text = myQuery.WarePrice
+        TXBDiscount.Text = myQuery.DiscountPercent
+        TXBWeightDrop.Text = myQuery.WeightDropPercent
+        TXBTax.Text = myQuery.TaxPercent
+        If myQuery.OperateTypeCode = True Then
+            RBTImport.Checked = True
+            RBTExport.Checked = False
+        Else
+            RBTImport.Checked = False
+            RBTExport.Checked = True
+        End If
+        TXBRemark.Text = myQuery.ReceiptRemark
+        TXBFirstWeight.Text = myQuery.FirstWeight
+        TXBFirstDate.Text = myQuery.FirstWeightDate
+        TXBFirstTime.Text = myQuery.FirstWeightTime
+        TXBFirstTariff.Text = myQuery.FirstWeightTariff
+        TXBSecondWeight.Text = myQuery.SecondWeight
+        TXBSecondDate.Text = myQuery.SecondWeightDate
+        TXBSecondTime.Text = myQuery.SecondWeightTime
+        TXBSecondTariff.Text = myQuery.SecondWeightTariff
+        TXBNetWeight.Text = myQuery.NetWeight
+        PrjVariant.WareEvaluated = myQuery.WareEvaluated
+        ReceiptStatusCode = myQuery.ReceiptStatusCode
+        ActionObject("Edit")
+    End Sub
 
 End Class

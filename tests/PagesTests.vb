@@ -137,6 +137,15 @@ Public Class PagesTests
                    Assert.Equal(1, grid.ChildRows.Count)
                    Assert.Equal("-", grid.SelectedRows(0).Cells("column1").Value.ToString)
 
+                   Dim report As String = Nothing
+                   Ui.When(Function() Ui.OpenForm(Of ReportForm)() IsNot Nothing,
+                           Sub()
+                               report = Ui.OpenForm(Of ReportForm)().CrystalReportViewer1.ReportSource.ToString
+                               Ui.OpenForm(Of ReportForm)().Close()
+                           End Sub)
+                   page.ButtonX6.PerformClick()
+                   Assert.Contains("{Vw_ReceiptData.ID}=" & id, report)
+
                    PrjVariant.UserDeletRecord = False
                    page.ButtonX1.PerformClick()
                    Assert.Equal({"شما دسترسی لازم جهت حذف را ندارید . لطفا با مدیر سیستم تماس بگیرید"}, Ui.Messages)

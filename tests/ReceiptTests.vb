@@ -9,7 +9,7 @@ Public Class ReceiptTests
     Private Shared ReadOnly Rnd As New Random()
 
     ''' <summary>Parts of a plate no receipt or fast receipt uses: right pair, three digits, letter, left pair, LPNumber.</summary>
-    Private Shared Function NewPlate() As String()
+    Friend Shared Function NewPlate() As String()
         Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
         Do
             Dim p = {Rnd.Next(10, 100).ToString, Rnd.Next(100, 1000).ToString, "ب", Rnd.Next(10, 100).ToString}
@@ -45,7 +45,7 @@ Public Class ReceiptTests
     End Sub
 
     ''' <summary>Types a plate into the four boxes and waits for the page to find or start its receipt.</summary>
-    Private Shared Sub EnterPlate(page As UCReceiptOperation, plate As String())
+    Friend Shared Sub EnterPlate(page As UCReceiptOperation, plate As String())
         page.TXBLpNumber2left.Text = plate(3)
         page.CBXLpLetter.Text = plate(2)
         page.TXBLpNumber3.Text = plate(1)

@@ -216,13 +216,31 @@ Public Class SmsTests
                End Sub)
     End Sub
 
-    ''' <summary>A receipt page with its lists loaded (its designer is run here if the page does not run it yet).</summary>
-    Private Shared Function ReceiptPage() As UCReceiptOperation
-        Dim page As New UCReceiptOperation
-        If page.CBXSeller Is Nothing Then GetType(UCReceiptOperation).GetMethod("InitializeComponent", NonPublic).Invoke(page, Nothing)
-        Ui.Show(page)
-        GetType(UCReceiptOperation).GetMethod("LoadComboBox", NonPublic).Invoke(page, Nothing)
-        Return page
+    ''' <summary>
+    ''' Weighs a new plate in and out on the receipt page with SMS sending on, for the given people, and
+    ''' saves it without printing; returns the receipt number, date and plate parts the page used.
+    ''' </summary>
+    Private Shared Function SaveCompleteReceipt(seller As Integer, Optional buyer As Integer = 2, Optional driver As Integer = 3) As String()
+        Dim page = Ui.Show(New UCReceiptOperation)
+        Try
+            Dim plate = ReceiptTests.NewPlate()
+            ReceiptTests.EnterPlate(page, plate)
+            page.CBXSeller.SelectedValue = seller
+            page.CBXBuyer.SelectedValue = buyer
+            page.CBXDriver.SelectedValue = driver
+            PrjVariant.Weight = 20000
+            page.BTXReadFirstWeight.PerformClick()
+            PrjVariant.Weight = 7500
+            page.BTXReadSecondWeight.PerformClick()
+            PrjVariant.SmsendEn = True
+            Ui.Answer = DialogResult.No
+            page.BTXSave.PerformClick()
+            Return {page.TXBReceiptNumber.Text, page.MTXBDate.Text, plate(0), plate(1), plate(2), plate(3)}
+        Finally
+            Ui.Answer = DialogResult.Yes
+            PrjVariant.SmsendEn = False
+            page.FindForm.Close()
+        End Try
     End Function
 
     Private Shared Sub QueueSettings(Optional startText As String = "", Optional endText As String = "")
@@ -256,30 +274,21 @@ Public Class SmsTests
                    PrjVariant.Smseller = True
                    PrjVariant.SmsBuyer = True
                    PrjVariant.SmsNetWeight = True
-                   Dim page = ReceiptPage()
-                   page.CBXSeller.SelectedValue = seller
-                   page.CBXBuyer.SelectedValue = buyer
-                   page.CBXDriver.SelectedValue = driver
-                   page.TXBReceiptNumber.Text = tag
-                   page.MTXBDate.Text = "1403/05/20"
-                   PrjVariant.Pelak = "12 345 ب   67"
-                   page.TXBNetWeight.Text = "12500"
-                   GetType(UCReceiptOperation).GetMethod("CreatSMSRecord", NonPublic).Invoke(page, Nothing)
-                   page.FindForm.Close()
+                   Dim r = SaveCompleteReceipt(seller, buyer, driver)
 
                    Dim nl = Environment.NewLine
-                   Dim text = "سلام" & nl & "قبض:" & tag & nl & "تاریخ:1403/05/20" & nl & "پلاک:345-12-ب-67" & nl &
+                   Dim text = "سلام" & nl & "قبض:" & r(0) & nl & "تاریخ:" & r(1) & nl & "پلاک:" & r(3) & "-" & r(2) & "-" & r(4) & "-" & r(5) & nl &
                               "فروشنده:فروشنده " & tag & nl & "خریدار:خریدار " & tag & nl & "خالص:12500" & nl & "پایان"
                    Dim rows = Db().Tbl_SMS.Where(Function(x) x.PersonName.EndsWith(" " & tag)).OrderBy(Function(x) x.ID).ToList
-                   Assert.Empty(Ui.Messages)
+                   Assert.Equal({"اطلاعات بدرستی ثبت شد آیا مایل به چاپ قبض هستید"}, Ui.Messages)
                    Assert.Equal({"فروشنده " & tag, "راننده " & tag, "مدیر " & tag}, rows.Select(Function(x) x.PersonName))
                    Assert.Equal({"09120000001", "09120000003", "09120000004"}, rows.Select(Function(x) x.PersonMobile))
                    Dim today = New TarikhShamsi().TarikhRuz()
-                   For Each r In rows
-                       Assert.Equal(text, r.MessageContent)
-                       Assert.Equal(Len(text) \ 65 + 1, r.SmsLenght)
-                       Assert.Equal(today, r.RegisterDate)
-                       Assert.Equal(0, r.SMSStatus)
+                   For Each queued In rows
+                       Assert.Equal(text, queued.MessageContent)
+                       Assert.Equal(Len(text) \ 65 + 1, queued.SmsLenght)
+                       Assert.Equal(today, queued.RegisterDate)
+                       Assert.Equal(0, queued.SMSStatus)
                    Next
                End Sub)
     End Sub
@@ -291,10 +300,7 @@ Public Class SmsTests
                    Dim tag = Guid.NewGuid.ToString("N").Substring(0, 6)
                    Dim seller = NewPerson("فروشنده " & tag, "09120000001", True, 1)
                    QueueSettings()
-                   Dim page = ReceiptPage()
-                   page.CBXSeller.SelectedValue = seller
-                   GetType(UCReceiptOperation).GetMethod("CreatSMSRecord", NonPublic).Invoke(page, Nothing)
-                   page.FindForm.Close()
+                   SaveCompleteReceipt(seller)
                    Assert.False(Db().Tbl_SMS.Any(Function(x) x.PersonName = "فروشنده " & tag))
                End Sub)
     End Sub
