@@ -53,8 +53,9 @@ Public Class LoginForm
         MainForm.ShowDialog()
         ' A closed dialog is only hidden: disposing it stops its timers, and the next login loads a new one.
         MainForm.Dispose()
-        ' Switch user brings the login back; exit ends it.
+        ' Switch user brings the login back, with the user list read again; exit ends it.
         If PrjVariant.SwitchUser Then
+            LoginForm_Load(Me, EventArgs.Empty)
             Me.Show()
         Else
             Me.Close()
@@ -70,7 +71,8 @@ Public Class LoginForm
     End Sub
 
     Private Sub LoginForm_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
-        ' The splash form is closed once this dialog has ended, which ends the program.
-        LoadingForm.BeginInvoke(New MethodInvoker(AddressOf LoadingForm.Close))
+        ' The splash form is closed once this dialog has ended, which ends the program; a second login
+        ' (a setup without a server or plan shows it twice) finds the splash already closed.
+        If LoadingForm.IsHandleCreated Then LoadingForm.BeginInvoke(New MethodInvoker(AddressOf LoadingForm.Close))
     End Sub
 End Class

@@ -468,7 +468,7 @@ Partial Class UCFinancial
         GridViewTextBoxColumn4.Name = "LPNumber"
         GridViewTextBoxColumn4.Width = 195
         GridViewTextBoxColumn5.EnableExpressionEditor = False
-        GridViewTextBoxColumn5.FieldName = "UniqueCode"
+        GridViewTextBoxColumn5.FieldName = "UniqeCode"
         GridViewTextBoxColumn5.HeaderText = "کد انحصاری"
         GridViewTextBoxColumn5.IsVisible = False
         GridViewTextBoxColumn5.Name = "UniqueCode"

@@ -73,7 +73,7 @@ Public Class UCOriginDestination
         Dim id As Boolean = True
         ' A name of only spaces counts as empty.
         If TXBName.Text.Trim = "" Then
-            Me.ErrorMessage.SetError(Me.TXBName, "ورود نوع خودرو اجباری است")
+            Me.ErrorMessage.SetError(Me.TXBName, "ورود نام مبدا/مقصد اجباری است")
             id = False
             Me.TXBName.Focus()
         Else

@@ -23,13 +23,21 @@ Public Class UCReceipList
         PrjVariant.BackGroundTimerEnable = True
     End Sub
 
-    ''' <summary>New and edit both open the receipt page in this page's place.</summary>
+    ''' <summary>New and edit both open the receipt page in this page's place; edit loads the chosen receipt there as the receipt search does.</summary>
     Private Sub ButtonX5_Click(sender As Object, e As EventArgs) Handles ButtonX5.Click, ButtonX4.Click
+        If sender Is ButtonX4 Then
+            If RadGridView2.SelectedRows.Count = 0 Then Exit Sub
+            PrjVariant.SearchedID = CLng(RadGridView2.SelectedRows(0).Cells("ID").Value)
+        End If
         Dim PanelMain = Me.Parent
         PanelMain.Controls.Clear()
         Dim UserControl As New UCReceiptOperation
         UserControl.Dock = DockStyle.Fill
         PanelMain.Controls.Add(UserControl)
+        If sender Is ButtonX4 Then
+            UserControl.TimerCheckPelak.Enabled = False
+            UserControl.LoadSearchedReceipt()
+        End If
     End Sub
 
     Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click

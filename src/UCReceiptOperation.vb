@@ -123,12 +123,18 @@ Partial Public Class UCReceiptOperation
     ''' </summary>
     Private Sub BTXAddWare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXAddWare.Click, BTXAddSeller.Click, BTXAddBuyer.Click, BTXAddDriver.Click, BTXAddTruckType.Click, BTXAddOrigin.Click, BTXAddDestination.Click
         Select Case sender.Name
-            Case "BTXAddWare" : PrjVariant.USerControlName = "UCWare"
-            Case "BTXAddSeller" : PrjVariant.USerControlName = "UCSeller"
-            Case "BTXAddBuyer" : PrjVariant.USerControlName = "UCBuyer"
-            Case "BTXAddDriver" : PrjVariant.USerControlName = "UCDriver"
-            Case "BTXAddTruckType" : PrjVariant.USerControlName = "UCTruckType"
-            Case Else : PrjVariant.USerControlName = "UCOriginDestination"
+            Case "BTXAddWare"
+                PrjVariant.USerControlName = "UCWare"
+            Case "BTXAddSeller"
+                PrjVariant.USerControlName = "UCSeller"
+            Case "BTXAddBuyer"
+                PrjVariant.USerControlName = "UCBuyer"
+            Case "BTXAddDriver"
+                PrjVariant.USerControlName = "UCDriver"
+            Case "BTXAddTruckType"
+                PrjVariant.USerControlName = "UCTruckType"
+            Case Else
+                PrjVariant.USerControlName = "UCOriginDestination"
         End Select
         PrjVariant.EnterBasicDataFromReceiptFormSign = True
         PrjVariant.UCCancel = False
@@ -137,13 +143,27 @@ Partial Public Class UCReceiptOperation
         LoadComboBox()
         Dim ID As Integer = PrjVariant.BasicDataSelectedValue
         Select Case sender.Name
-            Case "BTXAddWare" : CBXWare.SelectedValue = ID : TXBIDWare.Text = ID
-            Case "BTXAddSeller" : CBXSeller.SelectedValue = ID : TXBIDSeller.Text = ID
-            Case "BTXAddBuyer" : CBXBuyer.SelectedValue = ID : TXBIDBuyer.Text = ID
-            Case "BTXAddDriver" : CBXDriver.SelectedValue = ID : TXBIDDriver.Text = ID
-            Case "BTXAddTruckType" : CBXTruckType.SelectedValue = ID : TXBIDTruckType.Text = ID
-            Case "BTXAddOrigin" : CBXOrigin.SelectedValue = ID : TXBIDOrigin.Text = ID
-            Case "BTXAddDestination" : CBXDestination.SelectedValue = ID : TXBIDDestination.Text = ID
+            Case "BTXAddWare"
+                CBXWare.SelectedValue = ID
+                TXBIDWare.Text = ID
+            Case "BTXAddSeller"
+                CBXSeller.SelectedValue = ID
+                TXBIDSeller.Text = ID
+            Case "BTXAddBuyer"
+                CBXBuyer.SelectedValue = ID
+                TXBIDBuyer.Text = ID
+            Case "BTXAddDriver"
+                CBXDriver.SelectedValue = ID
+                TXBIDDriver.Text = ID
+            Case "BTXAddTruckType"
+                CBXTruckType.SelectedValue = ID
+                TXBIDTruckType.Text = ID
+            Case "BTXAddOrigin"
+                CBXOrigin.SelectedValue = ID
+                TXBIDOrigin.Text = ID
+            Case "BTXAddDestination"
+                CBXDestination.SelectedValue = ID
+                TXBIDDestination.Text = ID
         End Select
     End Sub
 
@@ -338,6 +358,9 @@ Partial Public Class UCReceiptOperation
     ''' Fills the lists from the basic data; the designer sets each list's display and value members.
     ''' </summary>
     Private Sub LoadComboBox()
+        ' Each list keeps the item chosen before the reload.
+        Dim Lists() As ComboBox = {CBXWare, CBXSeller, CBXBuyer, CBXDriver, CBXTruckType, CBXOrigin, CBXDestination}
+        Dim Chosen() As Object = Lists.Select(Function(c) c.SelectedValue).ToArray
         Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
         BSWare.DataSource = db.Tbl_Ware.OrderBy(Function(y) y.WareName).ToList
         BSSeller.DataSource = db.Tbl_Person.Where(Function(x) x.PersonTypeCode = 1).OrderBy(Function(y) y.PersonName).ToList
@@ -346,6 +369,9 @@ Partial Public Class UCReceiptOperation
         BSTruckType.DataSource = db.Tbl_TruckType.OrderBy(Function(y) y.TruckName).ToList
         BSOrigin.DataSource = db.Tbl_OriginDestination.OrderBy(Function(y) y.OriginDestinationName).ToList
         BSDestination.DataSource = db.Tbl_OriginDestination.OrderBy(Function(y) y.OriginDestinationName).ToList
+        For i As Integer = 0 To Lists.Length - 1
+            If Chosen(i) IsNot Nothing Then Lists(i).SelectedValue = Chosen(i)
+        Next
     End Sub
 
     ''' <summary>

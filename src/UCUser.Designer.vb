@@ -639,7 +639,7 @@ Partial Class UCUser
         Me.TableLayoutPanel1.Controls.Add(Me.Label1, 10, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.Label5, 15, 3)
         Me.TableLayoutPanel1.Controls.Add(Me.TXBMobile, 12, 4)
-        Me.TableLayoutPanel1.Controls.Add(Me.GroupBox1, 19, 5)
+        Me.TableLayoutPanel1.Controls.Add(Me.GroupBox1, 10, 6)
         Me.TableLayoutPanel1.Controls.Add(Me.TXBPhone, 17, 3)
         Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 0)

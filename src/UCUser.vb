@@ -50,8 +50,6 @@ Public Class UCUser
             Me.ErrorMessage.SetError(Me.TXBUser, "نام کاربری تکراری است")
             Retvalue = False
             Me.TXBUser.Focus()
-        Else
-            Me.ErrorMessage.SetError(Me.TXBUser, "")
         End If
 
         Return Retvalue

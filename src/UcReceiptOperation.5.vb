@@ -133,7 +133,7 @@ Partial Public Class UCReceiptOperation
     ''' <summary>
     ''' Loads the receipt picked in a list (PrjVariant.SearchedID) for editing.
     ''' </summary>
-    Private Sub LoadSearchedReceipt()
+    Friend Sub LoadSearchedReceipt()
         Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
         Dim myQuery = (From byp In db.Tbl_ReceiptData
           Where byp.ID = PrjVariant.SearchedID

@@ -255,7 +255,7 @@ Public Class BasicDataTests
     <InlineData("UCBuyer", "ورود نام خریدار اجباری است")>
     <InlineData("UCDriver", "ورود نام راننده اجباری است")>
     <InlineData("UCTruckType", "ورود نوع خودرو اجباری است")>
-    <InlineData("UCOriginDestination", "ورود نوع خودرو اجباری است")>
+    <InlineData("UCOriginDestination", "ورود نام مبدا/مقصد اجباری است")>
     <InlineData("UCPerson", "ورود نام شخص اجباری است")>
     Public Sub EmptyNameIsRefused(page As String, message As String)
         Behind(Sub()

@@ -261,4 +261,67 @@ Public Class ReceiptTests
                    Assert.Equal(Receipts(plate(4)).Single.ReceiptNumber, page.TXBReceiptNumber.Text)
                End Sub)
     End Sub
+
+    ''' <summary>Clicks a list as the mouse does (the page reloads all lists then) and picks its last item.</summary>
+    Private Shared Function Pick(list As ComboBox) As Object
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
+        list.SelectedIndex = list.Items.Count - 1
+        list.DroppedDown = False
+        Return list.SelectedValue
+    End Function
+
+    <Fact>
+    Public Sub ListsKeepTheirChoiceAcrossReloadsAndAnAddedSellerIsChosen()
+        OnPage(Sub(page)
+                   Dim plate = NewPlate()
+                   EnterPlate(page, plate)
+                   PrjVariant.Weight = 7000
+                   page.BTXReadFirstWeight.PerformClick()
+                   Dim lists = {page.CBXWare, page.CBXSeller, page.CBXBuyer, page.CBXDriver, page.CBXTruckType, page.CBXOrigin, page.CBXDestination}
+                   Dim chosen = lists.Select(Function(list) Pick(list)).ToList
+                   Assert.Equal(chosen, lists.Select(Function(list) list.SelectedValue))
+                   Dim name = "فروشنده " & plate(4)
+                   Ui.When(Function() Ui.OpenForm(Of auxiliaryForm)() IsNot Nothing,
+                           Sub()
+                               Dim seller = Ui.OpenForm(Of auxiliaryForm)().PanelMain.Controls.OfType(Of UCSeller).Single
+                               seller.BTXNew.PerformClick()
+                               seller.TXBName.Text = name
+                               seller.BTXSave.PerformClick()
+                           End Sub)
+                   page.BTXAddSeller.PerformClick()
+                   chosen(1) = New BasculedbEntities(PrjVariant.EntityConnectionString).Tbl_Person.Single(Function(x) x.PersonName = name).ID
+                   Assert.Equal(chosen, lists.Select(Function(list) list.SelectedValue))
+                   Ui.Answer = DialogResult.No
+                   page.BTXSave.PerformClick()
+                   Dim saved = Receipts(plate(4)).Single
+                   Assert.Equal(chosen, {saved.IDWare, saved.IDPersonSeller, saved.IDPersonBuyer, saved.IDPersonDriver, saved.IDTruckType, saved.IDOrigin, saved.IDDestination}.Cast(Of Object))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReportPageEditLoadsTheChosenCompletedReceiptForCorrection()
+        OnPage(Sub(page)
+                   Dim plate = NewPlate()
+                   FirstWeighing(page, plate, 9100)
+                   EnterPlate(page, plate)
+                   PrjVariant.Weight = 3100
+                   page.BTXReadSecondWeight.PerformClick()
+                   Ui.Answer = DialogResult.No
+                   page.BTXSave.PerformClick()
+                   Dim id = Receipts(plate(4)).Single.ID
+                   Dim list = Ui.Show(New UCReceipList)
+                   Dim window = list.FindForm
+                   list.RadGridView2.FilterDescriptors.Add(New FilterDescriptor("LPNumber", FilterOperator.Contains, plate(4)))
+                   list.ButtonX4.PerformClick()
+                   Dim edit = window.Controls.OfType(Of UCReceiptOperation).Single
+                   Assert.Equal(plate(1), edit.TXBLpNumber3.Text)
+                   Assert.Equal("6000", edit.TXBNetWeight.Text)
+                   edit.TXBRemark.Text = "اصلاح"
+                   edit.BTXSave.PerformClick()
+                   window.Close()
+                   Dim saved = Receipts(plate(4)).Single
+                   Assert.Equal(id, saved.ID)
+                   Assert.Equal("اصلاح", saved.ReceiptRemark)
+               End Sub)
+    End Sub
 End Class

@@ -332,4 +332,53 @@ Public Class SettingsTests
                    form.Close()
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub RemovedLogoIsStoredAsTheBlankPlaceholder()
+        Ui.Run(Sub()
+                   Program.Connect()
+                   PrjVariant.Owzan = True
+                   Dim page = Ui.Show(New UCCompanyData)
+                   page.TXBCompanyName.Text = Unique("شرکت ")
+                   page.PBXCompanyPic.Image = New Bitmap(24, 12)
+                   page.ButtonX1.PerformClick()
+                   page.BTXSave.PerformClick()
+                   Assert.Equal({Saved}, Ui.Messages)
+                   page.FindForm.Close()
+                   Dim again = Ui.Show(New UCCompanyData)
+                   Assert.Equal(New Size(100, 100), again.PBXCompanyPic.Image.Size)
+                   again.FindForm.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UsersPageShowsTheRightsBesideTheList()
+        Ui.Run(Sub()
+                   Program.Connect()
+                   Dim page = Ui.Show(New UCUser)
+                   Assert.True(page.TableLayoutPanel1.ClientRectangle.Contains(page.GroupBox1.Bounds))
+                   Assert.False(page.GroupBox1.Bounds.IntersectsWith(page.RGVWare.Bounds))
+                   page.FindForm.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UserAddedInTheSessionIsOfferedAfterSwitchUser()
+        Ui.Run(Sub()
+                   Dim name = Unique("u")
+                   Dim offered As New List(Of String)
+                   Ui.When(Function() Ui.OpenForm(Of MainForm)() IsNot Nothing,
+                           Sub()
+                               CreateUser(name, "123")
+                               Ui.OpenForm(Of MainForm)().BI_SwitchUser.RaiseClick()
+                           End Sub)
+                   Program.Start(Sub(login)
+                                     login.TXBPassword.Text = "1"
+                                     login.BTXLogin.PerformClick()
+                                     offered.AddRange(login.CBXUserName.Items.Cast(Of String))
+                                     login.BTXExit.PerformClick()
+                                 End Sub)
+                   Assert.Contains(name, offered)
+               End Sub)
+    End Sub
 End Class

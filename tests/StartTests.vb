@@ -96,4 +96,29 @@ Public Class StartTests
                    Assert.True(Ui.WaitFor(Function() Application.OpenForms.OfType(Of LoadingForm).Count = 0, 5))
                End Sub)
     End Sub
+
+    ''' <summary>The X windows on the display, as xwininfo names them.</summary>
+    Private Shared Function Windows() As String
+        Using x = Process.Start(New ProcessStartInfo("xwininfo", "-root -tree") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return x.StandardOutput.ReadToEnd
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub SecondCopyOfTheProgramIsRefused()
+        Dim exe = """" & GetType(LoadingForm).Assembly.Location & """"
+        Dim login = """ورود به نرم افزار باسکول"""
+        Dim first = Process.Start("mono", exe), second As Process = Nothing
+        Try
+            Assert.True(Ui.WaitFor(Function() Windows().Contains(login), 60), "the first copy did not reach its login")
+            second = Process.Start("mono", exe)
+            ' The refusal's message box shows (its OK button), and the second copy never reaches a login.
+            Assert.True(Ui.WaitFor(Function() Windows().Contains("""OK"""), 30), "the second copy showed no message")
+            Ui.Pump(3000)
+            Assert.Single(Text.RegularExpressions.Regex.Matches(Windows(), login))
+        Finally
+            first.Kill()
+            If second IsNot Nothing Then second.Kill()
+        End Try
+    End Sub
 End Class
