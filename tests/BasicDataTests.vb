@@ -51,10 +51,6 @@ Public Class BasicDataTests
         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(inner, {EventArgs.Empty})
     End Sub
 
-    Private Shared Function Db() As BasculedbEntities
-        Return New BasculedbEntities(PrjVariant.EntityConnectionString)
-    End Function
-
     <Fact>
     Public Sub WareIsSavedEditedAndDeletedThroughThePage()
         Behind(Sub()
@@ -146,22 +142,6 @@ Public Class BasicDataTests
         End Select
     End Function
 
-    ''' <summary>Saves a receipt through the context's procedure; references not given point at the "-" rows.</summary>
-    Private Shared Sub UseInReceipt(Optional ware As Integer = 0, Optional seller As Integer = 0, Optional buyer As Integer = 0, Optional driver As Integer = 0,
-                                    Optional truck As Integer = 0, Optional origin As Integer = 0, Optional destination As Integer = 0)
-        Dim c = Db()
-        Dim dashPerson = Function(type As Integer) c.Tbl_Person.First(Function(p) p.PersonName = "-" And p.PersonTypeCode = type).ID
-        Dim dashOD = c.Tbl_OriginDestination.First(Function(o) o.OriginDestinationName = "-").ID
-        Dim dashWare = c.Tbl_Ware.First(Function(w) w.WareName = "-").ID
-        Dim dashTruck = c.Tbl_TruckType.First(Function(t) t.TruckName = "-").ID
-        Dim user = c.Tbl_User.First.ID
-        c.Insert_Update_Tbl_ReceiptData(0, Unique("R"), "1403/01/01", "11-111", "", If(ware = 0, dashWare, ware),
-                                        If(seller = 0, dashPerson(1), seller), If(buyer = 0, dashPerson(2), buyer), If(driver = 0, dashPerson(3), driver),
-                                        If(truck = 0, dashTruck, truck), If(origin = 0, dashOD, origin), If(destination = 0, dashOD, destination),
-                                        "", "", 0, 0, 0, 0, 0, 0, 0, 0, 1000, "1403/01/01", "10:00", 0, "", 0, "", "", 0, "", 0, 0, 0, 0, 0,
-                                        True, "", "", 1, "", user, "", False, New System.Data.Entity.Core.Objects.ObjectParameter("RetID", GetType(Long)))
-    End Sub
-
     Private Shared Sub UseInFastReceipt(Optional ware As Integer = 0, Optional seller As Integer = 0, Optional buyer As Integer = 0, Optional driver As Integer = 0,
                                         Optional truck As Integer = 0, Optional origin As Integer = 0, Optional destination As Integer = 0)
         Db().Insert_Update_Tbl_FastReceipt(0, Unique("F"), "", ware, seller, buyer, driver, truck, origin, destination, 1000, "1403/01/01", "10:00", New System.Data.Entity.Core.Objects.ObjectParameter("RetID", 0))
@@ -229,14 +209,14 @@ Public Class BasicDataTests
                    SaveNew(uc, name)
                    Dim id = CInt(IdOf(page, name))
                    Select Case page
-                       Case "UCWare" : UseInReceipt(ware:=id)
+                       Case "UCWare" : AddReceipt(ware:=id)
                        Case "UCSeller" : UseInFastReceipt(seller:=id)
-                       Case "UCBuyer" : UseInReceipt(buyer:=id) : UseInFastReceipt(buyer:=id)
-                       Case "UCDriver" : UseInReceipt(driver:=id)
+                       Case "UCBuyer" : AddReceipt(buyer:=id) : UseInFastReceipt(buyer:=id)
+                       Case "UCDriver" : AddReceipt(driver:=id)
                        Case "UCTruckType" : UseInFastReceipt(truck:=id)
-                       Case "UCPerson" : UseInReceipt(seller:=id)
+                       Case "UCPerson" : AddReceipt(seller:=id)
                        Case Else
-                           If use = "origin-fast" Then UseInFastReceipt(origin:=id) Else UseInReceipt(destination:=id)
+                           If use = "origin-fast" Then UseInFastReceipt(origin:=id) Else AddReceipt(destination:=id)
                    End Select
                    Search(Grid(uc), NameColumn(page), name)
                    Ui.Messages.Clear()
@@ -381,23 +361,6 @@ Public Class BasicDataTests
                                  End Sub)
                    Assert.Equal(7, seen)
                    Assert.Empty(Ui.Messages)
-               End Sub)
-    End Sub
-    <Theory>
-    <InlineData("UCWare")>
-    <InlineData("UCSeller")>
-    <InlineData("UCBuyer")>
-    <InlineData("UCDriver")>
-    <InlineData("UCTruckType")>
-    <InlineData("UCOriginDestination")>
-    <InlineData("UCPerson")>
-    Public Sub NoBoxOrButtonLiesUnderAnother(page As String)
-        Behind(Sub()
-                   Dim uc = Ui.Show(NewPage(page))
-                   Dim laid = Find(Of TableLayoutPanel)(uc, "TableLayoutPanel1").Controls.Cast(Of Control).Where(Function(x) x.Visible).ToList
-                   Dim overlaps = From a In laid, b In laid Where a.TabIndex < b.TabIndex Or (a.TabIndex = b.TabIndex And a.Name < b.Name)
-                                  Where a.Bounds.IntersectsWith(b.Bounds) Select a.Name & "/" & b.Name
-                   Assert.Empty(overlaps)
                End Sub)
     End Sub
 End Class

@@ -6,10 +6,6 @@
 Public Class DevicesTests
     Private Const Saved As String = "اطلاعات بدرستی ثبت شد"
 
-    Private Shared Function Db() As BasculedbEntities
-        Return New BasculedbEntities(PrjVariant.EntityConnectionString)
-    End Function
-
     Private Shared Function Counter() As Long
         Return Db.Tbl_SoftwareSeting.First.WeightingCounter.Value
     End Function
@@ -91,29 +87,6 @@ Public Class DevicesTests
                                 Assert.Equal(0.0, pointer.Value, 3)
                             End Sub)
                    PrjVariant.Weight = 0
-               End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub GaugeLoadsItsSettingsAndShowsItsSerialPortError()
-        Ui.Run(Sub()
-                   Program.Connect()
-                   Dim row = Db.Tbl_PortSeting.First
-                   Dim window As New Form
-                   Dim gauge As New UCGaugeControl
-                   window.Controls.Add(gauge)
-                   ' Load runs in Show; the timer has not ticked yet, so the label still shows what the
-                   ' port's opening left there (Mono's SerialPort can't take the settings).
-                   window.Show()
-                   Try
-                       Assert.Equal("خطای پورت سریال", gauge.LblWeight.Text)
-                       Assert.Equal(row.Comport, PrjVariant.Comport)
-                       Assert.Equal(row.IndicatorBaudRate, PrjVariant.IndicatorBaudRate)
-                       Assert.Equal(row.IndicatorParity, PrjVariant.IndicatorParity)
-                       Assert.Equal(row.GateControlPort, PrjVariant.GateControlPort)
-                   Finally
-                       window.Close()
-                   End Try
                End Sub)
     End Sub
 

@@ -1,5 +1,3 @@
-Imports System.Data.Entity.Core.Objects
-
 ''' <summary>
 ''' The fast-receipt, first-weighing list, report, financial and ware-evaluation-group pages, behind
 ''' the licence (Owzan and the Geplan plan set here, as only tests may).
@@ -24,30 +22,9 @@ Public Class PagesTests
         PrjVariant.UserEditFinancial = False
     End Sub
 
-    Private Shared Function Db() As BasculedbEntities
-        Return New BasculedbEntities(PrjVariant.EntityConnectionString)
-    End Function
-
     ''' <summary>Two random digits, for plates and codes no other test uses.</summary>
     Private Shared Function Digits(n As Integer) As String
         Return Rnd.Next(CInt(10 ^ (n - 1)), CInt(10 ^ n)).ToString()
-    End Function
-
-    ''' <summary>Adds a receipt through the context's stored procedure; returns its ID.</summary>
-    Private Shared Function AddReceipt(receiptDate As String, plate As String, import As Boolean, finalWeight As Long,
-                                       finalPrice As Long, tariff As Long, Optional status As Integer = 1) As Long
-        Dim c = Db()
-        Dim ware = c.Tbl_Ware.Min(Function(x) x.ID)
-        Dim person = c.Tbl_Person.Min(Function(x) x.ID)
-        Dim truck = c.Tbl_TruckType.Min(Function(x) x.ID)
-        Dim place = c.Tbl_OriginDestination.Min(Function(x) x.ID)
-        Dim user = c.Tbl_User.Min(Function(x) x.ID)
-        Dim ret As New ObjectParameter("RetID", 0)
-        c.Insert_Update_Tbl_ReceiptData(0, "R" & Digits(6), receiptDate, plate, "", ware, person, person, person, truck, place, place,
-                                        "", "", 0, 0, 0, 0, 0, 0, 0, 0, finalWeight, receiptDate, "10:00:00", tariff, "",
-                                        0, "", "", 0, "", tariff, finalWeight, finalWeight, finalPrice, finalPrice,
-                                        import, "", "", status, "", CInt(user), "", False, ret)
-        Return CLng(ret.Value)
     End Function
 
     Private Shared Function Plate() As String
@@ -89,10 +66,10 @@ Public Class PagesTests
         Ui.Run(Sub()
                    ' A year of its own, so no other test's receipts fall in the range.
                    Dim year = "13" & Digits(2) & "/02/"
-                   AddReceipt(year & "10", Plate(), True, 1000, 5000, 100)
-                   AddReceipt(year & "11", Plate(), True, 2000, 7000, 200)
-                   AddReceipt(year & "12", Plate(), False, 500, 1500, 50)
-                   AddReceipt(year & "13", Plate(), True, 9999, 9999, 999)
+                   AddReceipt(Plate(), year & "10", True, 1000, 5000, 100)
+                   AddReceipt(Plate(), year & "11", True, 2000, 7000, 200)
+                   AddReceipt(Plate(), year & "12", False, 500, 1500, 50)
+                   AddReceipt(Plate(), year & "13", True, 9999, 9999, 999)
                    PrjVariant.UserEditFinancial = True
                    Dim page = Ui.Show(New UCFinancial)
                    page.MTBStart.Text = year & "10"
@@ -126,7 +103,7 @@ Public Class PagesTests
     Public Sub ReportPageListsFiltersAndDeletesReceiptsOnlyWithTheRight()
         Ui.Run(Sub()
                    Dim lp = Plate()
-                   Dim id = AddReceipt("1399/01/01", lp, True, 100, 100, 10)
+                   Dim id = AddReceipt(lp, "1399/01/01", True, 100, 100, 10)
                    Dim page = Ui.Show(New UCReceipList)
                    Dim grid = page.RadGridView2
                    Dim all = grid.ChildRows.Count
@@ -227,9 +204,9 @@ Public Class PagesTests
     Public Sub FirstWeightingListHandsTheChosenReceiptBack()
         Ui.Run(Sub()
                    Dim lp = Plate()
-                   Dim older = AddReceipt("1399/01/01", lp, True, 0, 0, 0, 0)
-                   Dim newer = AddReceipt("1399/01/01", lp, True, 0, 0, 0, 0)
-                   AddReceipt("1399/01/01", lp, True, 0, 0, 0, 1)
+                   Dim older = AddReceipt(lp, "1399/01/01", True, 0, 0, 0, 0)
+                   Dim newer = AddReceipt(lp, "1399/01/01", True, 0, 0, 0, 0)
+                   AddReceipt(lp, "1399/01/01", True, 0, 0, 0, 1)
                    PrjVariant.UniqeCodeSign = False
                    PrjVariant.Pelak = lp
                    PrjVariant.USerControlName = "UCFirstWeightingList"

@@ -30,4 +30,30 @@ Public Module Program
         Start(Sub(login) login.BTXExit.PerformClick())
         Assert.True(PrjVariant.SqlConnOK, PrjVariant.LockResultTxt)
     End Sub
+
+    ''' <summary>A fresh context on the start-up's connection, so each read sees what was saved since.</summary>
+    Public Function Db() As BasculedbEntities
+        Return New BasculedbEntities(PrjVariant.EntityConnectionString)
+    End Function
+
+    ''' <summary>
+    ''' Adds a receipt through the context's stored procedure, as the receipt page saves one; references not
+    ''' given point at the "-" rows. Returns its ID.
+    ''' </summary>
+    Public Function AddReceipt(Optional plate As String = "11-111- ب -11", Optional receiptDate As String = "1403/01/01", Optional import As Boolean = True,
+                               Optional finalWeight As Long = 1000, Optional finalPrice As Long = 0, Optional tariff As Long = 0, Optional status As Integer = 1,
+                               Optional ware As Integer = 0, Optional seller As Integer = 0, Optional buyer As Integer = 0, Optional driver As Integer = 0,
+                               Optional truck As Integer = 0, Optional origin As Integer = 0, Optional destination As Integer = 0) As Long
+        Dim c = Db()
+        Dim person = Function(id As Integer, type As Integer) If(id <> 0, id, c.Tbl_Person.First(Function(p) p.PersonName = "-" And p.PersonTypeCode = type).ID)
+        Dim place = Function(id As Integer) If(id <> 0, id, c.Tbl_OriginDestination.First(Function(o) o.OriginDestinationName = "-").ID)
+        If ware = 0 Then ware = c.Tbl_Ware.First(Function(w) w.WareName = "-").ID
+        If truck = 0 Then truck = c.Tbl_TruckType.First(Function(t) t.TruckName = "-").ID
+        Dim ret As New System.Data.Entity.Core.Objects.ObjectParameter("RetID", 0)
+        c.Insert_Update_Tbl_ReceiptData(0, "R" & Guid.NewGuid.ToString("N").Substring(0, 10), receiptDate, plate, "", ware, person(seller, 1), person(buyer, 2), person(driver, 3),
+                                        truck, place(origin), place(destination), "", "", 0, 0, 0, 0, 0, 0, 0, 0, finalWeight, receiptDate, "10:00:00", tariff, "",
+                                        0, "", "", 0, "", tariff, finalWeight, finalWeight, finalPrice, finalPrice,
+                                        import, "", "", status, "", c.Tbl_User.First.ID, "", False, ret)
+        Return CLng(ret.Value)
+    End Function
 End Module

@@ -10,7 +10,7 @@ Public Class ReceiptTests
 
     ''' <summary>Parts of a plate no receipt or fast receipt uses: right pair, three digits, letter, left pair, LPNumber.</summary>
     Friend Shared Function NewPlate() As String()
-        Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
+        Dim db = Program.Db()
         Do
             Dim p = {Rnd.Next(10, 100).ToString, Rnd.Next(100, 1000).ToString, "ب", Rnd.Next(10, 100).ToString}
             Dim lp = p(0) & "-" & p(1) & "- " & p(2) & " -" & p(3)
@@ -64,7 +64,7 @@ Public Class ReceiptTests
     End Sub
 
     Private Shared Function Receipts(lp As String) As List(Of Tbl_ReceiptData)
-        Return New BasculedbEntities(PrjVariant.EntityConnectionString).Tbl_ReceiptData.Where(Function(x) x.LPNumber = lp).ToList
+        Return Db().Tbl_ReceiptData.Where(Function(x) x.LPNumber = lp).ToList
     End Function
 
     <Fact>
@@ -193,7 +193,7 @@ Public Class ReceiptTests
     Public Sub FastReceiptFillsTheNewReceipt()
         OnPage(Sub(page)
                    Dim plate = NewPlate()
-                   Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
+                   Dim db = Program.Db()
                    Dim ret As New ObjectParameter("RetID", 0)
                    db.Insert_Update_Tbl_Ware(0, "کالا " & plate(4), 700, "", "", ret)
                    Dim ware = CInt(ret.Value)
@@ -235,7 +235,7 @@ Public Class ReceiptTests
                            End Sub)
                    page.BTXAddWare.PerformClick()
                    Assert.True(PrjVariant.EnterBasicDataFromReceiptFormSign)
-                   Dim id = New BasculedbEntities(PrjVariant.EntityConnectionString).Tbl_Ware.Single(Function(x) x.WareName = name).ID
+                   Dim id = Db().Tbl_Ware.Single(Function(x) x.WareName = name).ID
                    Assert.Equal(id, page.CBXWare.SelectedValue)
                    Assert.Equal(name, page.CBXWare.Text)
                    Assert.Equal(id.ToString, page.TXBIDWare.Text)

@@ -42,10 +42,6 @@ Public Class SettingsTests
         Assert.True(seen, "the main window did not open for " & name)
     End Sub
 
-    Private Shared Function Db() As BasculedbEntities
-        Return New BasculedbEntities(PrjVariant.EntityConnectionString)
-    End Function
-
     Private Shared Function Unique(prefix As String) As String
         Return prefix & Guid.NewGuid.ToString("N").Substring(0, 8)
     End Function

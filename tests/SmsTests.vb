@@ -61,10 +61,6 @@ Public Class SmsTests
         PrjVariant.UserEditSMS = True
     End Sub
 
-    Private Shared Function Db() As BasculedbEntities
-        Return New BasculedbEntities(PrjVariant.EntityConnectionString)
-    End Function
-
     Private Shared Function NewPerson(name As String, mobile As String, smsEn As Boolean, typeCode As Integer) As Integer
         Dim output As New Data.Entity.Core.Objects.ObjectParameter("RetID", 0)
         Db().Insert_Update_Tbl_Person(0, name, "", mobile, "", smsEn, typeCode, "", output)
