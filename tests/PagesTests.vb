@@ -1,5 +1,5 @@
 ''' <summary>
-''' The fast-receipt, first-weighing list, report, financial and ware-evaluation-group pages, behind
+''' The fast-receipt, report, financial and ware-evaluation-group pages and the About page, behind
 ''' the licence (Owzan and the Geplan plan set here, as only tests may).
 ''' </summary>
 Public Class PagesTests
@@ -170,7 +170,7 @@ Public Class PagesTests
     End Sub
 
     <Fact>
-    Public Sub PagesOpenFromTheRibbonAndTheReportPageOpensTheReceiptPage()
+    Public Sub PagesAndAboutOpenFromTheRibbonAndTheReportPageOpensTheReceiptPage()
         Ui.Run(Sub()
                    Dim opened As New List(Of Type)
                    Ui.When(Function() Ui.OpenForm(Of MainForm)() IsNot Nothing,
@@ -181,11 +181,13 @@ Public Class PagesTests
                                Ui.Pump(600)
                                PrjVariant.Owzan = True
                                PrjVariant.SoftPlan = "Geplan"
-                               For Each item In {main.BI_Report, main.ButtonItem10, main.BI_Financial, main.ButtonItem9}
+                               For Each item In {main.BI_Report, main.ButtonItem10, main.BI_Financial, main.ButtonItem9, main.ButtonItem7}
                                    item.RaiseClick()
                                    Ui.Pump(50)
                                    opened.Add(main.PanelMain.Controls(0).GetType)
                                Next
+                               ' The About page, last, names the program and its version.
+                               Assert.StartsWith("نرم افزار باسکول" & Environment.NewLine & "نسخه ", CType(main.PanelMain.Controls(0), UCAbout).LBLAbout.Text)
                                main.BI_Report.RaiseClick()
                                CType(main.PanelMain.Controls(0), UCReceipList).ButtonX5.PerformClick()
                                Ui.Pump(50)
@@ -196,41 +198,7 @@ Public Class PagesTests
                                      login.TXBPassword.Text = "1"
                                      login.BTXLogin.PerformClick()
                                  End Sub)
-                   Assert.Equal({GetType(UCReceipList), GetType(UCFastReceipt), GetType(UCFinancial), GetType(UCWareEvaluationGroup), GetType(UCReceiptOperation)}, opened)
-               End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub FirstWeightingListHandsTheChosenReceiptBack()
-        Ui.Run(Sub()
-                   Dim lp = Plate()
-                   Dim older = AddReceipt(lp, "1399/01/01", True, 0, 0, 0, 0)
-                   Dim newer = AddReceipt(lp, "1399/01/01", True, 0, 0, 0, 0)
-                   AddReceipt(lp, "1399/01/01", True, 0, 0, 0, 1)
-                   PrjVariant.UniqeCodeSign = False
-                   PrjVariant.Pelak = lp
-                   PrjVariant.USerControlName = "UCFirstWeightingList"
-                   Dim shown As Integer = 0
-                   Dim pick = Sub(choose As Action(Of UCFirstWeightingList))
-                                  Ui.When(Function() Ui.OpenForm(Of auxiliaryForm)() IsNot Nothing,
-                                          Sub()
-                                              Dim list = CType(Ui.OpenForm(Of auxiliaryForm)().PanelMain.Controls(0), UCFirstWeightingList)
-                                              shown = list.RGVReceipt.ChildRows.Count
-                                              choose(list)
-                                          End Sub)
-                                  PrjVariant.UCCancel = False
-                                  BelneNix.My.MyProject.Forms.auxiliaryForm.ShowDialog()
-                              End Sub
-                   pick(Sub(list)
-                            list.BSReceipt.Position = 1
-                            list.BTXSave.PerformClick()
-                        End Sub)
-                   Assert.Equal(2, shown)
-                   Assert.Equal(older, PrjVariant.SearchedID)
-                   Assert.False(PrjVariant.UCCancel)
-
-                   pick(Sub(list) list.BTXExit.PerformClick())
-                   Assert.True(PrjVariant.UCCancel)
+                   Assert.Equal({GetType(UCReceipList), GetType(UCFastReceipt), GetType(UCFinancial), GetType(UCWareEvaluationGroup), GetType(UCAbout), GetType(UCReceiptOperation)}, opened)
                End Sub)
     End Sub
 End Class

@@ -3,7 +3,8 @@ Imports Telerik.WinControls.UI
 
 ''' <summary>
 ''' The receipt page (UCReceiptOperation) behind the licence: weighing in and out with the indicator's
-''' weight, its refusals, delete, fast receipts, the receipt search and the add-basic-data buttons.
+''' weight, the money fields, its refusals, delete, fast receipts, the receipt search, the unique-code
+''' search, the first-weighing list and the add-basic-data buttons.
 ''' </summary>
 Public Class ReceiptTests
     Private Shared ReadOnly Rnd As New Random()
@@ -259,6 +260,129 @@ Public Class ReceiptTests
                    Assert.Equal("6400", page.TXBFirstWeight.Text)
                    Assert.Equal(plate(1), page.TXBLpNumber3.Text)
                    Assert.Equal(Receipts(plate(4)).Single.ReceiptNumber, page.TXBReceiptNumber.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CompletedReceiptSavesItsMoneyFieldsFromThePriceAndPercentages()
+        OnPage(Sub(page)
+                   Dim plate = NewPlate()
+                   FirstWeighing(page, plate, 12340)
+                   EnterPlate(page, plate)
+                   PrjVariant.Weight = 4560
+                   page.BTXReadSecondWeight.PerformClick()
+                   page.TXBWarePrice.Text = "700"
+                   page.TXBTax.Text = "9"
+                   page.TXBDiscount.Text = "5"
+                   page.TXBWeightDrop.Text = "2"
+                   Ui.Answer = DialogResult.No
+                   page.BTXSave.PerformClick()
+                   ' Net 7780 kg: the 2 % drop (155.6 kg) is kept as 156 kg; tax and discount are taken on the net
+                   ' weight before the drop, the net price on the weight after it.
+                   Dim saved = Receipts(plate(4)).Single
+                   Assert.Equal(156L, saved.WeightDrop)
+                   Assert.Equal(7624L, saved.FinalWeight)
+                   Assert.Equal(5336800L, saved.NetPrice)
+                   Assert.Equal(490140L, saved.Tax)
+                   Assert.Equal(272300L, saved.Discount)
+                   Assert.Equal(5336800L - 272300L + 490140L, saved.FinalPrice)
+                   Assert.Equal({700L, 9, 5, 2}, {saved.WarePrice, saved.TaxPercent, saved.DiscountPercent, saved.WeightDropPercent})
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UniqueCodeFindsTheOpenReceiptWithoutItsPlate()
+        OnPage(Sub(page)
+                   Dim plate = NewPlate()
+                   Dim code = Guid.NewGuid.ToString("N").Substring(0, 12)
+                   EnterPlate(page, plate)
+                   page.TXBUniqeCode.Text = code
+                   PrjVariant.Weight = 11000
+                   page.BTXReadFirstWeight.PerformClick()
+                   Ui.Answer = DialogResult.No
+                   page.BTXSave.PerformClick()
+                   ' Back at the look-up, with the plate boxes empty: the code alone loads the receipt and its plate.
+                   page.TXBUniqeCode.Text = code
+                   page.BTXUniqeSearch.PerformClick()
+                   Assert.True(page.BTXDelete.Enabled)
+                   Assert.Equal({plate(0), plate(1), plate(2), plate(3)}, {page.TXBLpnumber2Right.Text, page.TXBLpNumber3.Text, page.CBXLpLetter.Text, page.TXBLpNumber2left.Text})
+                   Assert.Equal("11000", page.TXBFirstWeight.Text)
+                   PrjVariant.Weight = 3000
+                   page.BTXReadSecondWeight.PerformClick()
+                   page.BTXSave.PerformClick()
+                   Dim saved = Receipts(plate(4)).Single
+                   Assert.Equal(code, saved.UniqeCode)
+                   Assert.Equal(8000L, saved.NetWeight)
+                   Assert.Equal(1, saved.ReceiptStatusCode)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TwoOpenReceiptsOfAPlateAreListedAndThePickedOneIsLoaded()
+        OnPage(Sub(page)
+                   Dim plate = NewPlate()
+                   AddReceipt(plate(4))
+                   FirstWeighing(page, plate, 5000)
+                   ' The plate's open receipt is found; New starts a second one for the same plate.
+                   EnterPlate(page, plate)
+                   page.BTXNewReceipt.PerformClick()
+                   PrjVariant.Weight = 6000
+                   page.BTXReadFirstWeight.PerformClick()
+                   Ui.Answer = DialogResult.No
+                   page.BTXSave.PerformClick()
+                   Dim listed = 0
+                   Dim fromList = Sub(choose As Action(Of UCFirstWeightingList))
+                                      Ui.When(Function() Ui.OpenForm(Of auxiliaryForm)() IsNot Nothing,
+                                              Sub()
+                                                  Dim list = Ui.OpenForm(Of auxiliaryForm)().PanelMain.Controls.OfType(Of UCFirstWeightingList).Single
+                                                  listed = list.RGVReceipt.ChildRows.Count
+                                                  choose(list)
+                                              End Sub)
+                                      EnterPlate(page, plate)
+                                  End Sub
+                   ' Only the two open receipts are listed; leaving the list starts a new receipt.
+                   fromList(Sub(list) list.BTXExit.PerformClick())
+                   Assert.Equal(2, listed)
+                   Assert.False(page.BTXDelete.Enabled)
+                   Assert.Equal("0", page.TXBFirstWeight.Text)
+                   page.BTXCancel.PerformClick()
+                   ' The list is newest first: the second row is the older receipt, loaded and completed.
+                   fromList(Sub(list)
+                                list.BSReceipt.Position = 1
+                                list.BTXSave.PerformClick()
+                            End Sub)
+                   Assert.True(page.BTXDelete.Enabled)
+                   Assert.Equal("5000", page.TXBFirstWeight.Text)
+                   PrjVariant.Weight = 1000
+                   page.BTXReadSecondWeight.PerformClick()
+                   page.BTXSave.PerformClick()
+                   Assert.Equal({1, 1, 0}, Receipts(plate(4)).OrderBy(Function(r) r.ID).Select(Function(r) r.ReceiptStatusCode))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DuplicateReceiptNumberIsRefusedAndTheNextNumberIsProposed()
+        OnPage(Sub(page)
+                   Dim taken = NewPlate()
+                   FirstWeighing(page, taken, 7000)
+                   Dim number = Receipts(taken(4)).Single.ReceiptNumber
+                   Dim plate = NewPlate()
+                   EnterPlate(page, plate)
+                   page.TXBReceiptNumber.Text = number
+                   PrjVariant.Weight = 7100
+                   page.BTXReadFirstWeight.PerformClick()
+                   Assert.False(page.BTXNewReceiptNumber.Visible)
+                   Ui.Messages.Clear()
+                   page.BTXSave.PerformClick()
+                   Assert.Equal("شماره قبض وارد شده تکراری است", page.ErrorMessage.GetError(page.TXBReceiptNumber))
+                   Assert.Empty(Ui.Messages)
+                   Assert.Empty(Receipts(plate(4)))
+                   Assert.True(page.BTXNewReceiptNumber.Visible)
+                   page.BTXNewReceiptNumber.PerformClick()
+                   Assert.Equal(CStr(CLng(number) + 1), page.TXBReceiptNumber.Text)
+                   Ui.Answer = DialogResult.No
+                   page.BTXSave.PerformClick()
+                   Assert.Equal(CStr(CLng(number) + 1), Receipts(plate(4)).Single.ReceiptNumber)
                End Sub)
     End Sub
 End Class
