@@ -82,7 +82,7 @@ Public Class StartTests
     Public Sub ExitOffersTheBackupAndClosesTheProgram()
         Ui.Run(Sub()
                    Program.Connect()
-                   Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
+                   Dim db = Program.Db()
                    db.Update_Backup_Tbl_SoftwareSeting(1, "/tmp", 0, True, New ObjectParameter("RetID", 0))
                    Try
                        Assert.False(LogInAsAdministrator(Sub(main)
