@@ -97,28 +97,39 @@ Public Class StartTests
                End Sub)
     End Sub
 
-    ''' <summary>The X windows on the display, as xwininfo names them.</summary>
-    Private Shared Function Windows() As String
-        Using x = Process.Start(New ProcessStartInfo("xwininfo", "-root -tree") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Return x.StandardOutput.ReadToEnd
-        End Using
+    ''' <summary>
+    ''' The X windows on the display, as xwininfo names them, once the given name shows or the seconds
+    ''' have passed. Asked once a second: the program's one-copy check fails on a process that ends
+    ''' while it reads the process list.
+    ''' </summary>
+    Private Shared Function Windows(Optional awaited As String = "", Optional seconds As Integer = 0) As String
+        For i = 0 To seconds
+            Threading.Thread.Sleep(If(i = 0, 0, 1000))
+            Using x = Process.Start(New ProcessStartInfo("xwininfo", "-root -tree") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Windows = x.StandardOutput.ReadToEnd
+                x.WaitForExit()
+            End Using
+            If Windows.Contains(awaited) Then Exit For
+        Next
     End Function
 
     <Fact>
     Public Sub SecondCopyOfTheProgramIsRefused()
         Dim exe = """" & GetType(LoadingForm).Assembly.Location & """"
         Dim login = """ورود به نرم افزار باسکول"""
-        Dim first = Process.Start("mono", exe), second As Process = Nothing
+        Dim copies As New List(Of Process) From {Process.Start("mono", exe)}
         Try
-            Assert.True(Ui.WaitFor(Function() Windows().Contains(login), 60), "the first copy did not reach its login")
-            second = Process.Start("mono", exe)
+            Assert.Contains(login, Windows(login, 60))
+            copies.Add(Process.Start("mono", exe))
             ' The refusal's message box shows (its OK button), and the second copy never reaches a login.
-            Assert.True(Ui.WaitFor(Function() Windows().Contains("""OK"""), 30), "the second copy showed no message")
-            Ui.Pump(3000)
+            Assert.Contains("""OK""", Windows("""OK""", 30))
+            Threading.Thread.Sleep(3000)
             Assert.Single(Text.RegularExpressions.Regex.Matches(Windows(), login))
         Finally
-            first.Kill()
-            If second IsNot Nothing Then second.Kill()
+            For Each copy In copies
+                If Not copy.HasExited Then copy.Kill()
+                copy.WaitForExit()
+            Next
         End Try
     End Sub
 End Class
