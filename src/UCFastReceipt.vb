@@ -44,43 +44,43 @@ Public Class UCFastReceipt
         CBXWare.DisplayMember = "WareName"
         CBXWare.ValueMember = "ID"
         Lst = db.Tbl_Ware.OrderBy(Function(y) y.WareName).ToList
-        BSWare.DataSource = Lst
+        CBXWare.DataSource = Lst
 
         'Seller
         CBXSeller.DisplayMember = "PersonName"
         CBXSeller.ValueMember = "ID"
         ' Person type 1 is listed as seller, 2 as buyer and 3 as driver.
         Lst4 = db.Tbl_Person.Where(Function(x) x.PersonTypeCode = 1).OrderBy(Function(y) y.PersonName).ToList
-        BSSeller.DataSource = Lst4
+        CBXSeller.DataSource = Lst4
         'Buyer
         CBXBuyer.DisplayMember = "PersonName"
         CBXBuyer.ValueMember = "ID"
         Lst4 = db.Tbl_Person.Where(Function(x) x.PersonTypeCode = 2).OrderBy(Function(y) y.PersonName).ToList
-        BSBuyer.DataSource = Lst4
+        CBXBuyer.DataSource = Lst4
 
         'Driver
         CBXDriver.DisplayMember = "PersonName"
         CBXDriver.ValueMember = "ID"
         Lst4 = db.Tbl_Person.Where(Function(x) x.PersonTypeCode = 3).OrderBy(Function(y) y.PersonName).ToList
-        BSDriver.DataSource = Lst4
+        CBXDriver.DataSource = Lst4
 
 
         CBXTruckType.DisplayMember = "TruckName"
         CBXTruckType.ValueMember = "ID"
         Lst2 = db.Tbl_TruckType.OrderBy(Function(y) y.TruckName).ToList
-        BSTruckType.DataSource = Lst2
+        CBXTruckType.DataSource = Lst2
 
         CBXOrigin.DisplayMember = "OriginDestinationName"
         CBXOrigin.ValueMember = "ID"
         Lst3 = db.Tbl_OriginDestination.OrderBy(Function(y) y.OriginDestinationName).ToList
-        BSOrigin.DataSource = Lst3
+        CBXOrigin.DataSource = Lst3
 
         CBXDestination.DisplayMember = "OriginDestinationName"
         CBXDestination.ValueMember = "ID"
         ' Origin and destination each get their own list and binding source, so choosing one does
         ' not move the other.
         Lst3 = db.Tbl_OriginDestination.OrderBy(Function(y) y.OriginDestinationName).ToList
-        BSDestination.DataSource = Lst3
+        CBXDestination.DataSource = Lst3
     End Sub
     Private Sub BTXNew_Click(sender As System.Object, e As System.EventArgs) Handles BTXNew.Click
         ActionObject("New")

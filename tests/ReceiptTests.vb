@@ -220,6 +220,68 @@ Public Class ReceiptTests
     End Sub
 
     <Fact>
+    Public Sub FastReceiptPageOpenedAfterTheReceiptPageTakesThePlateLetterAndSevenListsThatTheReceiptPageFillsBack()
+        Ui.Run(Sub()
+                   Program.Connect()
+                   Dim plate = NewPlate()
+                   Dim lp = plate(4)
+                   Dim ids As Integer?() = Nothing
+                   Ui.When(Function() Ui.OpenForm(Of MainForm)() IsNot Nothing,
+                           Sub()
+                               Dim main = Ui.OpenForm(Of MainForm)()
+                               Try
+                                   Assert.True(Ui.WaitFor(Function() main.PanelMain.Controls.OfType(Of UCPictureBoxMain).Any))
+                                   PrjVariant.Owzan = True
+                                   PrjVariant.SoftPlan = "Geplan"
+                                   main.BI_Receipt.RaiseClick()
+                                   main.ButtonItem10.RaiseClick()
+                                   Ui.Pump(100)
+                                   Dim fast = CType(main.PanelMain.Controls(0), UCFastReceipt)
+                                   ' As with the mouse: into the list, then one of its items.
+                                   Dim pick = Sub(box As ComboBox, index As Integer)
+                                                  box.Focus()
+                                                  Ui.Pump(50)
+                                                  box.SelectedIndex = index
+                                              End Sub
+                                   fast.BTXNew.PerformClick()
+                                   fast.TXBLpNumber2left.Text = plate(3)
+                                   Dim letter = fast.CBXLpLetter
+                                   Assert.Same(letter, fast.TableLayoutPanel1.GetChildAtPoint(New Point(letter.Left + letter.Width \ 2, letter.Top + letter.Height \ 2)))
+                                   pick(letter, letter.Items.IndexOf(plate(2)))
+                                   fast.TXBLpNumber3.Text = plate(1)
+                                   fast.TXBLpnumber2Right.Text = plate(0)
+                                   Dim lists = {fast.CBXWare, fast.CBXSeller, fast.CBXBuyer, fast.CBXDriver, fast.CBXTruckType, fast.CBXOrigin, fast.CBXDestination}
+                                   For Each box In lists
+                                       Assert.NotEmpty(box.Items)
+                                       pick(box, box.Items.Count - 1)
+                                   Next
+                                   ids = lists.Select(Function(b) CType(b.SelectedValue, Integer?)).ToArray
+                                   PrjVariant.Weight = 18200
+                                   fast.BTXReadWeight.PerformClick()
+                                   fast.BTXSave.PerformClick()
+                                   Assert.Equal({"اطلاعات بدرستی ثبت شد"}, Ui.Messages)
+                                   Dim saved = New BasculedbEntities(PrjVariant.EntityConnectionString).Tbl_FastReceipt.Single(Function(x) x.LPNumber = lp)
+                                   Assert.Equal(ids, {saved.IDWare, saved.IDSeller, saved.IDBuyer, saved.IDDriver, saved.IDTruckType, saved.IDOrigin, saved.IDDestination})
+                                   main.BI_Receipt.RaiseClick()
+                                   Dim page = CType(main.PanelMain.Controls(0), UCReceiptOperation)
+                                   EnterPlate(page, plate)
+                                   page.BTXFastReceipt.PerformClick()
+                                   Assert.Equal(ids, {page.CBXWare, page.CBXSeller, page.CBXBuyer, page.CBXDriver, page.CBXTruckType, page.CBXOrigin, page.CBXDestination}.Select(Function(b) CType(b.SelectedValue, Integer?)))
+                               Finally
+                                   PrjVariant.Owzan = False
+                                   PrjVariant.SoftPlan = Nothing
+                                   main.Close()
+                               End Try
+                           End Sub)
+                   Program.Start(Sub(login)
+                                     login.TXBPassword.Text = "1"
+                                     login.BTXLogin.PerformClick()
+                                 End Sub)
+                   Assert.NotNull(ids)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AddWareHandsTheSavedWareBackToTheList()
         OnPage(Sub(page)
                    Dim plate = NewPlate()
