@@ -77,7 +77,7 @@ Public Class UCFastReceipt
 
         CBXDestination.DisplayMember = "OriginDestinationName"
         CBXDestination.ValueMember = "ID"
-        ' Origin and destination each get their own list and binding source, so choosing one does
+        ' Origin and destination each get their own list, so choosing one does
         ' not move the other.
         Lst3 = db.Tbl_OriginDestination.OrderBy(Function(y) y.OriginDestinationName).ToList
         CBXDestination.DataSource = Lst3

@@ -261,7 +261,7 @@ Public Class ReceiptTests
                                    fast.BTXReadWeight.PerformClick()
                                    fast.BTXSave.PerformClick()
                                    Assert.Equal({"اطلاعات بدرستی ثبت شد"}, Ui.Messages)
-                                   Dim saved = New BasculedbEntities(PrjVariant.EntityConnectionString).Tbl_FastReceipt.Single(Function(x) x.LPNumber = lp)
+                                   Dim saved = Db().Tbl_FastReceipt.Single(Function(x) x.LPNumber = lp)
                                    Assert.Equal(ids, {saved.IDWare, saved.IDSeller, saved.IDBuyer, saved.IDDriver, saved.IDTruckType, saved.IDOrigin, saved.IDDestination})
                                    main.BI_Receipt.RaiseClick()
                                    Dim page = CType(main.PanelMain.Controls(0), UCReceiptOperation)
