@@ -59,6 +59,7 @@ Public Class SmsTests
         PrjVariant.SoftPlan = "Geplan"
         PrjVariant.UserEditSeting = True
         PrjVariant.UserEditSMS = True
+        PrjVariant.CurUserID = 1
     End Sub
 
     Private Shared Function NewPerson(name As String, mobile As String, smsEn As Boolean, typeCode As Integer) As Integer
