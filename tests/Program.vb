@@ -31,6 +31,28 @@ Public Module Program
         Assert.True(PrjVariant.SqlConnOK, PrjVariant.LockResultTxt)
     End Sub
 
+    ''' <summary>Starts the program, logs in and runs inMain in the main window, then closes it.</summary>
+    Public Sub LoginAs(name As String, pass As String, inMain As Action(Of MainForm))
+        Dim seen = False
+        Ui.When(Function() Ui.OpenForm(Of MainForm)() IsNot Nothing,
+                Sub()
+                    Dim main = Ui.OpenForm(Of MainForm)()
+                    seen = True
+                    Ui.Pump(100)
+                    Try
+                        inMain(main)
+                    Finally
+                        main.Close()
+                    End Try
+                End Sub)
+        Program.Start(Sub(login)
+                          login.CBXUserName.SelectedItem = name
+                          login.TXBPassword.Text = pass
+                          login.BTXLogin.PerformClick()
+                      End Sub)
+        Assert.True(seen, "the main window did not open for " & name)
+    End Sub
+
     ''' <summary>A fresh context on the start-up's connection, so each read sees what was saved since.</summary>
     Public Function Db() As BasculedbEntities
         Return New BasculedbEntities(PrjVariant.EntityConnectionString)

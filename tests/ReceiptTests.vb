@@ -64,6 +64,13 @@ Public Class ReceiptTests
         Ui.Answer = DialogResult.Yes
     End Sub
 
+    ''' <summary>Finds the plate's open receipt again and reads the second weight.</summary>
+    Private Shared Sub SecondWeighing(page As UCReceiptOperation, plate As String(), weight As Single)
+        EnterPlate(page, plate)
+        PrjVariant.Weight = weight
+        page.BTXReadSecondWeight.PerformClick()
+    End Sub
+
     Private Shared Function Receipts(lp As String) As List(Of Tbl_ReceiptData)
         Return Db().Tbl_ReceiptData.Where(Function(x) x.LPNumber = lp).ToList
     End Function
@@ -227,9 +234,8 @@ Public Class ReceiptTests
                    Dim plate = NewPlate()
                    Dim lp = plate(4)
                    Dim ids As Integer?() = Nothing
-                   Ui.When(Function() Ui.OpenForm(Of MainForm)() IsNot Nothing,
-                           Sub()
-                               Dim main = Ui.OpenForm(Of MainForm)()
+                   LoginAs("مدیر سیستم", "1",
+                           Sub(main)
                                Try
                                    Assert.True(Ui.WaitFor(Function() main.PanelMain.Controls.OfType(Of UCPictureBoxMain).Any))
                                    PrjVariant.Owzan = True
@@ -271,13 +277,8 @@ Public Class ReceiptTests
                                Finally
                                    PrjVariant.Owzan = False
                                    PrjVariant.SoftPlan = Nothing
-                                   main.Close()
                                End Try
                            End Sub)
-                   Program.Start(Sub(login)
-                                     login.TXBPassword.Text = "1"
-                                     login.BTXLogin.PerformClick()
-                                 End Sub)
                    Assert.NotNull(ids)
                End Sub)
     End Sub
@@ -366,9 +367,7 @@ Public Class ReceiptTests
         OnPage(Sub(page)
                    Dim plate = NewPlate()
                    FirstWeighing(page, plate, 9100)
-                   EnterPlate(page, plate)
-                   PrjVariant.Weight = 3100
-                   page.BTXReadSecondWeight.PerformClick()
+                   SecondWeighing(page, plate, 3100)
                    Ui.Answer = DialogResult.No
                    page.BTXSave.PerformClick()
                    Dim id = Receipts(plate(4)).Single.ID
@@ -393,9 +392,7 @@ Public Class ReceiptTests
         OnPage(Sub(page)
                    Dim plate = NewPlate()
                    FirstWeighing(page, plate, 12340)
-                   EnterPlate(page, plate)
-                   PrjVariant.Weight = 4560
-                   page.BTXReadSecondWeight.PerformClick()
+                   SecondWeighing(page, plate, 4560)
                    page.TXBWarePrice.Text = "700"
                    page.TXBTax.Text = "9"
                    page.TXBDiscount.Text = "5"

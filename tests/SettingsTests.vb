@@ -20,28 +20,6 @@ Public Class SettingsTests
         page.FindForm.Close()
     End Sub
 
-    ''' <summary>Starts the program, logs in and runs inMain in the main window, then closes it.</summary>
-    Private Shared Sub LoginAs(name As String, pass As String, inMain As Action(Of MainForm))
-        Dim seen = False
-        Ui.When(Function() Ui.OpenForm(Of MainForm)() IsNot Nothing,
-                Sub()
-                    Dim main = Ui.OpenForm(Of MainForm)()
-                    seen = True
-                    Ui.Pump(100)
-                    Try
-                        inMain(main)
-                    Finally
-                        main.Close()
-                    End Try
-                End Sub)
-        Program.Start(Sub(login)
-                          login.CBXUserName.SelectedItem = name
-                          login.TXBPassword.Text = pass
-                          login.BTXLogin.PerformClick()
-                      End Sub)
-        Assert.True(seen, "the main window did not open for " & name)
-    End Sub
-
     Private Shared Function Unique(prefix As String) As String
         Return prefix & Guid.NewGuid.ToString("N").Substring(0, 8)
     End Function
