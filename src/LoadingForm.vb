@@ -21,9 +21,10 @@ Public Class LoadingForm
         Dim Processes() As Process = Process.GetProcesses()
         For Each Proc As Process In Processes
             ' Matching is by process name, and the current process is counted too, so a Count above 1
-            ' means another copy is running. Under Mono another copy bears the runtime's name, so its
-            ' command line is read for the program's file name.
-            If CurrentProcess.ProcessName = Proc.ProcessName OrElse (IO.File.Exists("/proc/" & Proc.Id & "/cmdline") AndAlso IO.File.ReadAllText("/proc/" & Proc.Id & "/cmdline").Contains(CurrentProcess.ProcessName & ".exe")) Then Count += 1
+            ' means another copy is running. Under Mono another copy bears the runtime's name, so the
+            ' runtime's command line is read for the program's file name (a shell or wrapper that names
+            ' the file is not a copy).
+            If CurrentProcess.ProcessName = Proc.ProcessName OrElse (Proc.ProcessName.StartsWith("mono") AndAlso IO.File.Exists("/proc/" & Proc.Id & "/cmdline") AndAlso IO.File.ReadAllText("/proc/" & Proc.Id & "/cmdline").Contains(CurrentProcess.ProcessName & ".exe")) Then Count += 1
         Next
         If Count > 1 Then
             MessageBox.Show("نرم افزار باسکول در حال حاضر باز می باشد")

@@ -117,7 +117,8 @@ Public Class StartTests
     Public Sub SecondCopyOfTheProgramIsRefused()
         Dim exe = """" & GetType(LoadingForm).Assembly.Location & """"
         Dim login = """ورود به نرم افزار باسکول"""
-        Dim copies As New List(Of Process) From {Process.Start("mono", exe)}
+        ' The first copy runs under a wrapper that stays beside it and names the file too.
+        Dim copies As New List(Of Process) From {Process.Start("bash", "-c 'mono " & exe & "; true'")}
         Try
             Assert.Contains(login, Windows(login, 60))
             copies.Add(Process.Start("mono", exe))
@@ -127,6 +128,7 @@ Public Class StartTests
             Assert.Single(Text.RegularExpressions.Regex.Matches(Windows(), login))
         Finally
             For Each copy In copies
+                Process.Start("pkill", "-P " & copy.Id).WaitForExit()
                 If Not copy.HasExited Then copy.Kill()
                 copy.WaitForExit()
             Next
