@@ -149,6 +149,8 @@ Partial Public Class MainForm
                     ' Any backup failure ends with this generic message, and the application still
                     ' closes afterwards.
                     MessageBox.Show("خطایی در حین پشتیبان گیری رخ داده است . لطفا تنظیمات بخش عملیات پشتیبان را کنترل نمایید ")
+                Finally
+                    cnn.Dispose()
                 End Try
             End If
             ' Exit and switch-user both close this form. Only SwitchUser tells the two apart:
@@ -230,32 +232,33 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub loadCurrentSMSSeting()
-        Dim dbContext As New BasculedbEntities(PrjVariant.EntityConnectionString)
+        Using dbContext As New BasculedbEntities(PrjVariant.EntityConnectionString)
 
-        ' All settings come from the first row. An empty settings table gives Nothing, and the
-        ' next line then fails.
-        Dim SoftSeting = (From x In dbContext.Tbl_SoftwareSeting).FirstOrDefault
-        PrjVariant.SmsServiceNubmber = SoftSeting.SmsServiceNubmber
-        PrjVariant.SmsServiceUser = SoftSeting.SmsServiceUser
-        PrjVariant.SmsServicePass = SoftSeting.SmsServicePass
-        PrjVariant.SmsLenght = SoftSeting.SmsLenght
-        PrjVariant.SmsStartText = SoftSeting.SmsStartText
-        PrjVariant.SmsEndText = SoftSeting.SmsEndText
-        PrjVariant.SmsendEn = SoftSeting.SmsSendEn
-        ' Auto-send is read from the per-user VB registry settings rather than from the database,
-        ' with "False" as the default.
-        PrjVariant.SmsAutoSendEn = GetSetting("OWN", "BelneNix", "SmsAutoSend", "False")
-        PrjVariant.SmsReceiptNumber = SoftSeting.SmsReceiptNumber
-        PrjVariant.SmsLpNumber = SoftSeting.SmsLPNumber
-        PrjVariant.SmsWare = SoftSeting.SmsWare
-        PrjVariant.Smseller = SoftSeting.SmsSeller
-        PrjVariant.SmsBuyer = SoftSeting.SmsBuyer
-        PrjVariant.SmsDriver = SoftSeting.SmsDriver
-        PrjVariant.SmsOrigin = SoftSeting.SmsOrigin
-        PrjVariant.SmsDestination = SoftSeting.SmsDestination
-        PrjVariant.SmsOpType = SoftSeting.SmsOpType
-        PrjVariant.SmsTruckType = SoftSeting.SmsTruckType
-        PrjVariant.SmsNetWeight = SoftSeting.SmsNetWeight
+            ' All settings come from the first row. An empty settings table gives Nothing, and the
+            ' next line then fails.
+            Dim SoftSeting = (From x In dbContext.Tbl_SoftwareSeting).FirstOrDefault
+            PrjVariant.SmsServiceNubmber = SoftSeting.SmsServiceNubmber
+            PrjVariant.SmsServiceUser = SoftSeting.SmsServiceUser
+            PrjVariant.SmsServicePass = SoftSeting.SmsServicePass
+            PrjVariant.SmsLenght = SoftSeting.SmsLenght
+            PrjVariant.SmsStartText = SoftSeting.SmsStartText
+            PrjVariant.SmsEndText = SoftSeting.SmsEndText
+            PrjVariant.SmsendEn = SoftSeting.SmsSendEn
+            ' Auto-send is read from the per-user VB registry settings rather than from the database,
+            ' with "False" as the default.
+            PrjVariant.SmsAutoSendEn = GetSetting("OWN", "BelneNix", "SmsAutoSend", "False")
+            PrjVariant.SmsReceiptNumber = SoftSeting.SmsReceiptNumber
+            PrjVariant.SmsLpNumber = SoftSeting.SmsLPNumber
+            PrjVariant.SmsWare = SoftSeting.SmsWare
+            PrjVariant.Smseller = SoftSeting.SmsSeller
+            PrjVariant.SmsBuyer = SoftSeting.SmsBuyer
+            PrjVariant.SmsDriver = SoftSeting.SmsDriver
+            PrjVariant.SmsOrigin = SoftSeting.SmsOrigin
+            PrjVariant.SmsDestination = SoftSeting.SmsDestination
+            PrjVariant.SmsOpType = SoftSeting.SmsOpType
+            PrjVariant.SmsTruckType = SoftSeting.SmsTruckType
+            PrjVariant.SmsNetWeight = SoftSeting.SmsNetWeight
+        End Using
 
     End Sub
 
@@ -338,8 +341,7 @@ Partial Public Class MainForm
         ' With SMS disabled, the status labels show the disabled state and no service call is
         ' made.
         If PrjVariant.SmsendEn = False Then
-            SmsRemain.Text = "غیر فعال"
-            ToolStripStatusLabel6.Text = ""
+            SetSmsStatus("غیر فعال", "")
             Exit Sub
         End If
         If PrjVariant.SoftPlan = "Adplan" Or PrjVariant.SoftPlan = "Geplan" Then
@@ -349,11 +351,9 @@ Partial Public Class MainForm
                 PrjVariant.SmsCriditCheckSign = True
                 Try
                     PrjVariant.SmsCridit = Me.SMS_Service.GeCredit(Trim(PrjVariant.SmsServiceUser), Trim(PrjVariant.SmsServicePass))
-                    SmsRemain.Text = PrjVariant.SmsCridit
-                    ToolStripStatusLabel6.Text = "پیامک"
+                    SetSmsStatus(CStr(PrjVariant.SmsCridit), "پیامک")
                 Catch ex As Exception
-                    SmsRemain.Text = "خطای اتصال"
-                    ToolStripStatusLabel6.Text = ""
+                    SetSmsStatus("خطای اتصال", "")
                 End Try
             End If
             ' With auto-send off, the worker only ever shows credit and sends nothing.
@@ -363,61 +363,71 @@ Partial Public Class MainForm
 
 
             Dim todayDate = tarikh.TarikhRuz()
-            Dim dbContext As New BasculedbEntities(PrjVariant.EntityConnectionString)
-            ' Only rows still pending (status 0) and registered today are counted. Pending rows
-            ' from earlier days are never sent by this loop.
-            Dim TableSmsNotifyCount = (From x In dbContext.Tbl_SMS Where x.SMSStatus = 0).Where(Function(y) y.RegisterDate = todayDate).Count
-            ' At most one message is taken per worker run, so the queue drains at one SMS per
-            ' timer tick.
-            Dim RecordStartSendSms = (From x In dbContext.Tbl_SMS Where x.SMSStatus = 0).Where(Function(y) y.RegisterDate = todayDate).FirstOrDefault
-            ' The count and the record come from separate queries. Leaving on zero keeps the code
-            ' below from dereferencing a missing record.
-            If TableSmsNotifyCount = 0 Then
-                Exit Sub
-            End If
-            ' A single-element recipient array means one mobile number per send.
-            Dim SendMsg(0) As String
-            Dim MmgID As Long
-            Dim SmsMsg As String
-            Dim ReturnSms As Long()
-
-            Try
-                PrjVariant.SmsCridit = Me.SMS_Service.GeCredit(Trim(PrjVariant.SmsServiceUser), Trim(PrjVariant.SmsServicePass))
-
-                MmgID = RecordStartSendSms.ID
-                SmsMsg = RecordStartSendSms.MessageContent
-                SendMsg(0) = RecordStartSendSms.PersonMobile
-                ' Sending needs credit strictly above the message length: with credit 3 and a
-                ' length of 3 nothing is sent, the label shows the low-credit text, and the row
-                ' stays at status 0 for a later tick.
-                If PrjVariant.SmsCridit > RecordStartSendSms.SmsLenght Then
-                    ReturnSms = Me.SMS_Service.SendMessage(Trim(PrjVariant.SmsServiceUser), Trim(PrjVariant.SmsServicePass), SmsMsg, SendMsg, Trim(PrjVariant.SmsServiceNubmber), 1, 5)
-                    ' A positive return is kept as the provider's message ID with status 1. Zero
-                    ' or a negative value is stored as an error code with status 3. Either way the
-                    ' row leaves status 0 and is not picked up again.
-                    If ReturnSms(0) > 0 Then
-                        dbContext.Update_SMSStatus_Tbl_SMS(MmgID, tarikh.TarikhRuz, TimeString, 1, "ارسال شده", 0, "0", ReturnSms(0), Output)
-                        dbContext.SaveChanges()
-                    Else
-                        dbContext.Update_SMSStatus_Tbl_SMS(MmgID, tarikh.TarikhRuz, TimeString, 3, "خطا در ارسال", ReturnSms(0), "خطا", "0", Output)
-                        dbContext.SaveChanges()
-                    End If
-                    ' Credit is read again after sending so the label shows the balance after the
-                    ' deduction.
-                    PrjVariant.SmsCridit = Me.SMS_Service.GeCredit(Trim(PrjVariant.SmsServiceUser), Trim(PrjVariant.SmsServicePass))
-                    SmsRemain.Text = PrjVariant.SmsCridit
-                Else
-                    SmsRemain.Text = "کمبود اعتبار"
-                    ToolStripStatusLabel6.Text = ""
+            Using dbContext As New BasculedbEntities(PrjVariant.EntityConnectionString)
+                ' Only rows still pending (status 0) and registered today are counted. Pending rows
+                ' from earlier days are never sent by this loop.
+                Dim TableSmsNotifyCount = (From x In dbContext.Tbl_SMS Where x.SMSStatus = 0).Where(Function(y) y.RegisterDate = todayDate).Count
+                ' At most one message is taken per worker run, so the queue drains at one SMS per
+                ' timer tick.
+                Dim RecordStartSendSms = (From x In dbContext.Tbl_SMS Where x.SMSStatus = 0).Where(Function(y) y.RegisterDate = todayDate).FirstOrDefault
+                ' The count and the record come from separate queries. Leaving on zero keeps the code
+                ' below from dereferencing a missing record.
+                If TableSmsNotifyCount = 0 Then
+                    Exit Sub
                 End If
+                ' A single-element recipient array means one mobile number per send.
+                Dim SendMsg(0) As String
+                Dim MmgID As Long
+                Dim SmsMsg As String
+                Dim ReturnSms As Long()
 
-            Catch ex As Exception
-                ' If the failure happens before the status update, the row stays pending and is
-                ' tried again on the next tick.
-                SmsRemain.Text = "خطای اتصال"
-                ToolStripStatusLabel6.Text = ""
-            End Try
+                Try
+                    PrjVariant.SmsCridit = Me.SMS_Service.GeCredit(Trim(PrjVariant.SmsServiceUser), Trim(PrjVariant.SmsServicePass))
 
+                    MmgID = RecordStartSendSms.ID
+                    SmsMsg = RecordStartSendSms.MessageContent
+                    SendMsg(0) = RecordStartSendSms.PersonMobile
+                    ' Sending needs credit strictly above the message length: with credit 3 and a
+                    ' length of 3 nothing is sent, the label shows the low-credit text, and the row
+                    ' stays at status 0 for a later tick.
+                    If PrjVariant.SmsCridit > RecordStartSendSms.SmsLenght Then
+                        ReturnSms = Me.SMS_Service.SendMessage(Trim(PrjVariant.SmsServiceUser), Trim(PrjVariant.SmsServicePass), SmsMsg, SendMsg, Trim(PrjVariant.SmsServiceNubmber), 1, 5)
+                        ' A positive return is kept as the provider's message ID with status 1. Zero
+                        ' or a negative value is stored as an error code with status 3. Either way the
+                        ' row leaves status 0 and is not picked up again.
+                        If ReturnSms(0) > 0 Then
+                            dbContext.Update_SMSStatus_Tbl_SMS(MmgID, tarikh.TarikhRuz, TimeString, 1, "ارسال شده", 0, "0", ReturnSms(0), Output)
+                            dbContext.SaveChanges()
+                        Else
+                            dbContext.Update_SMSStatus_Tbl_SMS(MmgID, tarikh.TarikhRuz, TimeString, 3, "خطا در ارسال", ReturnSms(0), "خطا", "0", Output)
+                            dbContext.SaveChanges()
+                        End If
+                        ' Credit is read again after sending so the label shows the balance after the
+                        ' deduction.
+                        PrjVariant.SmsCridit = Me.SMS_Service.GeCredit(Trim(PrjVariant.SmsServiceUser), Trim(PrjVariant.SmsServicePass))
+                        SetSmsStatus(CStr(PrjVariant.SmsCridit), Nothing)
+                    Else
+                        SetSmsStatus("کمبود اعتبار", "")
+                    End If
+
+                Catch ex As Exception
+                    ' If the failure happens before the status update, the row stays pending and is
+                    ' tried again on the next tick.
+                    SetSmsStatus("خطای اتصال", "")
+                End Try
+            End Using
+
+        End If
+    End Sub
+
+    Private Sub SetSmsStatus(ByVal remainText As String, ByVal labelText As String)
+        If Me.InvokeRequired Then
+            Me.Invoke(New Action(Of String, String)(AddressOf SetSmsStatus), remainText, labelText)
+            Return
+        End If
+        SmsRemain.Text = remainText
+        If labelText IsNot Nothing Then
+            ToolStripStatusLabel6.Text = labelText
         End If
     End Sub
 
