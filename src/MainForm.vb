@@ -56,21 +56,22 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub loadCurrentSoftwareseting()
-        Dim db As New BasculedbEntities(EntityConnectionString)
-        ' Only the first row of each table is read. On an empty table FirstOrDefault returns
-        ' Nothing, and the property reads below then throw.
-        Dim swareseting As Tbl_SoftwareSeting = db.Tbl_SoftwareSeting.FirstOrDefault
-        Dim corporator As Tbl_CompanyData = db.Tbl_CompanyData.FirstOrDefault
-        Me.ButtonItemMain.Text = corporator.CompanyName
-        ' Each ribbon section's visibility follows its stored flag, so a section hidden here stays
-        ' hidden until the settings row changes and this runs again.
-        Me.RB_Report.Visible = swareseting.Report_BTN_EN
-        Me.RB_WareEvaluation.Visible = swareseting.WareEvaluation_BTN_EN
-        Me.RB_Camera.Visible = swareseting.Camera_BTN_EN
-        Me.RB_Financial.Visible = swareseting.Financial_BTN_EN
-        Me.RB_SMS.Visible = swareseting.SMS_BTN_EN
-        PrjVariant.BackupPath = swareseting.BackupDestination
-        PrjVariant.BackupAuto = swareseting.AutoBackup
+        Using db As New BasculedbEntities(EntityConnectionString)
+            ' Only the first row of each table is read. On an empty table FirstOrDefault returns
+            ' Nothing, and the property reads below then throw.
+            Dim swareseting As Tbl_SoftwareSeting = db.Tbl_SoftwareSeting.FirstOrDefault
+            Dim corporator As Tbl_CompanyData = db.Tbl_CompanyData.FirstOrDefault
+            Me.ButtonItemMain.Text = corporator.CompanyName
+            ' Each ribbon section's visibility follows its stored flag, so a section hidden here stays
+            ' hidden until the settings row changes and this runs again.
+            Me.RB_Report.Visible = swareseting.Report_BTN_EN
+            Me.RB_WareEvaluation.Visible = swareseting.WareEvaluation_BTN_EN
+            Me.RB_Camera.Visible = swareseting.Camera_BTN_EN
+            Me.RB_Financial.Visible = swareseting.Financial_BTN_EN
+            Me.RB_SMS.Visible = swareseting.SMS_BTN_EN
+            PrjVariant.BackupPath = swareseting.BackupDestination
+            PrjVariant.BackupAuto = swareseting.AutoBackup
+        End Using
     End Sub
 
     Private Sub MainForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -143,10 +144,19 @@ Partial Public Class MainForm
 
     End Sub
 
+    Private Sub ClearPanelMain()
+        Dim pages(Me.PanelMain.Controls.Count - 1) As Control
+        Me.PanelMain.Controls.CopyTo(pages, 0)
+        Me.PanelMain.Controls.Clear()
+        For Each page As Control In pages
+            page.Dispose()
+        Next
+    End Sub
+
     Private Sub BI_PassChange_Click(sender As System.Object, e As System.EventArgs) Handles BI_PassChange.Click, ButtonItem6.Click
         ' PanelMain shows one page at a time. Every handler below clears it before adding the new
         ' page.
-        Me.PanelMain.Controls.Clear()
+        ClearPanelMain()
         ' Password change has no edit-rights check, so any user can open it.
         Dim addc As New UCChangePassword
         addc.Dock = DockStyle.Fill
@@ -154,7 +164,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub BI_CompanyData_Click(sender As System.Object, e As System.EventArgs) Handles BI_CompanyData.Click, ButtonItem18.Click
-        Me.PanelMain.Controls.Clear()
+        ClearPanelMain()
         ' Users without edit rights get the access-denied page in the same slot instead of the
         ' settings page.
         Dim addc = If(UserEditSeting = True, New UCCompanyData, New UCAccessDenied)
@@ -163,7 +173,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub BI_User_Click(sender As System.Object, e As System.EventArgs) Handles BI_User.Click, ButtonItem20.Click
-        Me.PanelMain.Controls.Clear()
+        ClearPanelMain()
         Dim addc = If(UserEditSeting = True, New UCUser, New UCAccessDenied)
         addc.Dock = DockStyle.Fill
         Me.PanelMain.Controls.Add(addc)
@@ -174,14 +184,14 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub BI_DataBase_Click(sender As System.Object, e As System.EventArgs) Handles BI_DataBase.Click, ButtonItem21.Click
-        Me.PanelMain.Controls.Clear()
+        ClearPanelMain()
         Dim addc = If(UserEditSeting = True, New UCBackup, New UCAccessDenied)
         addc.Dock = DockStyle.Fill
         Me.PanelMain.Controls.Add(addc)
     End Sub
 
     Private Sub ButtonItem8_Click_1(sender As System.Object, e As System.EventArgs) Handles ButtonItem8.Click, ButtonItem22.Click
-        Me.PanelMain.Controls.Clear()
+        ClearPanelMain()
         Dim addc = If(UserEditSeting = True, New UCSofwareSeting, New UCAccessDenied)
         addc.Dock = DockStyle.Fill
         Me.PanelMain.Controls.Add(addc)
@@ -191,7 +201,7 @@ Partial Public Class MainForm
         ' The plan is checked before the panel is cleared. A refused plan keeps the current page
         ' and shows only the message. SMS settings open on two plans.
         If SoftPlan = "Adplan" Or SoftPlan = "Geplan" Then
-            Me.PanelMain.Controls.Clear()
+            ClearPanelMain()
             ' The plan check runs first, so users on another plan see the message box even if they
             ' lack edit rights, not the access-denied page.
             Dim addc = If(UserEditSeting = True, New UCSmsSetting, New UCAccessDenied)
@@ -203,7 +213,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub BI_Indicator_Click(sender As System.Object, e As System.EventArgs) Handles BI_Indicator.Click, ButtonItem26.Click
-        Me.PanelMain.Controls.Clear()
+        ClearPanelMain()
         Dim addc = If(UserEditSeting = True, New UCIndicator, New UCAccessDenied)
         addc.Dock = DockStyle.Fill
         Me.PanelMain.Controls.Add(addc)
@@ -212,7 +222,7 @@ Partial Public Class MainForm
     Private Sub ButtonItem1_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem1.Click, ButtonItem29.Click
         ' Camera settings open on one plan only, which is narrower than the SMS page above.
         If SoftPlan = "Geplan" Then
-            Me.PanelMain.Controls.Clear()
+            ClearPanelMain()
             Dim addc = If(UserEditSeting = True, New UCCameraSeting, New UCAccessDenied)
             addc.Dock = DockStyle.Fill
             Me.PanelMain.Controls.Add(addc)
