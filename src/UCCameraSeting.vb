@@ -9,7 +9,7 @@ Public Class UCCameraSeting
         sender.BackColor = Color.White
     End Sub
     Private Sub TXBPictureLenght_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TXBPictureWidth.KeyPress, TXBPictureSize.KeyPress, TXBPictureLenght.KeyPress
-        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) And e.KeyChar <> Convert.ToChar(Keys.Delete) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) Then
             e.Handled = True
         End If
         ' Enter is not numeric, so it is swallowed above and turned into a Tab to move to the next
@@ -23,15 +23,16 @@ Public Class UCCameraSeting
     Private Sub UCGateControl_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim Data As Tbl_SoftwareSeting
-        Dim Dc As New BasculedbEntities(PrjVariant.EntityConnectionString)
-        ' The settings table is read as a single row; an empty table makes the next line throw.
-        Data = Dc.Tbl_SoftwareSeting().FirstOrDefault()
-        TXBPictureLenght.Text = Data.PictureLenght
-        TXBPictureWidth.Text = Data.Picturewidth
-        TXBPictureSize.Text = Data.PictureSize
-        CBXReceiptPic.Checked = Data.ReceiptPicEn
-        ' Kept so Save updates this same row.
-        CurID = Data.ID
+        Using Dc As New BasculedbEntities(PrjVariant.EntityConnectionString)
+            ' The settings table is read as a single row; an empty table makes the next line throw.
+            Data = Dc.Tbl_SoftwareSeting().FirstOrDefault()
+            TXBPictureLenght.Text = Data.PictureLenght
+            TXBPictureWidth.Text = Data.Picturewidth
+            TXBPictureSize.Text = Data.PictureSize
+            CBXReceiptPic.Checked = Data.ReceiptPicEn
+            ' Kept so Save updates this same row.
+            CurID = Data.ID
+        End Using
     End Sub
 
     Private Function Checkdata() As Boolean
@@ -63,23 +64,24 @@ Public Class UCCameraSeting
     End Function
 
     Private Sub BTXSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXSave.Click
-        Dim DC As New BasculedbEntities(PrjVariant.EntityConnectionString)
+        Using DC As New BasculedbEntities(PrjVariant.EntityConnectionString)
 
-        ' All three checks always run so every bad box shows its error, and focus lands on the
-        ' last failing one.
-        If Not Checkdata() Then
-            Exit Sub
-        End If
-        Try
-            ' CInt relies on Checkdata having rejected blank text. Width is passed before length
-            ' in this call.
-            DC.Update_CameraSeting_Tbl_SoftwareSeting(CInt(CurID), CInt(TXBPictureWidth.Text), CInt(TXBPictureLenght.Text), CInt(TXBPictureSize.Text), CBXReceiptPic.Checked, Output)
-            DC.SaveChanges()
-            ErrorMessage.Clear()
-            MessageBox.Show("اطلاعات بدرستی ثبت شد")
-        Catch ex As Exception
-            MessageBox.Show("امکان ثبت اطلاعات وجود ندارد " + Environment.NewLine + ex.ToString)
-        End Try
+            ' All three checks always run so every bad box shows its error, and focus lands on the
+            ' last failing one.
+            If Not Checkdata() Then
+                Exit Sub
+            End If
+            Try
+                ' CInt relies on Checkdata having rejected blank text. Width is passed before length
+                ' in this call.
+                DC.Update_CameraSeting_Tbl_SoftwareSeting(CInt(CurID), CInt(TXBPictureWidth.Text), CInt(TXBPictureLenght.Text), CInt(TXBPictureSize.Text), CBXReceiptPic.Checked, Output)
+                DC.SaveChanges()
+                ErrorMessage.Clear()
+                MessageBox.Show("اطلاعات بدرستی ثبت شد")
+            Catch ex As Exception
+                MessageBox.Show("امکان ثبت اطلاعات وجود ندارد " + Environment.NewLine + ex.ToString)
+            End Try
+        End Using
 
     End Sub
 
@@ -100,9 +102,10 @@ Public Class UCCameraSeting
     End Sub
 
     Private Sub BTXExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXExit.Click
-        ' Removes this screen from its host, then resumes the background timer.
+        ' Removes this screen from its host, resumes the background timer and releases the screen.
         Me.Parent.Controls.Clear()
         PrjVariant.BackGroundTimerEnable = True
+        Me.Dispose()
     End Sub
 
 End Class
