@@ -81,8 +81,7 @@ Public Class UCCompanyData
     Private Sub TXBPhone_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) _
         Handles TXBPostalCode.KeyPress, TXBMobile.KeyPress, TXBPhone.KeyPress, TXBBasculeCapacity.KeyPress
         ' Accept only digits 0 to 9 and the BACKSPACE character.
-        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) And _
-            e.KeyChar <> Convert.ToChar(Keys.Delete) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) Then
             ' Enter is not numeric either, so it is swallowed here and then turned into a Tab
             ' below.
             e.Handled = True
@@ -106,10 +105,11 @@ Public Class UCCompanyData
         Dim ms As New System.IO.MemoryStream
         Try
             ' Whatever image is on screen is stored, including the placeholder; if it cannot be
-            ' saved, arrayAksShakhs keeps its earlier bytes.
+            ' saved, arrayAksShakhs is cleared so that no earlier logo is stored in its place.
             PBXCompanyPic.Image.Save(ms, PBXCompanyPic.Image.RawFormat)
         Catch ex As Exception
             MsgBox("تصویر انتخاب شده   مناسب نیست")
+            arrayAksShakhs = Nothing
             Return
         End Try
         ' GetBuffer returns the whole internal buffer, which can be longer than ms.Length, so the
@@ -125,12 +125,13 @@ Public Class UCCompanyData
             MessageBox.Show("اندازه فایل از حد مجاز بیشتر است " & vbNewLine & "حداکثر حجم مجاز فایل " & MaxSizeByte.ToString)
             Return False
         Else
-            Dim PicFile As Bitmap = New Bitmap(Mfile.FullName)
-            If PicFile.Width > MaxWith Or PicFile.Height > MaxHeight Then
-                MessageBox.Show("ابعاد تصویر بزرگتر از حد مجاز است  " & vbNewLine & "حداکثر ابعاد مجاز فایل " & MaxWith.ToString & "*" & MaxHeight.ToString)
-                Return False
-            End If
-            Return True
+            Using PicFile As Bitmap = New Bitmap(Mfile.FullName)
+                If PicFile.Width > MaxWith Or PicFile.Height > MaxHeight Then
+                    MessageBox.Show("ابعاد تصویر بزرگتر از حد مجاز است  " & vbNewLine & "حداکثر ابعاد مجاز فایل " & MaxWith.ToString & "*" & MaxHeight.ToString)
+                    Return False
+                End If
+                Return True
+            End Using
         End If
     End Function
 
@@ -176,7 +177,7 @@ Public Class UCCompanyData
                 Dim Myfile As IO.Stream
                 Myfile = openfile.OpenFile()
                 If Not (Myfile) Is Nothing Then
-                    PBXCompanyPic.Image = New Bitmap(openfile.OpenFile())
+                    PBXCompanyPic.Image = New Bitmap(New IO.MemoryStream(New IO.BinaryReader(Myfile).ReadBytes(CInt(Myfile.Length))))
                     Myfile.Close()
                 End If
             End If
