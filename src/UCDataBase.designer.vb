@@ -253,7 +253,7 @@ Partial Class UCDataBase
         Me.TextBox1.Font = New System.Drawing.Font("B Mitra", 14.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.TextBox1.Location = New System.Drawing.Point(50, 144)
         Me.TextBox1.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.TextBox1.MaxLength = 25
+        Me.TextBox1.MaxLength = 32767
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(510, 43)
         Me.TextBox1.TabIndex = 53
