@@ -200,6 +200,7 @@ Public Class UCDriver
         End If
 
         ' A row whose name is "-" can't be edited or deleted.
+        If RGVWare.SelectedRows.Count = 0 Then Exit Sub
         If RGVWare.SelectedRows(0).Cells("PersonName").Value.ToString = "-" Then
             MessageBox.Show("این گزینه قابل ویرایش نیست")
             Exit Sub
@@ -236,7 +237,7 @@ Public Class UCDriver
     End Sub
 
     Private Sub TXBMobile_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TXBPhone.KeyPress, TXBMobile.KeyPress
-        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) And e.KeyChar <> Convert.ToChar(Keys.Delete) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = Chr(13) Then
@@ -271,6 +272,7 @@ Public Class UCDriver
             Exit Sub
         End If
 
+        If RGVWare.SelectedRows.Count = 0 Then Exit Sub
         If RGVWare.SelectedRows(0).Cells("PersonName").Value.ToString = "-" Then
             MessageBox.Show("این گزینه قابل حذف نیست")
             Exit Sub
