@@ -409,8 +409,9 @@ Public Class UCFastReceipt
     Private Sub CBXWare_LostFocus(sender As System.Object, e As System.EventArgs) Handles CBXWare.LostFocus, CBXSeller.LostFocus, CBXBuyer.LostFocus, CBXDriver.LostFocus, CBXTruckType.LostFocus, CBXOrigin.LostFocus, CBXDestination.LostFocus
         sender.BackColor = Color.White
         sender.DroppedDown = False
-        ' An empty choice is replaced by the first item, so leaving a list never keeps a blank.
-        If sender.SelectedIndex = -1 Or sender.text = "" Then
+        ' An empty choice is replaced by the first item, so leaving a list that has items never
+        ' keeps a blank.
+        If (sender.SelectedIndex = -1 Or sender.text = "") AndAlso sender.Items.Count > 0 Then
             sender.SelectedIndex = 0
         End If
 
