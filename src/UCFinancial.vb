@@ -1,11 +1,12 @@
 Public Class UCFinancial
 
     Private Sub LoadDatagrid()
-        Dim dbcontext As New BasculedbEntities(PrjVariant.EntityConnectionString)
-        ' The range includes both end dates and compares the masked text directly. That ordering
-        ' holds only while both dates keep the fixed ####/##/## width.
-        Dim lstR = dbcontext.Vw_ReceiptData.Where(Function(x) x.ReceiptDate <= MTBEnd.Text).Where(Function(y) y.ReceiptDate >= MTBStart.Text).OrderByDescending(Function(x) x.ID).ToList
-        BSReceipts.DataSource = lstR
+        Using dbcontext As New BasculedbEntities(PrjVariant.EntityConnectionString)
+            ' The range includes both end dates and compares the masked text directly. That ordering
+            ' holds only while both dates keep the fixed ####/##/## width.
+            Dim lstR = dbcontext.Vw_ReceiptData.Where(Function(x) x.ReceiptDate <= MTBEnd.Text).Where(Function(y) y.ReceiptDate >= MTBStart.Text).OrderByDescending(Function(x) x.ID).ToList
+            BSReceipts.DataSource = lstR
+        End Using
     End Sub
 
     Dim tarikh As New TarikhShamsi
@@ -31,9 +32,11 @@ Public Class UCFinancial
     End Sub
 
     Private Sub BTXExit_Click(sender As Object, e As EventArgs) Handles BTXExit.Click
-        ' This removes this screen from its host and turns the background timer back on.
+        ' This removes this screen from its host, turns the background timer back on and releases
+        ' the screen.
         Me.Parent.Controls.Clear()
         PrjVariant.BackGroundTimerEnable = True
+        Me.Dispose()
     End Sub
 
     Private Sub MTBEnd_TextChanged(sender As Object, e As EventArgs) Handles MTBEnd.TextChanged, MTBStart.TextChanged
