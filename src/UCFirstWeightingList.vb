@@ -2,20 +2,21 @@ Imports System.Data.Entity.Core.EntityClient
 Public Class UCFirstWeightingList
 
     Private Sub LoadDatagrid()
-        Dim db = New BasculedbEntities(PrjVariant.EntityConnectionString)
-        If PrjVariant.UniqeCodeSign Then
-            Dim ListData = (From x In db.Vw_ReceiptData
-                     Where x.UniqeCode.Trim = PrjVariant.UniqeCode And x.ReceiptStatusCode = 0
-                     Order By x.ID Descending
-                     Select x).ToList
-            BSReceipt.DataSource = ListData
-        Else
-            Dim ListData = (From x In db.Vw_ReceiptData
-                Where x.LPNumber = PrjVariant.Pelak And x.ReceiptStatusCode = 0
-                Order By x.ID Descending
-                Select x).ToList
-            BSReceipt.DataSource = ListData
-        End If
+        Using db = New BasculedbEntities(PrjVariant.EntityConnectionString)
+            If PrjVariant.UniqeCodeSign Then
+                Dim ListData = (From x In db.Vw_ReceiptData
+                         Where x.UniqeCode.Trim = PrjVariant.UniqeCode And x.ReceiptStatusCode = 0
+                         Order By x.ID Descending
+                         Select x).ToList
+                BSReceipt.DataSource = ListData
+            Else
+                Dim ListData = (From x In db.Vw_ReceiptData
+                    Where x.LPNumber = PrjVariant.Pelak And x.ReceiptStatusCode = 0
+                    Order By x.ID Descending
+                    Select x).ToList
+                BSReceipt.DataSource = ListData
+            End If
+        End Using
 
 
     End Sub
