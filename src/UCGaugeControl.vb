@@ -157,12 +157,13 @@ Public Class UCGaugeControl
         If Val(LblWeight.Text) > WeightingCounterSet And WeightCounterSign = False Then
             WeightCounterSign = True
             Try
-                Dim DBSS As New BasculedbEntities(EntityConnectionString)
-                WeightingCounter += 1
-                DBSS.Update_WeightCounter_Tbl_SoftwareSeting(CurID, WeightingCounter, Output)
-                DBSS.SaveChanges()
+                Using DBSS As New BasculedbEntities(EntityConnectionString)
+                    WeightingCounter += 1
+                    DBSS.Update_WeightCounter_Tbl_SoftwareSeting(CurID, WeightingCounter, Output)
+                    DBSS.SaveChanges()
+                End Using
             Catch ex As Exception
-
+                ' The count stays counted here and is stored with the next update that succeeds.
             End Try
 
         End If
