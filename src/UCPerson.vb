@@ -33,13 +33,14 @@ Public Class UCPerson
     ''' Uses a fresh context so the grid shows rows committed through other contexts.
     ''' </summary>
     Private Sub LoadDatagrid()
-        Dim db1 As New BasculedbEntities(PrjVariant.EntityConnectionString)
-        Dim y As List(Of Tbl_Person)
-        y = db1.Tbl_Person.Where(Function(x) x.PersonTypeCode = personTypeCode).OrderByDescending(Function(u) u.ID).ToList
-        ' Edit and Delete use this count being zero to skip reading SelectedRows(0) when there are
-        ' no rows.
-        RecordCount = db1.Tbl_Person.Where(Function(x) x.PersonTypeCode = personTypeCode).Count
-        BSPerson.DataSource = y
+        Using db1 As New BasculedbEntities(PrjVariant.EntityConnectionString)
+            Dim y As List(Of Tbl_Person)
+            y = db1.Tbl_Person.Where(Function(x) x.PersonTypeCode = personTypeCode).OrderByDescending(Function(u) u.ID).ToList
+            ' Edit and Delete use this count being zero to skip reading SelectedRows(0) when there are
+            ' no rows.
+            RecordCount = db1.Tbl_Person.Where(Function(x) x.PersonTypeCode = personTypeCode).Count
+            BSPerson.DataSource = y
+        End Using
     End Sub
 
     ''' <summary>
@@ -240,7 +241,7 @@ Public Class UCPerson
 
     Private Sub TXBMobile_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TXBPhone.KeyPress, TXBMobile.KeyPress
         'check for numeric input only
-        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) And e.KeyChar <> Convert.ToChar(Keys.Delete) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) Then
             ' Enter is not numeric, so it is already swallowed here and only the Tab below takes
             ' effect.
             e.Handled = True
