@@ -20,6 +20,7 @@ Partial Public Class UCReceiptOperation
     Private Sub BTXSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXSave.Click
         Dim db As BasculedbEntities
         Dim dt As DataTable
+        Dim sendSms As Boolean = False
         dt = New DataTable
         If PrjVariant.Owzan = False Then
             MessageBox.Show("تایید اعتبار قفل سخت افزاری انجام نشده است")
@@ -35,11 +36,11 @@ Partial Public Class UCReceiptOperation
         MathCalculation()
         ' A receipt counts as complete only when both weights are positive.
         If Val(TXBFirstWeight.Text) > 0 And Val(TXBSecondWeight.Text) > 0 Then
-            ' ReceiptStatusCode still holds the previous status here, so the SMS record is made
-            ' only when a receipt first becomes complete; this test must stay before the status is
-            ' reassigned.
+            ' ReceiptStatusCode still holds the previous status here, so the SMS record is marked to
+            ' be made only when a receipt first becomes complete; this test must stay before the
+            ' status is reassigned.
             If ReceiptStatusCode = 0 And PrjVariant.SmsendEn = True Then
-                CreatSMSRecord()
+                sendSms = True
             End If
             ReceiptStatusCode = 1
             ReceiptStatusName = "کامل شده"
@@ -56,12 +57,16 @@ Partial Public Class UCReceiptOperation
 
             db.Insert_Update_Tbl_ReceiptData(CurID, TXBReceiptNumber.Text.Trim, MTXBDate.Text, PrjVariant.Pelak.Trim, TXBUniqeCode.Text.Trim, CBXWare.SelectedValue, CBXSeller.SelectedValue, CBXBuyer.SelectedValue, CBXDriver.SelectedValue, CBXTruckType.SelectedValue, CBXOrigin.SelectedValue, CBXDestination.SelectedValue, TXBOriginDate.Text, TXBOriginNumber.Text, Val(TXBOriginWeight.Text), Val(TXBWarePrice.Text), WeightDrop, Val(TXBWeightDrop.Text), Tax, Val(TXBTax.Text), Discount, Val(TXBDiscount.Text), Val(TXBFirstWeight.Text), TXBFirstDate.Text, TXBFirstTime.Text, Val(TXBFirstTariff.Text), FirstWeightEnterTypeName, Val(TXBSecondWeight.Text), TXBSecondDate.Text, TXBSecondTime.Text, Val(TXBSecondTariff.Text), SecondWeightEnterTypeName, Val(TXBFTotalTariff.Text), Val(TXBNetWeight.Text), FinalWeight, NetPrice, FinalPrice, ImpStatus, ImpExpStatusName, TXBRemark.Text, ReceiptStatusCode, ReceiptStatusName, PrjVariant.CurUserID, PrjVariant.CurUserName, PrjVariant.WareEvaluated, Output)
             db.SaveChanges()
+            ' The SMS inserts below reuse Output, so the receipt's own ID is kept first.
+            Dim SavedID As Long = Convert.ToInt64(Output.Value)
+            If sendSms = True Then
+                CreatSMSRecord()
+            End If
 
             If MessageBox.Show("اطلاعات بدرستی ثبت شد آیا مایل به چاپ قبض هستید", "توجه", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
 
                 WaitingForm.Show()
-                ' Output is filled by the stored procedure call and read only after SaveChanges.
-                ReportListGHabzeSandogh(Convert.ToInt64(Output.Value), PrjVariant.CurReceiptFormat, PrjVariant.ReceiptDirectPrint)
+                ReportListGHabzeSandogh(SavedID, PrjVariant.CurReceiptFormat, PrjVariant.ReceiptDirectPrint)
                 WaitingForm.Close()
 
             End If
@@ -95,38 +100,44 @@ Partial Public Class UCReceiptOperation
             End Try
 
         End If
-        ds.Clear()
+        Try
+            If loadshode = False Then
+                Exit Sub
+            End If
+            ds.Clear()
 
-        rpt.DataDefinition.FormulaFields("PrintDate").Text = "'" & tarikh.TarikhRuz & "'"
+            rpt.DataDefinition.FormulaFields("PrintDate").Text = "'" & tarikh.TarikhRuz & "'"
 
-        If PrjVariant.WindowsIntegratedSecurity = True Then
-            rpt.DataSourceConnections(0).SetConnection(PrjVariant.ServerName, PrjVariant.DataBaseName, True)
-        Else
-            rpt.DataSourceConnections(0).SetConnection(PrjVariant.ServerName, PrjVariant.DataBaseName, PrjVariant.DataBaseNameUserName, PrjVariant.DataBaseNameUserPass)
+            If PrjVariant.WindowsIntegratedSecurity = True Then
+                rpt.DataSourceConnections(0).SetConnection(PrjVariant.ServerName, PrjVariant.DataBaseName, True)
+            Else
+                rpt.DataSourceConnections(0).SetConnection(PrjVariant.ServerName, PrjVariant.DataBaseName, PrjVariant.DataBaseNameUserName, PrjVariant.DataBaseNameUserPass)
 
-        End If
-        rpt.SetDatabaseLogon(PrjVariant.DataBaseNameUserName, PrjVariant.DataBaseNameUserPass, PrjVariant.ServerName, PrjVariant.DataBaseName, False)
-        If PrjVariant.WindowsIntegratedSecurity = True Then
-            rpt.DataSourceConnections(0).IntegratedSecurity = True
-        Else
-            rpt.DataSourceConnections(0).IntegratedSecurity = False
-        End If
+            End If
+            rpt.SetDatabaseLogon(PrjVariant.DataBaseNameUserName, PrjVariant.DataBaseNameUserPass, PrjVariant.ServerName, PrjVariant.DataBaseName, False)
+            If PrjVariant.WindowsIntegratedSecurity = True Then
+                rpt.DataSourceConnections(0).IntegratedSecurity = True
+            Else
+                rpt.DataSourceConnections(0).IntegratedSecurity = False
+            End If
 
-        rptfrm = New ReportForm
+            rptfrm = New ReportForm
 
-        ' Limits the report to the one receipt whose ID was returned by the save.
-        rpt.RecordSelectionFormula = "{Vw_ReceiptData.ID}=" & id.ToString
-        rptfrm.CrystalReportViewer1.ReportSource = rpt
-        ' Direct printing sends the report to the printer without showing the form.
-        If directprint = True Then
-            rptfrm.CrystalReportViewer1.PrintReport()
-            rptfrm.Dispose()
-        Else
-            rptfrm.ShowDialog()
-            rptfrm.Dispose()
+            ' Limits the report to the one receipt whose ID was returned by the save.
+            rpt.RecordSelectionFormula = "{Vw_ReceiptData.ID}=" & id.ToString
+            rptfrm.CrystalReportViewer1.ReportSource = rpt
+            ' Direct printing sends the report to the printer without showing the form.
+            If directprint = True Then
+                rptfrm.CrystalReportViewer1.PrintReport()
+                rptfrm.Dispose()
+            Else
+                rptfrm.ShowDialog()
+                rptfrm.Dispose()
 
-        End If
-        rpt.Dispose()
+            End If
+        Finally
+            rpt.Dispose()
+        End Try
     End Sub
 
     Private Function Checkdata() As Boolean

@@ -120,7 +120,7 @@ Public Class PagesTests
                                report = Ui.OpenForm(Of ReportForm)().CrystalReportViewer1.ReportSource.ToString
                                Ui.OpenForm(Of ReportForm)().Close()
                            End Sub)
-                   page.ButtonX6.PerformClick()
+                   WithReportFile(Sub() page.ButtonX6.PerformClick())
                    Assert.Contains("{Vw_ReceiptData.ID}=" & id, report)
 
                    PrjVariant.UserDeletRecord = False

@@ -53,6 +53,21 @@ Public Module Program
         Assert.True(seen, "the main window did not open for " & name)
     End Sub
 
+    ''' <summary>
+    ''' Runs body with a file in place where the receipt page loads the current receipt format's report
+    ''' from; the Crystal stand-in reads nothing from it.
+    ''' </summary>
+    Public Sub WithReportFile(body As Action)
+        Dim file = IO.Path.Combine(Application.StartupPath, "reports", PrjVariant.CurReceiptFormat & ".rpt")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(file))
+        IO.File.WriteAllText(file, "")
+        Try
+            body()
+        Finally
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
     ''' <summary>A fresh context on the start-up's connection, so each read sees what was saved since.</summary>
     Public Function Db() As BasculedbEntities
         Return New BasculedbEntities(PrjVariant.EntityConnectionString)

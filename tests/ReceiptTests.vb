@@ -126,7 +126,7 @@ Public Class ReceiptTests
                                report = Ui.OpenForm(Of ReportForm)().CrystalReportViewer1.ReportSource.ToString
                                Ui.OpenForm(Of ReportForm)().Close()
                            End Sub)
-                   page.BTXSave.PerformClick()
+                   WithReportFile(Sub() page.BTXSave.PerformClick())
                    Assert.Contains("{Vw_ReceiptData.ID}=" & id, report)
                    Assert.True(waiting, "WaitingForm was not shown while printing")
                    Assert.Null(Ui.OpenForm(Of WaitingForm)())

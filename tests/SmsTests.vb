@@ -215,9 +215,10 @@ Public Class SmsTests
 
     ''' <summary>
     ''' Weighs a new plate in and out on the receipt page with SMS sending on, for the given people, and
-    ''' saves it without printing; returns the receipt number, date and plate parts the page used.
+    ''' saves it, printing it only when print is given; returns the receipt number, date and plate parts the
+    ''' page used, and print gets what the report viewer was shown.
     ''' </summary>
-    Private Shared Function SaveCompleteReceipt(seller As Integer, Optional buyer As Integer = 2, Optional driver As Integer = 3) As String()
+    Private Shared Function SaveCompleteReceipt(seller As Integer, Optional buyer As Integer = 2, Optional driver As Integer = 3, Optional print As String() = Nothing) As String()
         Dim page = Ui.Show(New UCReceiptOperation)
         Try
             Dim plate = ReceiptTests.NewPlate()
@@ -230,8 +231,15 @@ Public Class SmsTests
             PrjVariant.Weight = 7500
             page.BTXReadSecondWeight.PerformClick()
             PrjVariant.SmsendEn = True
-            Ui.Answer = DialogResult.No
-            page.BTXSave.PerformClick()
+            Ui.Answer = If(print Is Nothing, DialogResult.No, DialogResult.Yes)
+            If print IsNot Nothing Then
+                Ui.When(Function() Ui.OpenForm(Of ReportForm)() IsNot Nothing,
+                        Sub()
+                            print(0) = Ui.OpenForm(Of ReportForm)().CrystalReportViewer1.ReportSource.ToString
+                            Ui.OpenForm(Of ReportForm)().Close()
+                        End Sub)
+            End If
+            WithReportFile(Sub() page.BTXSave.PerformClick())
             Return {page.TXBReceiptNumber.Text, page.MTXBDate.Text, plate(0), plate(1), plate(2), plate(3)}
         Finally
             Ui.Answer = DialogResult.Yes
@@ -271,7 +279,10 @@ Public Class SmsTests
                    PrjVariant.Smseller = True
                    PrjVariant.SmsBuyer = True
                    PrjVariant.SmsNetWeight = True
-                   Dim r = SaveCompleteReceipt(seller, buyer, driver)
+                   Dim printed(0) As String
+                   Dim r = SaveCompleteReceipt(seller, buyer, driver, printed)
+                   Dim number = r(0)
+                   Assert.Contains("{Vw_ReceiptData.ID}=" & Db().Tbl_ReceiptData.Where(Function(x) x.ReceiptNumber = number).Max(Function(x) x.ID) & Environment.NewLine, printed(0))
 
                    Dim nl = Environment.NewLine
                    Dim text = "سلام" & nl & "قبض:" & r(0) & nl & "تاریخ:" & r(1) & nl & "پلاک:" & r(3) & "-" & r(2) & "-" & r(4) & "-" & r(5) & nl &
