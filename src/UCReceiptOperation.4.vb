@@ -65,7 +65,7 @@ Partial Public Class UCReceiptOperation
         ' An empty text creates no SMS records for anyone.
         If SmsText.ToString.Trim = "" Then Exit Sub
 
-        If MySeller.PersonSmsEN = True Then
+        If MySeller IsNot Nothing AndAlso MySeller.PersonSmsEN = True Then
             Try
                 ' The part count is length \ 65 + 1, so 64 characters give 1 and 130 give 3.
                 MyEntity.Insert_Update_Tbl_SMS(0, MySeller.PersonName, MySeller.PersonMobile, tarikh.TarikhRuz, TimeString, SmsText.ToString.Trim, Len(SmsText.Trim) \ 65 + 1, Output)
@@ -74,7 +74,7 @@ Partial Public Class UCReceiptOperation
                 MessageBox.Show("خطا در ذخیره متن پیامک در بانک اطلاعات")
             End Try
         End If
-        If MyBuyer.PersonSmsEN = True Then
+        If MyBuyer IsNot Nothing AndAlso MyBuyer.PersonSmsEN = True Then
             Try
                 MyEntity.Insert_Update_Tbl_SMS(0, MyBuyer.PersonName, MyBuyer.PersonMobile, tarikh.TarikhRuz.ToString.Trim, TimeString, SmsText.ToString.Trim, Len(SmsText.Trim) \ 65 + 1, Output)
                 MyEntity.SaveChanges()
@@ -82,7 +82,7 @@ Partial Public Class UCReceiptOperation
                 MessageBox.Show("خطا در ذخیره متن پیامک در بانک اطلاعات")
             End Try
         End If
-        If MyDriver.PersonSmsEN = True Then
+        If MyDriver IsNot Nothing AndAlso MyDriver.PersonSmsEN = True Then
             Try
                 MyEntity.Insert_Update_Tbl_SMS(0, MyDriver.PersonName, MyDriver.PersonMobile, tarikh.TarikhRuz.ToString.Trim, TimeString, SmsText.ToString.Trim, Len(SmsText.Trim) \ 65 + 1, Output)
                 MyEntity.SaveChanges()
