@@ -202,6 +202,7 @@ Public Class UCSeller
             Exit Sub
         End If
         ' Rows named "-" can be neither edited nor deleted.
+        If RGVWare.SelectedRows.Count = 0 Then Exit Sub
         If RGVWare.SelectedRows(0).Cells("PersonName").Value.ToString = "-" Then
             MessageBox.Show("این گزینه قابل ویرایش نیست")
             Exit Sub
@@ -243,7 +244,7 @@ Public Class UCSeller
     Private Sub TXBMobile_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TXBMobile.KeyPress, TXBPhone.KeyPress
 
         ' Enter fails the digit test and is suppressed here, then sent on as Tab below.
-        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) And e.KeyChar <> Convert.ToChar(Keys.Delete) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -279,6 +280,7 @@ Public Class UCSeller
             MessageBox.Show("شما دسترسی لازم جهت حذف را ندارید . لطفا با مدیر سیستم تماس بگیرید")
             Exit Sub
         End If
+        If RGVWare.SelectedRows.Count = 0 Then Exit Sub
         If RGVWare.SelectedRows(0).Cells("PersonName").Value.ToString = "-" Then
             MessageBox.Show("این گزینه قابل حذف نیست")
             Exit Sub
