@@ -183,6 +183,7 @@ Public Class UCTruckType
 
         End If
         Dim ID As Integer
+        If RGVWare.SelectedRows.Count = 0 Then Exit Sub
         ' Rows named "-" are reserved and cannot be edited.
         If RGVWare.SelectedRows(0).Cells("TruckName").Value.ToString = "-" Then
             MessageBox.Show("این گزینه قابل ویرایش نیست")
@@ -256,6 +257,7 @@ Public Class UCTruckType
             Exit Sub
         End If
 
+        If RGVWare.SelectedRows.Count = 0 Then Exit Sub
         ' Rows named "-" are reserved and cannot be deleted.
         If CStr(RGVWare.SelectedRows(0).Cells("TruckName").Value).ToString = "-" Then
             MessageBox.Show("این گزینه قابل حذف نیست")
