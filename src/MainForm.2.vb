@@ -15,7 +15,7 @@ Partial Public Class MainForm
         ' The plan decides whether the section opens at all. The user right then decides between
         ' the module and the access-denied control.
         If PrjVariant.SoftPlan = "Geplan" Then
-            PanelMain.Controls.Clear()
+            ClearPanelMain()
             ' Declared As Object so that either the real module or UCAccessDenied can be assigned.
             ' The Dock and Add calls below are resolved late-bound.
             Dim UserControl As Object
@@ -36,7 +36,7 @@ Partial Public Class MainForm
         ' The flag is cleared before the control is constructed, so it sees a menu entry rather
         ' than an entry from a receipt form.
         PrjVariant.EnterBasicDataFromReceiptFormSign = False
-        PanelMain.Controls.Clear()
+        ClearPanelMain()
         Dim UserControl As New UCWare
         UserControl.Dock = DockStyle.Fill
         PanelMain.Controls.Add(UserControl)
@@ -44,7 +44,7 @@ Partial Public Class MainForm
 
     Private Sub ButtonItem15_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem15.Click, ButtonItem33.Click
         PrjVariant.EnterBasicDataFromReceiptFormSign = False
-        PanelMain.Controls.Clear()
+        ClearPanelMain()
         Dim UserControl As New UCSeller
         UserControl.Dock = DockStyle.Fill
         PanelMain.Controls.Add(UserControl)
@@ -52,14 +52,14 @@ Partial Public Class MainForm
 
     Private Sub ButtonItem14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem14.Click, ButtonItem34.Click
         PrjVariant.EnterBasicDataFromReceiptFormSign = False
-        PanelMain.Controls.Clear()
+        ClearPanelMain()
         Dim UserControl As New UCBuyer
         UserControl.Dock = DockStyle.Fill
         PanelMain.Controls.Add(UserControl)
     End Sub
 
     Private Sub ButtonItem9_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        PanelMain.Controls.Clear()
+        ClearPanelMain()
         Dim UserControl As New UCSofwareSeting
         UserControl.Dock = DockStyle.Fill
         PanelMain.Controls.Add(UserControl)
@@ -70,7 +70,7 @@ Partial Public Class MainForm
         ' gets the message instead.
         If PrjVariant.SoftPlan = "Stplan" Or PrjVariant.SoftPlan = "Adplan" Or PrjVariant.SoftPlan = "Geplan" Then
             PrjVariant.EnterBasicDataFromReceiptFormSign = False
-            PanelMain.Controls.Clear()
+            ClearPanelMain()
             Dim UserControl As New UCDriver
             UserControl.Dock = DockStyle.Fill
             PanelMain.Controls.Add(UserControl)
@@ -83,7 +83,7 @@ Partial Public Class MainForm
     Private Sub ButtonItem12_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem12.Click, ButtonItem36.Click
         If PrjVariant.SoftPlan = "Stplan" Or PrjVariant.SoftPlan = "Adplan" Or PrjVariant.SoftPlan = "Geplan" Then
             PrjVariant.EnterBasicDataFromReceiptFormSign = False
-            PanelMain.Controls.Clear()
+            ClearPanelMain()
             Dim UserControl As New UCTruckType
             UserControl.Dock = DockStyle.Fill
             PanelMain.Controls.Add(UserControl)
@@ -95,7 +95,7 @@ Partial Public Class MainForm
     Private Sub ButtonItem11_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem11.Click, ButtonItem37.Click
         If PrjVariant.SoftPlan = "Stplan" Or PrjVariant.SoftPlan = "Adplan" Or PrjVariant.SoftPlan = "Geplan" Then
             PrjVariant.EnterBasicDataFromReceiptFormSign = False
-            PanelMain.Controls.Clear()
+            ClearPanelMain()
             Dim UserControl As New UCOriginDestination
             UserControl.Dock = DockStyle.Fill
             PanelMain.Controls.Add(UserControl)
@@ -106,7 +106,7 @@ Partial Public Class MainForm
 
     Private Sub ButtonItem10_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem10.Click, ButtonItem38.Click
         If PrjVariant.SoftPlan = "Stplan" Or PrjVariant.SoftPlan = "Adplan" Or PrjVariant.SoftPlan = "Geplan" Then
-            PanelMain.Controls.Clear()
+            ClearPanelMain()
             Dim UserControl As New UCFastReceipt
             UserControl.Dock = DockStyle.Fill
             PanelMain.Controls.Add(UserControl)
@@ -169,7 +169,7 @@ Partial Public Class MainForm
     ''' Handles the report buttons and opens the receipt list (UCReceipList), despite its name.
     ''' </summary>
     Private Sub BI_Camera_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles BI_Report.Click, ButtonItem41.Click
-        PanelMain.Controls.Clear()
+        ClearPanelMain()
         Dim UserControl As New UCReceipList
         UserControl.Dock = DockStyle.Fill
         PanelMain.Controls.Add(UserControl)
@@ -181,7 +181,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub BI_Report_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BI_Camera.Click, ButtonItem43.Click
         If PrjVariant.SoftPlan = "Geplan" Then
-            PanelMain.Controls.Clear()
+            ClearPanelMain()
             Dim UserControl As New UCCamera
             UserControl.Dock = DockStyle.Fill
             PanelMain.Controls.Add(UserControl)
@@ -193,7 +193,7 @@ Partial Public Class MainForm
 
     Private Sub BI_SMS_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BI_SMS.Click, ButtonItem45.Click
         If PrjVariant.SoftPlan = "Adplan" Or PrjVariant.SoftPlan = "Geplan" Then
-            PanelMain.Controls.Clear()
+            ClearPanelMain()
             Dim UserControl As Object
             If PrjVariant.UserEditSMS = True Then
                 UserControl = New UCSms
@@ -210,7 +210,7 @@ Partial Public Class MainForm
 
     Private Sub BI_Financial_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BI_Financial.Click, ButtonItem44.Click
         If PrjVariant.SoftPlan = "Stplan" Or PrjVariant.SoftPlan = "Adplan" Or PrjVariant.SoftPlan = "Geplan" Then
-            PanelMain.Controls.Clear()
+            ClearPanelMain()
             Dim UserControl As Object
             If PrjVariant.UserEditFinancial = True Then
                 UserControl = New UCFinancial
@@ -273,7 +273,7 @@ Partial Public Class MainForm
         ' the panel once per request rather than on every tick.
         If PrjVariant.BackGroundTimerEnable = True Then
             PrjVariant.BackGroundTimerEnable = False
-            PanelMain.Controls.Clear()
+            ClearPanelMain()
             Dim UserControl As New UCPictureBoxMain
             UserControl.Dock = DockStyle.Fill
             PanelMain.Controls.Add(UserControl)
@@ -282,7 +282,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ButtonItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BI_Receipt.Click, ButtonItem40.Click
-        PanelMain.Controls.Clear()
+        ClearPanelMain()
         Dim UserControl As New UCReceiptOperation
         UserControl.Dock = DockStyle.Fill
         PanelMain.Controls.Add(UserControl)
@@ -290,7 +290,7 @@ Partial Public Class MainForm
 
     Private Sub ButtonItem9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem9.Click, ButtonItem39.Click
         If PrjVariant.SoftPlan = "Adplan" Or PrjVariant.SoftPlan = "Geplan" Then
-            PanelMain.Controls.Clear()
+            ClearPanelMain()
             Dim UserControl As New UCWareEvaluationGroup
             UserControl.Dock = DockStyle.Fill
             PanelMain.Controls.Add(UserControl)
@@ -303,7 +303,7 @@ Partial Public Class MainForm
     Private Sub ButtonItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem4.Click, ButtonItem5.Click
         If PrjVariant.SoftPlan = "Adplan" Or PrjVariant.SoftPlan = "Geplan" Then
 
-            PanelMain.Controls.Clear()
+            ClearPanelMain()
             Dim UserControl As New UCPerson
             UserControl.Dock = DockStyle.Fill
             PanelMain.Controls.Add(UserControl)
@@ -314,7 +314,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ButtonItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem7.Click
-        PanelMain.Controls.Clear()
+        ClearPanelMain()
         Dim UserControl As New UCAbout
         UserControl.Dock = DockStyle.Fill
         PanelMain.Controls.Add(UserControl)
