@@ -181,6 +181,7 @@ Public Class UCBuyer
 
         PrjVariant.UCCancel = True
         auxiliaryForm.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub BTXEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXEdit.Click

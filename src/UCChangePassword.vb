@@ -78,5 +78,6 @@ Public Class UCChangePassword
     Private Sub BTXExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXExit.Click
         Me.Parent.Controls.Clear()
         PrjVariant.BackGroundTimerEnable = True
+        Me.Dispose()
     End Sub
 End Class

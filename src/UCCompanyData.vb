@@ -220,5 +220,6 @@ Public Class UCCompanyData
         ' Removes this control from its host and re-enables the background timer.
         Me.Parent.Controls.Clear()
         PrjVariant.BackGroundTimerEnable = True
+        Me.Dispose()
     End Sub
 End Class

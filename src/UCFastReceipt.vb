@@ -172,6 +172,7 @@ Public Class UCFastReceipt
         ' timer back on.
         Me.Parent.Controls.Clear()
         PrjVariant.BackGroundTimerEnable = True
+        Me.Dispose()
     End Sub
     Private Sub BTXReadWeight_Click(sender As System.Object, e As System.EventArgs) Handles BTXReadWeight.Click
         'Read Current Weight from Static Weight

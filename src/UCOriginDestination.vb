@@ -139,6 +139,7 @@ Public Class UCOriginDestination
         ' Tells the caller that no entry was picked.
         PrjVariant.UCCancel = True
         auxiliaryForm.Close()
+        Me.Dispose()
     End Sub
     Private Sub BTXEdit_Click(sender As Object, e As EventArgs) Handles BTXEdit.Click
         If PrjVariant.UserEditBasicData = False Then

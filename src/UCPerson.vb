@@ -198,6 +198,7 @@ Public Class UCPerson
         ' with the value.
         PrjVariant.UCCancel = True
         auxiliaryForm.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub BTXEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXEdit.Click

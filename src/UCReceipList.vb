@@ -21,6 +21,7 @@ Public Class UCReceipList
     Private Sub ButtonX3_Click(sender As Object, e As EventArgs) Handles ButtonX3.Click
         Me.Parent.Controls.Clear()
         PrjVariant.BackGroundTimerEnable = True
+        Me.Dispose()
     End Sub
 
     ''' <summary>New and edit both open the receipt page in this page's place; edit loads the chosen receipt there as the receipt search does.</summary>
@@ -38,6 +39,7 @@ Public Class UCReceipList
             UserControl.TimerCheckPelak.Enabled = False
             UserControl.LoadSearchedReceipt()
         End If
+        Me.Dispose()
     End Sub
 
     Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles ButtonX1.Click

@@ -193,6 +193,7 @@ Public Class UCSeller
 
         PrjVariant.UCCancel = True
         auxiliaryForm.Close()
+        Me.Dispose()
 
     End Sub
 

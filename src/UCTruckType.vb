@@ -173,6 +173,7 @@ Public Class UCTruckType
         ' UCCancel True marks that the screen closed without a choice.
         PrjVariant.UCCancel = True
         auxiliaryForm.Close()
+        Me.Dispose()
 
     End Sub
 

@@ -102,6 +102,7 @@ Public Class UCUser
         ' back on.
         Me.Parent.Controls.Clear()
         PrjVariant.BackGroundTimerEnable = True
+        Me.Dispose()
     End Sub
     ''' <summary>
     ''' Switches the screen between modes. New clears the fields and ids; Edit keeps the values

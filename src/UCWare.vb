@@ -190,6 +190,7 @@ Public Class UCWare
         ' False with a value.
         UCCancel = True
         auxiliaryForm.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub BTXEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXEdit.Click

@@ -89,6 +89,7 @@ Public Class UCWareEvaluationGroup
     Private Sub BTXExit_Click(sender As Object, e As EventArgs) Handles BTXExit.Click
         Me.Parent.Controls.Clear()
         PrjVariant.BackGroundTimerEnable = True
+        Me.Dispose()
     End Sub
 
     Private Sub BTXEdit_Click(sender As Object, e As EventArgs) Handles BTXEdit.Click
