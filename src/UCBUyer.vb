@@ -224,7 +224,7 @@ Public Class UCBuyer
 
     End Sub
     Private Sub TXBMobile_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TXBMobile.KeyPress, TXBPhone.KeyPress
-        If (Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back)) And e.KeyChar <> Convert.ToChar(Keys.Delete) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = Chr(Keys.Enter) Then

@@ -22,7 +22,7 @@ Public Class UCBackup
         sender.BackColor = Color.White
     End Sub
     Private Sub TXBBackupPeriod_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TXBBackupPeriod.KeyPress
-        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) And e.KeyChar <> Convert.ToChar(Keys.Delete) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = Convert.ToChar(Keys.Return) Then

@@ -11,7 +11,7 @@ Public Class UCIndicator
         sender.BackColor = Color.White
     End Sub
     Private Sub TXBIndicatorID_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TXBIndicatorID.KeyPress, TXBStartCode.KeyPress, TXBNumberOfByte.KeyPress, TXBStartWeight.KeyPress, TXBNumberOfWeight.KeyPress
-        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) And e.KeyChar <> Convert.ToChar(Keys.Delete) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = Convert.ToChar(Keys.Return) Then

@@ -224,7 +224,7 @@ Public Class UCTruckType
     Private Sub TXBTariff_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TXBTariff.KeyPress
         ' Digits pass, and Enter is blocked here and then turned into Tab. Text that reaches the
         ' box another way is still parsed later by Val.
-        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) And e.KeyChar <> Convert.ToChar(Keys.Delete) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then

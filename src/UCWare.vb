@@ -225,9 +225,8 @@ Public Class UCWare
         End If
     End Sub
     Private Sub TXBPrice_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TXBPrice.KeyPress
-        ' Keys.Delete converts to character 46, which is '.', so a period also passes. Return is
-        ' blocked here too and only moves focus.
-        If (Not IsNumeric(e.KeyChar)) And (e.KeyChar <> Convert.ToChar(Keys.Back)) And (e.KeyChar <> Convert.ToChar(Keys.Delete)) Then
+        ' Only digits and Backspace pass. Return is blocked here too and only moves focus.
+        If (Not IsNumeric(e.KeyChar)) And (e.KeyChar <> Convert.ToChar(Keys.Back)) Then
             e.Handled = True
         End If
         If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Return) Then

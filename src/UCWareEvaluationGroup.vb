@@ -128,7 +128,7 @@ Public Class UCWareEvaluationGroup
     End Sub
 
     Private Sub TXBPrice_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TXBPrice.KeyPress
-        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) And e.KeyChar <> Convert.ToChar(Keys.Delete) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
