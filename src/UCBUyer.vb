@@ -190,6 +190,7 @@ Public Class UCBuyer
             Exit Sub
         End If
         ' Rows named "-" can be neither edited nor deleted.
+        If Me.RGVWare.SelectedRows.Count = 0 Then Exit Sub
         If Me.RGVWare.SelectedRows(0).Cells("PersonName").Value.ToString = "-" Then
             MessageBox.Show("این گزینه قابل ویرایش نیست")
             Exit Sub
@@ -270,6 +271,7 @@ Public Class UCBuyer
             MessageBox.Show("شما دسترسی لازم جهت حذف را ندارید . لطفا با مدیر سیستم تماس بگیرید")
             Exit Sub
         End If
+        If Me.RGVWare.SelectedRows.Count = 0 Then Exit Sub
         If Me.RGVWare.SelectedRows(0).Cells("PersonName").Value.ToString = "-" Then
             MessageBox.Show("این گزینه قابل حذف نیست")
             Exit Sub

@@ -248,8 +248,9 @@ Public Class UCUser
     End Sub
     Private Sub BTXEdit_Click(sender As Object, e As EventArgs) Handles BTXEdit.Click
 
-        ' The built-in administrator is recognised only by this exact UserName text. A row is
-        ' assumed to be selected; with none, SelectedRows(0) throws.
+        ' The built-in administrator is recognised only by this exact UserName text. With no row
+        ' selected there is nothing to edit.
+        If Me.RGVWare.SelectedRows.Count = 0 Then Exit Sub
         If Me.RGVWare.SelectedRows(0).Cells("UserName").Value.ToString = "مدیر سیستم" Then
             System.Windows.Forms.MessageBox.Show("این گزینه قابل ویرایش نیست")
             Exit Sub
@@ -366,6 +367,7 @@ Public Class UCUser
 
     Private Sub BTXDelete_Click(sender As Object, e As EventArgs) Handles BTXDelete.Click
 
+        If Me.RGVWare.SelectedRows.Count = 0 Then Exit Sub
         If Me.RGVWare.SelectedRows(0).Cells("UserName").Value.ToString = "مدیر سیستم" Then
             System.Windows.Forms.MessageBox.Show("این گزینه قابل حذف نیست")
             Exit Sub

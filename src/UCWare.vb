@@ -197,6 +197,8 @@ Public Class UCWare
         If UserEditBasicData = False Then
             MessageBox.Show("شما دسترسی لازم جهت ویرایش را ندارید . لطفا با مدیر سیستم تماس بگیرید")
             Exit Sub
+        ElseIf RGVWare.SelectedRows.Count = 0 Then
+            Exit Sub
         ElseIf RGVWare.SelectedRows(0).Cells("WareName").Value.ToString = "-" Then
             MessageBox.Show("این گزینه قابل ویرایش نیست")
             Exit Sub
@@ -256,6 +258,8 @@ Public Class UCWare
     Private Sub BTXDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXDelete.Click
         If UserDeleteBasicData = False Then
             MessageBox.Show("شما دسترسی لازم جهت حذف را ندارید . لطفا با مدیر سیستم تماس بگیرید")
+            Exit Sub
+        ElseIf RGVWare.SelectedRows.Count = 0 Then
             Exit Sub
         ElseIf RGVWare.SelectedRows(0).Cells("WareName").Value.ToString = "-" Then
             MessageBox.Show("این گزینه قابل حذف نیست")
