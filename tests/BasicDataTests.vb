@@ -269,6 +269,22 @@ Public Class BasicDataTests
                End Sub)
     End Sub
 
+    <Theory>
+    <InlineData("UCWare")>
+    <InlineData("UCSeller")>
+    <InlineData("UCBuyer")>
+    <InlineData("UCDriver")>
+    <InlineData("UCTruckType")>
+    Public Sub EditAndDeleteDoNothingWhenTheSearchLeavesNoRow(page As String)
+        Behind(Sub()
+                   Dim uc = Ui.Show(NewPage(page))
+                   Assert.Empty(Search(Grid(uc), NameColumn(page), Unique("none")))
+                   Press(uc, "BTXEdit")
+                   Press(uc, "BTXDelete")
+                   Assert.Empty(Ui.Messages)
+               End Sub)
+    End Sub
+
     ''' <summary>Opens the page in auxiliaryForm as the receipt page does and runs a step on it; returns when the window closes.</summary>
     Private Shared Sub FromReceiptPage(page As String, act As Action(Of UserControl))
         PrjVariant.USerControlName = page

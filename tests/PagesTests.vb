@@ -95,6 +95,7 @@ Public Class PagesTests
                    Dim host = page.Parent
                    page.BTXExit.PerformClick()
                    Assert.Empty(host.Controls)
+                   Assert.True(page.IsDisposed)
                    host.FindForm().Close()
                End Sub)
     End Sub

@@ -196,12 +196,15 @@ Public Class SmsTests
                    BehindLicence()
                    Dim main As New MainForm
                    main.SmsTimer.Enabled = False
+                   ' The start picture would otherwise take the panel on the timer's first tick.
+                   main.BackGroundTimer.Enabled = False
                    main.Show()
                    Ui.Pump(100)
                    main.ButtonItem3.RaiseClick()
-                   Assert.IsType(Of UCSmsSetting)(main.PanelMain.Controls(0))
+                   Dim settings = Assert.IsType(Of UCSmsSetting)(main.PanelMain.Controls(0))
                    main.BI_SMS.RaiseClick()
                    Assert.IsType(Of UCSms)(main.PanelMain.Controls(0))
+                   Assert.True(settings.IsDisposed)
                    PrjVariant.UserEditSMS = False
                    main.BI_SMS.RaiseClick()
                    Assert.IsType(Of UCAccessDenied)(main.PanelMain.Controls(0))
