@@ -1,7 +1,7 @@
 Public Class DataBaseForm
     Dim Conn As String
     Dim Entityconn As String
-    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXSave.Click
+    Private Sub BTXSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXSave.Click
         If PrjVariant.SysAdminPass <> TXBSysAdminPass.Text.Trim Then
             MessageBox.Show("رمز عبور مدیر سیستم صحیح نمی باشد")
         Else

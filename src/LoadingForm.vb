@@ -34,7 +34,7 @@ Public Class LoadingForm
         End If
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles TimerLoginLoad.Tick
+    Private Sub TimerLoginLoad_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles TimerLoginLoad.Tick
         ' Disabled first so the Tick body runs once, about 2000 ms after the splash appears.
         TimerLoginLoad.Enabled = False
         ' CLR must run before RegisteryConnectionString, which branches on the SoftPlan it sets.

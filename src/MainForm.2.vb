@@ -166,9 +166,9 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Handles the report buttons and opens the receipt list (UCReceipList), despite its name.
+    ''' Handles the report buttons and opens the receipt list (UCReceipList).
     ''' </summary>
-    Private Sub BI_Camera_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles BI_Report.Click, ButtonItem41.Click
+    Private Sub BI_Report_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BI_Report.Click, ButtonItem41.Click
         ClearPanelMain()
         Dim UserControl As New UCReceipList
         UserControl.Dock = DockStyle.Fill
@@ -176,10 +176,9 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Handles the camera buttons and opens UCCamera, despite its name. Only the Geplan plan gets
-    ''' in.
+    ''' Handles the camera buttons and opens UCCamera. Only the Geplan plan gets in.
     ''' </summary>
-    Private Sub BI_Report_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BI_Camera.Click, ButtonItem43.Click
+    Private Sub BI_Camera_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BI_Camera.Click, ButtonItem43.Click
         If PrjVariant.SoftPlan = "Geplan" Then
             ClearPanelMain()
             Dim UserControl As New UCCamera
@@ -281,7 +280,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ButtonItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BI_Receipt.Click, ButtonItem40.Click
+    Private Sub BI_Receipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BI_Receipt.Click, ButtonItem40.Click
         ClearPanelMain()
         Dim UserControl As New UCReceiptOperation
         UserControl.Dock = DockStyle.Fill

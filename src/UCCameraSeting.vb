@@ -20,7 +20,7 @@ Public Class UCCameraSeting
 
     End Sub
 
-    Private Sub UCGateControl_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub UCCameraSeting_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim Data As Tbl_SoftwareSeting
         Using Dc As New BasculedbEntities(PrjVariant.EntityConnectionString)

@@ -72,7 +72,7 @@ Public Class UCCompanyData
         sender.BackColor = Color.White
     End Sub
 
-    Private Sub UCChangePassword_Load(ByVal sender As Object, _
+    Private Sub UCCompanyData_Load(ByVal sender As Object, _
         ByVal e As System.EventArgs) Handles MyBase.Load
         loadCurrentCompanyData()
         EnglishtoFarsiLanguageSwitch()

@@ -28,7 +28,7 @@ Public Class UCFirstWeightingList
         auxiliaryForm.Close()
     End Sub
 
-    Private Sub UCSearch_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub UCFirstWeightingList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadDatagrid()
     End Sub
 

@@ -128,7 +128,7 @@ Public Class UCPerson
 
 #Region " Events Handlers "
 
-    Private Sub UCSeller_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub UCPerson_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadDatagrid()
         Module1.EnglishtoFarsiLanguageSwitch()
         BTXNew.Focus()
@@ -233,7 +233,7 @@ Public Class UCPerson
         sender.BackColor = Color.White
     End Sub
 
-    Private Sub UCSeller_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress, TXBName.KeyPress, TXBAddress.KeyPress
+    Private Sub UCPerson_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress, TXBName.KeyPress, TXBAddress.KeyPress
         If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Enter) Then
             SendKeys.Send("{Tab}")
             e.Handled = True

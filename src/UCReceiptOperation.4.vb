@@ -126,7 +126,7 @@ Partial Public Class UCReceiptOperation
 
 #End Region
 
-    Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles BTXUniqeSearch.Click
+    Private Sub BTXUniqeSearch_Click(sender As Object, e As EventArgs) Handles BTXUniqeSearch.Click
         ' A blank code is ignored, so no lookup runs with an empty key.
         If TXBUniqeCode.Text.Trim.Length = 0 Then Exit Sub
         BTXUniqeSearch.Enabled = False

@@ -295,7 +295,7 @@ Public Class UCUser
       TXBMobile.GotFocus, TXBPhone.GotFocus, TXBAddress.GotFocus
         sender.BackColor = Color.Yellow
     End Sub
-    Private Sub TXBCompanyName_LostFocus(sender As Object, e As EventArgs) Handles TXBUser.LostFocus, TXBPass.LostFocus,
+    Private Sub TXBUser_LostFocus(sender As Object, e As EventArgs) Handles TXBUser.LostFocus, TXBPass.LostFocus,
       TXBMobile.LostFocus, TXBPhone.LostFocus, TXBAddress.LostFocus
         sender.BackColor = Color.White
     End Sub
