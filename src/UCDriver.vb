@@ -230,7 +230,7 @@ Public Class UCDriver
     Private Sub UCDriver_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress, TXBAddress.KeyPress, TXBName.KeyPress
 
         ' Enter acts as Tab. Handled stops the key from reaching the control.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Return) Then
             SendKeys.Send("{Tab}")
             e.Handled = True
         End If
@@ -241,7 +241,7 @@ Public Class UCDriver
         If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) Then
             e.Handled = True
         End If
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Return) Then
             ' Enter is not a digit, so the check above has already set Handled. Enter is therefore
             ' dropped and only moves focus to the next field.
             SendKeys.Send("{Tab}")

@@ -437,9 +437,9 @@ Public Class UCFastReceipt
     End Sub
     Private Sub TXBLpNumber2left_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _
         TXBLpNumber2left.KeyPress, TXBLpnumber2Right.KeyPress, TXBLpNumber3.KeyPress
-        ' Allows digits, backspace (8) and "." (46). Enter is not among them, so it is already
+        ' Allows digits, Backspace and "." (46). Enter is not among them, so it is already
         ' marked handled here and only turned into a Tab below.
-        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(8) And e.KeyChar <> Convert.ToChar(46) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) And e.KeyChar <> Convert.ToChar(46) Then
             e.Handled = True
         End If
         If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Enter) Then

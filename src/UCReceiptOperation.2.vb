@@ -246,14 +246,14 @@ Partial Public Class UCReceiptOperation
     End Sub
     Private Sub TXBLpNumber2left_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TXBLpnumber2Right.KeyPress, TXBLpNumber3.KeyPress, TXBLpNumber2left.KeyPress, TXBIDWare.KeyPress, TXBIDSeller.KeyPress, TXBIDBuyer.KeyPress, TXBIDDriver.KeyPress, TXBIDTruckType.KeyPress, TXBIDOrigin.KeyPress, TXBIDDestination.KeyPress, TXBReceiptNumber.KeyPress, TXBWarePrice.KeyPress, TXBWeightDrop.KeyPress, TXBOriginWeight.KeyPress, TXBDiscount.KeyPress, TXBTax.KeyPress, TXBFirstWeight.KeyPress, TXBSecondWeight.KeyPress
 
-        ' Only digits, backspace (8) and the period (46) get through; every other key, including
+        ' Only digits, Backspace and the period (46) get through; every other key, including
         ' Enter, is swallowed. A minus sign is blocked, so negative values cannot be typed.
-        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = Convert.ToChar(8) And Not e.KeyChar = Convert.ToChar(46) Then
+        If Not IsNumeric(e.KeyChar) And Not e.KeyChar = Convert.ToChar(Keys.Back) And Not e.KeyChar = Convert.ToChar(46) Then
             e.Handled = True
         End If
         ' Enter was already marked handled above, so no character is inserted; it only moves focus
         ' to the next control in tab order.
-        If e.KeyChar = ChrW(13) Then
+        If e.KeyChar = ChrW(Keys.Return) Then
             SendKeys.Send("{Tab}")
         End If
 
