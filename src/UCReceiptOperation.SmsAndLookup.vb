@@ -63,12 +63,12 @@ Partial Public Class UCReceiptOperation
         SmsText &= PrjVariant.SmsEndText
 
         ' An empty text creates no SMS records for anyone.
-        If SmsText.ToString.Trim = "" Then Exit Sub
+        If SmsText.Trim = "" Then Exit Sub
 
         If MySeller IsNot Nothing AndAlso MySeller.PersonSmsEN = True Then
             Try
                 ' The part count is length \ 65 + 1, so 64 characters give 1 and 130 give 3.
-                MyEntity.Insert_Update_Tbl_SMS(0, MySeller.PersonName, MySeller.PersonMobile, tarikh.TarikhRuz, TimeString, SmsText.ToString.Trim, Len(SmsText.Trim) \ 65 + 1, Output)
+                MyEntity.Insert_Update_Tbl_SMS(0, MySeller.PersonName, MySeller.PersonMobile, tarikh.TarikhRuz, TimeString, SmsText.Trim, Len(SmsText.Trim) \ 65 + 1, Output)
                 MyEntity.SaveChanges()
             Catch ex As Exception
                 MessageBox.Show("خطا در ذخیره متن پیامک در بانک اطلاعات")
@@ -76,7 +76,7 @@ Partial Public Class UCReceiptOperation
         End If
         If MyBuyer IsNot Nothing AndAlso MyBuyer.PersonSmsEN = True Then
             Try
-                MyEntity.Insert_Update_Tbl_SMS(0, MyBuyer.PersonName, MyBuyer.PersonMobile, tarikh.TarikhRuz.ToString.Trim, TimeString, SmsText.ToString.Trim, Len(SmsText.Trim) \ 65 + 1, Output)
+                MyEntity.Insert_Update_Tbl_SMS(0, MyBuyer.PersonName, MyBuyer.PersonMobile, tarikh.TarikhRuz.Trim, TimeString, SmsText.Trim, Len(SmsText.Trim) \ 65 + 1, Output)
                 MyEntity.SaveChanges()
             Catch ex As Exception
                 MessageBox.Show("خطا در ذخیره متن پیامک در بانک اطلاعات")
@@ -84,7 +84,7 @@ Partial Public Class UCReceiptOperation
         End If
         If MyDriver IsNot Nothing AndAlso MyDriver.PersonSmsEN = True Then
             Try
-                MyEntity.Insert_Update_Tbl_SMS(0, MyDriver.PersonName, MyDriver.PersonMobile, tarikh.TarikhRuz.ToString.Trim, TimeString, SmsText.ToString.Trim, Len(SmsText.Trim) \ 65 + 1, Output)
+                MyEntity.Insert_Update_Tbl_SMS(0, MyDriver.PersonName, MyDriver.PersonMobile, tarikh.TarikhRuz.Trim, TimeString, SmsText.Trim, Len(SmsText.Trim) \ 65 + 1, Output)
                 MyEntity.SaveChanges()
             Catch ex As Exception
                 MessageBox.Show("خطا در ذخیره متن پیامک در بانک اطلاعات")
@@ -94,7 +94,7 @@ Partial Public Class UCReceiptOperation
             ' One Try covers the whole loop, so a failed insert skips the remaining contacts.
             Try
                 For i As Integer = 0 To ListOfBuyerSms.Count - 1
-                    MyEntity.Insert_Update_Tbl_SMS(0, ListOfBuyerSms(i).PersonName, ListOfBuyerSms(i).PersonMobile, tarikh.TarikhRuz.ToString.Trim, TimeString, SmsText.ToString.Trim, Len(SmsText.Trim) \ 65 + 1, Output)
+                    MyEntity.Insert_Update_Tbl_SMS(0, ListOfBuyerSms(i).PersonName, ListOfBuyerSms(i).PersonMobile, tarikh.TarikhRuz.Trim, TimeString, SmsText.Trim, Len(SmsText.Trim) \ 65 + 1, Output)
                     MyEntity.SaveChanges()
                 Next
             Catch ex As Exception
