@@ -181,6 +181,7 @@ Public Class UCBuyer
 
         PrjVariant.UCCancel = True
         auxiliaryForm.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub BTXEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXEdit.Click
@@ -189,6 +190,7 @@ Public Class UCBuyer
             Exit Sub
         End If
         ' Rows named "-" can be neither edited nor deleted.
+        If Me.RGVWare.SelectedRows.Count = 0 Then Exit Sub
         If Me.RGVWare.SelectedRows(0).Cells("PersonName").Value.ToString = "-" Then
             MessageBox.Show("این گزینه قابل ویرایش نیست")
             Exit Sub
@@ -223,7 +225,7 @@ Public Class UCBuyer
 
     End Sub
     Private Sub TXBMobile_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TXBMobile.KeyPress, TXBPhone.KeyPress
-        If (Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back)) And e.KeyChar <> Convert.ToChar(Keys.Delete) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = Chr(Keys.Enter) Then
@@ -269,6 +271,7 @@ Public Class UCBuyer
             MessageBox.Show("شما دسترسی لازم جهت حذف را ندارید . لطفا با مدیر سیستم تماس بگیرید")
             Exit Sub
         End If
+        If Me.RGVWare.SelectedRows.Count = 0 Then Exit Sub
         If Me.RGVWare.SelectedRows(0).Cells("PersonName").Value.ToString = "-" Then
             MessageBox.Show("این گزینه قابل حذف نیست")
             Exit Sub

@@ -189,6 +189,7 @@ Public Class UCDriver
         End If
         PrjVariant.UCCancel = True
         auxiliaryForm.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub BTXEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXEdit.Click
@@ -200,6 +201,7 @@ Public Class UCDriver
         End If
 
         ' A row whose name is "-" can't be edited or deleted.
+        If RGVWare.SelectedRows.Count = 0 Then Exit Sub
         If RGVWare.SelectedRows(0).Cells("PersonName").Value.ToString = "-" Then
             MessageBox.Show("این گزینه قابل ویرایش نیست")
             Exit Sub
@@ -228,7 +230,7 @@ Public Class UCDriver
     Private Sub UCDriver_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress, TXBAddress.KeyPress, TXBName.KeyPress
 
         ' Enter acts as Tab. Handled stops the key from reaching the control.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Return) Then
             SendKeys.Send("{Tab}")
             e.Handled = True
         End If
@@ -236,10 +238,10 @@ Public Class UCDriver
     End Sub
 
     Private Sub TXBMobile_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TXBPhone.KeyPress, TXBMobile.KeyPress
-        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) And e.KeyChar <> Convert.ToChar(Keys.Delete) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) Then
             e.Handled = True
         End If
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Return) Then
             ' Enter is not a digit, so the check above has already set Handled. Enter is therefore
             ' dropped and only moves focus to the next field.
             SendKeys.Send("{Tab}")
@@ -271,6 +273,7 @@ Public Class UCDriver
             Exit Sub
         End If
 
+        If RGVWare.SelectedRows.Count = 0 Then Exit Sub
         If RGVWare.SelectedRows(0).Cells("PersonName").Value.ToString = "-" Then
             MessageBox.Show("این گزینه قابل حذف نیست")
             Exit Sub

@@ -172,6 +172,7 @@ Public Class UCFastReceipt
         ' timer back on.
         Me.Parent.Controls.Clear()
         PrjVariant.BackGroundTimerEnable = True
+        Me.Dispose()
     End Sub
     Private Sub BTXReadWeight_Click(sender As System.Object, e As System.EventArgs) Handles BTXReadWeight.Click
         'Read Current Weight from Static Weight
@@ -409,8 +410,9 @@ Public Class UCFastReceipt
     Private Sub CBXWare_LostFocus(sender As System.Object, e As System.EventArgs) Handles CBXWare.LostFocus, CBXSeller.LostFocus, CBXBuyer.LostFocus, CBXDriver.LostFocus, CBXTruckType.LostFocus, CBXOrigin.LostFocus, CBXDestination.LostFocus
         sender.BackColor = Color.White
         sender.DroppedDown = False
-        ' An empty choice is replaced by the first item, so leaving a list never keeps a blank.
-        If sender.SelectedIndex = -1 Or sender.text = "" Then
+        ' An empty choice is replaced by the first item, so leaving a list that has items never
+        ' keeps a blank.
+        If (sender.SelectedIndex = -1 Or sender.text = "") AndAlso sender.Items.Count > 0 Then
             sender.SelectedIndex = 0
         End If
 
@@ -435,9 +437,9 @@ Public Class UCFastReceipt
     End Sub
     Private Sub TXBLpNumber2left_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles _
         TXBLpNumber2left.KeyPress, TXBLpnumber2Right.KeyPress, TXBLpNumber3.KeyPress
-        ' Allows digits, backspace (8) and "." (46). Enter is not among them, so it is already
+        ' Allows digits, Backspace and "." (46). Enter is not among them, so it is already
         ' marked handled here and only turned into a Tab below.
-        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(8) And e.KeyChar <> Convert.ToChar(46) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) And e.KeyChar <> Convert.ToChar(46) Then
             e.Handled = True
         End If
         If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Enter) Then

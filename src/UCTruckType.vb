@@ -173,6 +173,7 @@ Public Class UCTruckType
         ' UCCancel True marks that the screen closed without a choice.
         PrjVariant.UCCancel = True
         auxiliaryForm.Close()
+        Me.Dispose()
 
     End Sub
 
@@ -183,6 +184,7 @@ Public Class UCTruckType
 
         End If
         Dim ID As Integer
+        If RGVWare.SelectedRows.Count = 0 Then Exit Sub
         ' Rows named "-" are reserved and cannot be edited.
         If RGVWare.SelectedRows(0).Cells("TruckName").Value.ToString = "-" Then
             MessageBox.Show("این گزینه قابل ویرایش نیست")
@@ -222,7 +224,7 @@ Public Class UCTruckType
     Private Sub TXBTariff_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TXBTariff.KeyPress
         ' Digits pass, and Enter is blocked here and then turned into Tab. Text that reaches the
         ' box another way is still parsed later by Val.
-        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) And e.KeyChar <> Convert.ToChar(Keys.Delete) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then
@@ -256,6 +258,7 @@ Public Class UCTruckType
             Exit Sub
         End If
 
+        If RGVWare.SelectedRows.Count = 0 Then Exit Sub
         ' Rows named "-" are reserved and cannot be deleted.
         If CStr(RGVWare.SelectedRows(0).Cells("TruckName").Value).ToString = "-" Then
             MessageBox.Show("این گزینه قابل حذف نیست")

@@ -190,11 +190,14 @@ Public Class UCWare
         ' False with a value.
         UCCancel = True
         auxiliaryForm.Close()
+        Me.Dispose()
     End Sub
 
     Private Sub BTXEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXEdit.Click
         If UserEditBasicData = False Then
             MessageBox.Show("شما دسترسی لازم جهت ویرایش را ندارید . لطفا با مدیر سیستم تماس بگیرید")
+            Exit Sub
+        ElseIf RGVWare.SelectedRows.Count = 0 Then
             Exit Sub
         ElseIf RGVWare.SelectedRows(0).Cells("WareName").Value.ToString = "-" Then
             MessageBox.Show("این گزینه قابل ویرایش نیست")
@@ -224,9 +227,8 @@ Public Class UCWare
         End If
     End Sub
     Private Sub TXBPrice_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TXBPrice.KeyPress
-        ' Keys.Delete converts to character 46, which is '.', so a period also passes. Return is
-        ' blocked here too and only moves focus.
-        If (Not IsNumeric(e.KeyChar)) And (e.KeyChar <> Convert.ToChar(Keys.Back)) And (e.KeyChar <> Convert.ToChar(Keys.Delete)) Then
+        ' Only digits and Backspace pass. Return is blocked here too and only moves focus.
+        If (Not IsNumeric(e.KeyChar)) And (e.KeyChar <> Convert.ToChar(Keys.Back)) Then
             e.Handled = True
         End If
         If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Return) Then
@@ -256,6 +258,8 @@ Public Class UCWare
     Private Sub BTXDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTXDelete.Click
         If UserDeleteBasicData = False Then
             MessageBox.Show("شما دسترسی لازم جهت حذف را ندارید . لطفا با مدیر سیستم تماس بگیرید")
+            Exit Sub
+        ElseIf RGVWare.SelectedRows.Count = 0 Then
             Exit Sub
         ElseIf RGVWare.SelectedRows(0).Cells("WareName").Value.ToString = "-" Then
             MessageBox.Show("این گزینه قابل حذف نیست")

@@ -89,6 +89,7 @@ Public Class UCWareEvaluationGroup
     Private Sub BTXExit_Click(sender As Object, e As EventArgs) Handles BTXExit.Click
         Me.Parent.Controls.Clear()
         PrjVariant.BackGroundTimerEnable = True
+        Me.Dispose()
     End Sub
 
     Private Sub BTXEdit_Click(sender As Object, e As EventArgs) Handles BTXEdit.Click
@@ -127,7 +128,7 @@ Public Class UCWareEvaluationGroup
     End Sub
 
     Private Sub TXBPrice_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TXBPrice.KeyPress
-        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) And e.KeyChar <> Convert.ToChar(Keys.Delete) Then
+        If Not IsNumeric(e.KeyChar) And e.KeyChar <> Convert.ToChar(Keys.Back) Then
             e.Handled = True
         End If
         If e.KeyChar = ChrW(Keys.Return) Then

@@ -95,6 +95,7 @@ Public Class PagesTests
                    Dim host = page.Parent
                    page.BTXExit.PerformClick()
                    Assert.Empty(host.Controls)
+                   Assert.True(page.IsDisposed)
                    host.FindForm().Close()
                End Sub)
     End Sub
@@ -120,7 +121,7 @@ Public Class PagesTests
                                report = Ui.OpenForm(Of ReportForm)().CrystalReportViewer1.ReportSource.ToString
                                Ui.OpenForm(Of ReportForm)().Close()
                            End Sub)
-                   page.ButtonX6.PerformClick()
+                   WithReportFile(Sub() page.ButtonX6.PerformClick())
                    Assert.Contains("{Vw_ReceiptData.ID}=" & id, report)
 
                    PrjVariant.UserDeletRecord = False
