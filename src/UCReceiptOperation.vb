@@ -13,9 +13,10 @@ Partial Public Class UCReceiptOperation
         Dim FTruckTypeID As Long
         Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
         If PrjVariant.UniqeCodeSign Then
-            ' FirstOrDefault gives Nothing when no record has this code, and the lines below
-            ' expect a match.
+            ' FirstOrDefault gives Nothing when the record was deleted after the lookup that
+            ' enabled this button; then nothing is filled.
             FastReceipt = (From x In db.Tbl_FastReceipt Where x.UniqueCode.Trim = TXBUniqeCode.Text.Trim).FirstOrDefault
+            If FastReceipt Is Nothing Then Exit Sub
             PrjVariant.Pelak = FastReceipt.LPNumber
             ' LPNumber must be at least 13 characters, since the four parts are read at offsets 0,
             ' 3, 7 and 11; Substring throws on a shorter value.
@@ -25,6 +26,7 @@ Partial Public Class UCReceiptOperation
             TXBLpNumber2left.Text = PrjVariant.Pelak.Substring(11, 2)
         Else
             FastReceipt = (From x In db.Tbl_FastReceipt Where x.LPNumber = PrjVariant.Pelak).FirstOrDefault
+            If FastReceipt Is Nothing Then Exit Sub
         End If
 
 

@@ -42,11 +42,10 @@ Public Class UCUser
 
         Dim db = New BasculedbEntities(PrjVariant.EntityConnectionString)
         ' Names are compared after trimming on both sides, so "ali" and " ali " count as the same
-        ' name.
-        Dim cnt As Integer = (From x In db.Tbl_User Where x.UserName.Trim = Me.TXBUser.Text.Trim).Count
+        ' name. The account being edited does not count against its own name.
+        Dim cnt As Integer = (From x In db.Tbl_User Where x.UserName.Trim = Me.TXBUser.Text.Trim And x.ID <> Me.CurID).Count
 
-        ' The duplicate-name check applies only to new accounts.
-        If cnt > 0 And Me.CurID = 0 Then
+        If cnt > 0 Then
             Me.ErrorMessage.SetError(Me.TXBUser, "نام کاربری تکراری است")
             Retvalue = False
             Me.TXBUser.Focus()
@@ -272,6 +271,9 @@ Public Class UCUser
         Dim db As New BasculedbEntities(PrjVariant.EntityConnectionString)
         ' If the view has no row for CurID, UserData is Nothing and the lines below throw.
         UserData = (From x In db.Vw_User Where x.IDUser = Me.CurID).FirstOrDefault
+        ' The settings right comes first: ticking it ticks every other right, and the lines below
+        ' then put back the user's own.
+        Me.CBXEditSeting.Checked = UserData.EditSeting
         Me.CBXEditLp.Checked = UserData.EditLPNumber
         Me.CBXEditDateSerial.Checked = UserData.EditDateReceiptNumber
         Me.CBXEditReceipt.Checked = UserData.EditRecordGeneralData
@@ -280,7 +282,6 @@ Public Class UCUser
         Me.CBXManualWeight.Checked = UserData.EnterManualWeight
         Me.CBXDeleteReceipt.Checked = UserData.DeletRecord
         Me.CBXEditBaseInformation.Checked = UserData.EditBasicData
-        Me.CBXEditSeting.Checked = UserData.EditSeting
         Me.CBXEditSMS.Checked = UserData.EditSMS
         Me.CBXEditFinancial.Checked = UserData.EditFinancial
         Me.CBXDeleteBaseInformation.Checked = UserData.DeleteBasicData

@@ -209,9 +209,15 @@ Public Class ReceiptTests
                    Dim truck = CInt(ret.Value)
                    Dim person = Function(t As Integer) db.Tbl_Person.First(Function(x) x.PersonTypeCode = t).ID
                    Dim place = db.Tbl_OriginDestination.First.ID
-                   db.Insert_Update_Tbl_FastReceipt(0, plate(4), "", ware, person(1), person(2), person(3), truck, place, place, 15500, "1403/01/02", "10:11:12", ret)
+                   Dim addFast = Sub() db.Insert_Update_Tbl_FastReceipt(0, plate(4), "", ware, person(1), person(2), person(3), truck, place, place, 15500, "1403/01/02", "10:11:12", ret)
+                   addFast()
                    EnterPlate(page, plate)
                    Assert.True(page.BTXFastReceipt.Enabled)
+                   ' Deleted at another station after the lookup: the button then fills nothing.
+                   db.Delete_Tbl_FastReceipt(CInt(ret.Value), ret)
+                   page.BTXFastReceipt.PerformClick()
+                   Assert.Equal("0", page.TXBFirstWeight.Text)
+                   addFast()
                    page.BTXFastReceipt.PerformClick()
                    Assert.Equal(ware, page.CBXWare.SelectedValue)
                    Assert.Equal(truck, page.CBXTruckType.SelectedValue)

@@ -134,6 +134,39 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub EditShowsTheUsersOwnRightsAndRefusesAnotherUsersName()
+        Ui.Run(Sub()
+                   Program.Connect()
+                   Dim other = Unique("o")
+                   Dim name = Unique("s")
+                   CreateUser(other, "1")
+                   Dim page = Ui.Show(New UCUser)
+                   page.BTXNew.PerformClick()
+                   page.TXBUser.Text = name
+                   page.TXBPass.Text = "1"
+                   ' The settings right ticks every other right; this user is then left without delete.
+                   page.CBXEditSeting.Checked = True
+                   page.CBXDeleteReceipt.Checked = False
+                   page.BTXSave.PerformClick()
+                   page.FindForm.Close()
+                   page = Ui.Show(New UCUser)
+                   page.RGVWare.FilterDescriptors.Add(New Telerik.WinControls.UI.FilterDescriptor("UserName", Telerik.WinControls.UI.FilterOperator.IsEqualTo, name))
+                   page.BTXEdit.PerformClick()
+                   Assert.True(page.CBXEditSeting.Checked)
+                   Assert.False(page.CBXDeleteReceipt.Checked)
+                   page.TXBUser.Text = other
+                   page.BTXSave.PerformClick()
+                   Assert.Equal("نام کاربری تکراری است", page.ErrorMessage.GetError(page.TXBUser))
+                   page.TXBUser.Text = name
+                   page.BTXSave.PerformClick()
+                   Assert.Equal({Saved, Saved, Saved}, Ui.Messages)
+                   page.FindForm.Close()
+                   Assert.Equal(1, Db().Tbl_User.Count(Function(u) u.UserName = other))
+                   Assert.False(Db().Vw_User.Single(Function(u) u.UserName = name).DeletRecord)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PasswordChangeNeedsTheOldPasswordThenLetsTheUserInWithTheNewOne()
         Ui.Run(Sub()
                    Program.Connect()
