@@ -5,7 +5,7 @@ Public Class SettingsTests
     Private Const Saved = "اطلاعات بدرستی ثبت شد"
     Private Const NoLicence = "تایید اعتبار قفل سخت افزاری انجام نشده است"
 
-    ''' <summary>Creates a user on the users page with the given rights ticked (their check box names).</summary>
+    ''' <summary>Creates a user on the users page with the given rights' check boxes clicked, in order (their names).</summary>
     Private Shared Sub CreateUser(name As String, pass As String, ParamArray rights As String())
         PrjVariant.Owzan = True
         Dim page = Ui.Show(New UCUser)
@@ -13,7 +13,8 @@ Public Class SettingsTests
         page.TXBUser.Text = name
         page.TXBPass.Text = pass
         For Each r In rights
-            CType(page.Controls.Find(r, True)(0), CheckBox).Checked = True
+            Dim box = CType(page.Controls.Find(r, True)(0), CheckBox)
+            box.Checked = Not box.Checked
         Next
         page.BTXSave.PerformClick()
         Assert.Equal(Saved, Ui.Messages.Last)
@@ -140,16 +141,9 @@ Public Class SettingsTests
                    Dim other = Unique("o")
                    Dim name = Unique("s")
                    CreateUser(other, "1")
-                   Dim page = Ui.Show(New UCUser)
-                   page.BTXNew.PerformClick()
-                   page.TXBUser.Text = name
-                   page.TXBPass.Text = "1"
                    ' The settings right ticks every other right; this user is then left without delete.
-                   page.CBXEditSeting.Checked = True
-                   page.CBXDeleteReceipt.Checked = False
-                   page.BTXSave.PerformClick()
-                   page.FindForm.Close()
-                   page = Ui.Show(New UCUser)
+                   CreateUser(name, "1", "CBXEditSeting", "CBXDeleteReceipt")
+                   Dim page = Ui.Show(New UCUser)
                    page.RGVWare.FilterDescriptors.Add(New Telerik.WinControls.UI.FilterDescriptor("UserName", Telerik.WinControls.UI.FilterOperator.IsEqualTo, name))
                    page.BTXEdit.PerformClick()
                    Assert.True(page.CBXEditSeting.Checked)
